@@ -122,7 +122,7 @@ Public Class C_DialogConnect
   ''' </summary>
   Private Sub DialogClosing(ByVal sender As Object, ByVal e As CancelEventArgs) Handles MyBase.Closing
     Dim ipado As System.Net.IPAddress
-    Dim msgMng As New System.Resources.ResourceManager("ND40Cfg.InstantMessages" _
+    Dim msgMng As New System.Resources.ResourceManager("ND30Cfg.InstantMessages" _
                                                   , GetType(C_DialogConnect).Assembly)
 
     Try

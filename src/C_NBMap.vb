@@ -33,6 +33,13 @@ Public Class C_NBMap
         ND_VIRTUAL_ND40 = 5
     End Enum
 
+    ' User levels as C_Dictionary.GetCurrentUserLevel returns them
+    Enum ND_USERLEVELS
+        USER_KUNDE_1 = 0
+        USER_KUNDE_2 = 1
+        USER_EVTEZA = 2
+    End Enum
+
     Enum E_MemoryLimits
         WR_LW = &HC000
         WR_HI = &HFFFF
@@ -1050,7 +1057,7 @@ Public Class C_NBMap
         Value = Fix(Value)
         For i = 0 To 3 '3=4-bytes
             Stream(pos + i) = CByte(CInt(Value) And &HFF) '255 = 8-bits
-            Value = Fix(Value / 256.0) '256 = 8-bits
+            Value = Math.Floor(Value / 256.0) '256 = 8-bits
         Next i
     End Sub
 

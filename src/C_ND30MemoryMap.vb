@@ -15,6 +15,19 @@ Public Class C_ND30MemoryMap
 
     Private MyMemoryMap() As T_MemoryMap
 
+    ''' <summary>
+    ''' One entry per register of the dictionary, in its order, so entry 0 is its fallback.
+    ''' </summary>
+    Public Sub New(ByVal d As C_Dictionary, ByVal m As C_NBMap)
+        dic = d
+        map = m
+        ReDim MyMemoryMap(dic.RegisterCount() - 1)
+        For i As Integer = 0 To MyMemoryMap.Length - 1
+            Dim reg As RegisterDefinition = dic.RegisterByIndex(i, E_AccessLevel.PRIVATE_OBJECTS)
+            MyMemoryMap(i) = New T_MemoryMap(reg.Adress, reg.Name, reg.Type)
+        Next
+    End Sub
+
 #Region " Hilfsstruktur "
     Structure T_MemoryMap
         Public iAddr As Integer

@@ -188,6 +188,45 @@ Partial Public Class C_ParamPage
     End Function
 
     ''' <summary>
+    ''' Reads one Intel-HEX record ":LLAAAATT data CC" of an extension program, the format
+    ''' GenProgramString writes, and appends its words (high byte first) to buf from index 1 as
+    ''' T_AddrData(word address, value). Word address = (byte address - &amp;HD000) \ 2 + 2048 * iBlock,
+    ''' a byte address below &amp;HD000 counting from &amp;H10000. The end record (type 01) appends
+    ''' (&amp;H10000, &amp;H10000). A malformed line (no colon, bad hex, wrong length, odd count or
+    ''' address, other type, checksum not two's complement) is logged, nothing is appended and False
+    ''' is returned.
+    ''' </summary>
+    Protected Function HexLineToBuffer(Of T)(ByVal sLine As String, ByVal iLine As Integer, ByVal iBlock As Integer, ByRef buf() As T) As Boolean
+        Dim iByte(Math.Max(sLine.Length - 1, 0) \ 2 - 1) As Integer
+        Dim i, iSum, iAddr, iLast As Integer
+        Dim bOk As Boolean = sLine.StartsWith(":") And (sLine.Length Mod 2) = 1
+        For i = 0 To iByte.Length - 1
+            iByte(i) = Dic.Hex2Int(8, sLine.Substring(1 + 2 * i, 2), 2)
+            bOk = bOk And iByte(i) >= 0
+            iSum += iByte(i)
+        Next
+        ' Count, address (2), type, data and checksum: 5 + count bytes that sum to 0 modulo 256.
+        If Not bOk OrElse iByte.Length < 5 OrElse iByte.Length <> 5 + iByte(0) OrElse (iSum And 255) <> 0 _
+            OrElse (iByte(0) Mod 2) <> 0 OrElse (iByte(2) Mod 2) <> 0 OrElse iByte(3) > 1 Then
+            Map.logPrintf("C_ParamPage: Invalid Hex-File line " & iLine & ": " & sLine)
+            Return False
+        End If
+        iLast = buf.Length
+        If iByte(3) = 1 Then
+            ReDim Preserve buf(iLast)
+            buf(iLast) = Activator.CreateInstance(GetType(T), &H10000, &H10000)
+            Return True
+        End If
+        iAddr = iByte(1) * 256 + iByte(2)
+        If iAddr < &HD000 Then iAddr += &H10000
+        ReDim Preserve buf(iLast + iByte(0) \ 2 - 1)
+        For i = 0 To iByte(0) \ 2 - 1
+            buf(iLast + i) = Activator.CreateInstance(GetType(T), (iAddr - &HD000) \ 2 + i + 2048 * iBlock, iByte(4 + 2 * i) * 256 + iByte(5 + 2 * i))
+        Next
+        Return True
+    End Function
+
+    ''' <summary>
     ''' This constructor leaves Map as Nothing, so a map must be set before ParamDeactive or Copy is
     ''' called.
     ''' </summary>

@@ -581,7 +581,7 @@ Public Class C_ParamResolverTuning
         Next
 
         ' Channels 3 and 4 take the type of "---", the name lookups return when nothing is found.
-        MyScope.SetSignalData(ScopeDataND40Style, C_ParamPage.Dic.RegisterByName(sRegisterName1.ToString(), C_Dictionary.E_AccessLevel.PRIVATE_OBJECTS).Type(), C_ParamPage.Dic.RegisterByName(sRegisterName2.ToString(), C_Dictionary.E_AccessLevel.PRIVATE_OBJECTS).Type(), C_ParamPage.Dic.RegisterByName("---", C_Dictionary.E_AccessLevel.PRIVATE_OBJECTS).Type(), C_ParamPage.Dic.RegisterByName("---", C_Dictionary.E_AccessLevel.PRIVATE_OBJECTS).Type())
+        MyScope.SetSignalData(ScopeDataND40Style, C_ParamPage.Dic.RegisterByName(sRegisterName1.ToString(), C_Dictionary.E_AccessLevel.PRIVATE_OBJECTS).Type, C_ParamPage.Dic.RegisterByName(sRegisterName2.ToString(), C_Dictionary.E_AccessLevel.PRIVATE_OBJECTS).Type, C_ParamPage.Dic.RegisterByName("---", C_Dictionary.E_AccessLevel.PRIVATE_OBJECTS).Type, C_ParamPage.Dic.RegisterByName("---", C_Dictionary.E_AccessLevel.PRIVATE_OBJECTS).Type)
         ScopeState = E_SC_STATE.REC_STOP                'End
         ScopeUpdate = E_SC_UPATE.PARAM_UPDATE           'Sollte immer aufzeichnen
         ScopeSend = E_SEND_CMD.PARAM_VAR                'Sollte immer aufzeichnen
@@ -723,7 +723,7 @@ Public Class C_ParamResolverTuning
 
     '***************** Hold Setzen *************************
 
-    Private Sub CB_Hold_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CB_Hold_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CB_Hold.Click
         If PageActiveFlag Then
             ' Interrupted makes the next ParamUpdateScope either enter HOLD or re-arm.
             ScopeState = E_SC_STATE.Interrupted
@@ -790,7 +790,7 @@ Public Class C_ParamResolverTuning
         End If
     End Sub
 
-    Private Sub BN_Copy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BN_Copy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BN_Copy.Click
         If isActive() Then
             Copy()
         End If

@@ -924,7 +924,7 @@ LoadFehler:
 		If (carrige > iSlotSi) Then
 			Return False
 		End If
-		sHightVal = dic.Int2Hex(16, map.getData(C_NBMap.E_MainIndex.PARAMETER, carrige)).Substring(0, 2)
+		sHightVal = dic.Int2Hex(8, map.getData(C_NBMap.E_MainIndex.PARAMETER, carrige))
 		TextData += sHightVal + " "
 		sOutput = TextData + "; NodeID"
 		sWriteFile.WriteLine(sOutput)

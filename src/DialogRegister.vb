@@ -1,4 +1,4 @@
-Imports System.Windows.Forms
+﻿Imports System.Windows.Forms
 Imports Microsoft.Win32
 
 Public Class DialogRegister
@@ -157,7 +157,8 @@ Public Class DialogRegister
     '-------------------------------------------------------------------------
     'Control Functions
     '-------------------------------------------------------------------------
-    Public Function get_Selection() As C_Dictionary.RegisterDefinition
+    Public ReadOnly Property Selection() As C_Dictionary.RegisterDefinition
+        Get
         Dim sText As String
 
         If (Selected_Index >= 0) And (Selected_Index < dictionary.RegisterCount()) Then
@@ -175,7 +176,8 @@ Public Class DialogRegister
             ' With nothing selected, the register at index 0 is returned rather than Nothing.
             Return dictionary.RegisterByIndex(0, m_MyAccessLevel)
         End If
-    End Function
+        End Get
+    End Property
 
     Public Overloads Function ShowDialog(ByVal s As String) As System.Windows.Forms.DialogResult
         ' Filter and list are rebuilt on every call because the user level may have changed since
@@ -336,7 +338,7 @@ Public Class DialogRegister
     End Sub
 
     Private Sub RB_Intern_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RB_Intern.Click
-        RB_Protected.Checked = True
+        RB_Intern.Checked = True
         SetFilter((4))
     End Sub
 

@@ -158,5 +158,10 @@ Module M_Constants
     Public Const ERR_WOULD_BLOCK As Integer = (VB_ERR_BASE - 4)
     Public Const ERR_SEND As Integer = (VB_ERR_BASE - 5)
     Public Const ERR_RECEIVE As Integer = (VB_ERR_BASE - 6)
-    
+
+    ' Benutzerebenen der Seiten (VisibleAbUserLevel); PRF = Pruefstand, die hoechste Ebene
+    Public Enum E_USERMODE
+        PRF = 2
+    End Enum
+
 End Module

@@ -52,6 +52,7 @@ Partial Class MainWindow
         Me.MenuItem1 = New System.Windows.Forms.MenuItem
         Me.MenuItem4 = New System.Windows.Forms.MenuItem
         Me.MenuItem5 = New System.Windows.Forms.MenuItem
+        Me.MenuItem21 = New System.Windows.Forms.MenuItem
         Me.MenuItem18 = New System.Windows.Forms.MenuItem
         Me.MenuItem7 = New System.Windows.Forms.MenuItem
         Me.MenuItem2 = New System.Windows.Forms.MenuItem
@@ -330,7 +331,7 @@ Partial Class MainWindow
         'MenuItem1
         '
         Me.MenuItem1.Index = 0
-        Me.MenuItem1.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MenuItem4, Me.MenuItem5, Me.MenuItem18, Me.MenuItem7})
+        Me.MenuItem1.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MenuItem4, Me.MenuItem5, Me.MenuItem21, Me.MenuItem18, Me.MenuItem7})
         resources.ApplyResources(Me.MenuItem1, "MenuItem1")
         '
         'MenuItem4
@@ -343,14 +344,19 @@ Partial Class MainWindow
         Me.MenuItem5.Index = 1
         resources.ApplyResources(Me.MenuItem5, "MenuItem5")
         '
+        'MenuItem21
+        '
+        Me.MenuItem21.Index = 2
+        resources.ApplyResources(Me.MenuItem21, "MenuItem21")
+        '
         'MenuItem18
         '
-        Me.MenuItem18.Index = 2
+        Me.MenuItem18.Index = 3
         resources.ApplyResources(Me.MenuItem18, "MenuItem18")
         '
         'MenuItem7
         '
-        Me.MenuItem7.Index = 3
+        Me.MenuItem7.Index = 4
         resources.ApplyResources(Me.MenuItem7, "MenuItem7")
         '
         'MenuItem2
@@ -506,6 +512,7 @@ Partial Class MainWindow
     Friend WithEvents SBP_NDSt1 As System.Windows.Forms.Label
     Friend WithEvents SBP_NDSt0 As System.Windows.Forms.Label
     Friend WithEvents TT_Status As System.Windows.Forms.ToolTip
+    Friend WithEvents MenuItem21 As System.Windows.Forms.MenuItem
     Friend WithEvents MenuItem18 As System.Windows.Forms.MenuItem
     Friend WithEvents CB_Scope As System.Windows.Forms.CheckBox
     Friend WithEvents MenuItem23 As System.Windows.Forms.MenuItem

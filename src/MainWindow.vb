@@ -482,7 +482,7 @@ Public Class MainWindow
 
             '-----------------------------------
             'Temp
-            iTempTot = CInt(map.getData(C_NBMap.E_MainIndex.GLOBAL, &H8) And &HFFFFFFFFL)
+            iTempTot = map.getData(C_NBMap.E_MainIndex.GLOBAL, &H8)
 
             '-----------------------------------
             'AktuellePosition
@@ -743,7 +743,7 @@ Public Class MainWindow
         dia_Info.MyShowDialog()
     End Sub
 
-    Private Sub MenuItem21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuItem21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem21.Click
         ParamPage(ParamPageIndex).Copy()
     End Sub
 

@@ -163,9 +163,9 @@ Partial Public Class ParamSoftwareFlowControlInstallation
             ' While one of these failure texts is shown, ticks go to DuringNotValid instead of
             ' advancing the action.
             If Map.isValid(C_NBMap.E_MainIndex.LOCAL_DATA) _
-                And LB_InstalMsg.Text <> MyMessageResource.GetString("AblaufSv_Fail") _
+                And LB_InstalMsg.Text <> MyMessageResource.GetString("AblaufSv_Failed") _
                 And LB_InstalMsg.Text <> MyMessageResource.GetString("LD_Error") _
-                And LB_InstalMsg.Text <> MyMessageResource.GetString("AblaufLD_Fail") _
+                And LB_InstalMsg.Text <> MyMessageResource.GetString("AblaufLD_Failed") _
                 And LB_InstalMsg.Text <> MyMessageResource.GetString("VER_Error") _
                 Then
 
@@ -514,6 +514,11 @@ Partial Public Class ParamSoftwareFlowControlInstallation
 
         Return True
 
+    End Function
+
+    ' One line of the HEX file into the buffer, at block m_iBlock (see C_ParamPage.HexLineToBuffer).
+    Private Function CheckLineValidity(ByVal sLine As String, ByVal iLine As Integer, ByRef buf() As T_AddrData) As Boolean
+        Return HexLineToBuffer(sLine, iLine, m_iBlock, buf)
     End Function
 
 #End Region
@@ -1015,6 +1020,124 @@ Partial Public Class ParamSoftwareFlowControlInstallation
 
     End Function
 
+    ''' <summary>
+    ''' This sets DownLoadBuffer(1..4226) to the addresses of the layout SaveAblaufsteuerungToFile
+    ''' writes and AblaufRead fills: program records from 14336 (H8 version below 515) or 16384, GPIN
+    ''' from 8248, and the gear factor words 39 and 40. All data are 0.
+    ''' </summary>
+    Private Sub SetAblaufAddresses()
+
+        Dim i, iBase As Integer
+
+        iBase = 16384
+        If GetH8Version() < 515 Then iBase = 14336
+
+        ReDim DownLoadBuffer(4226)
+        For i = 1 To 4096
+            DownLoadBuffer(i).Address = iBase + i - 1
+        Next
+        For i = 4097 To 4224
+            DownLoadBuffer(i).Address = 8248 + i - 4097
+        Next
+        DownLoadBuffer(4225).Address = 39
+        DownLoadBuffer(4226).Address = 40
+
+    End Sub
+
+    ''' <summary>
+    ''' This reads a .NA3 file, as SaveAblaufsteuerungToFile writes it, into DownLoadBuffer(1..4226).
+    ''' The row number gives the slots: [1001]..[1256] program (16 values), [2001]..[2008] GPIN (16
+    ''' values), [3001] gear factor (2 values); the addresses come from SetAblaufAddresses. Lines
+    ''' without a colon are skipped. Any other row, a malformed value or a missing value returns False.
+    ''' </summary>
+    Private Function ReadTextNA3File(ByVal sFName As String) As Boolean
+
+        Dim sr As StreamReader
+        Dim sLine, sVal() As String
+        Dim i, iRow, iSlot, iLine, iCount As Integer
+        Dim bOk As Boolean = True
+
+        SetAblaufAddresses()
+
+        Try
+            sr = New StreamReader(sFName, Encoding.ASCII, False, 512)
+        Catch ex As Exception
+            Map.logPrintf("ParamAblaufsteuerungInstallation: Zugriff zum file verweigert! ")
+            Return (False)
+        End Try
+
+        Do While bOk And sr.Peek <> -1
+
+            sLine = sr.ReadLine
+            iLine += 1
+
+            ' "[1001] -3800...380F:  0000 0001 ..." gives "[1001]", "3800", "380F" and the values.
+            If sLine.StartsWith("[") And sLine.IndexOf(":") > 0 Then
+
+                sVal = sLine.Split(New Char() {"-"c, "."c, ":"c, " "c}, StringSplitOptions.RemoveEmptyEntries)
+                iRow = Val(sLine.Substring(1))
+                Select Case iRow
+                    Case 1001 To 1256 : iSlot = (iRow - 1001) * 16 + 1
+                    Case 2001 To 2008 : iSlot = 4097 + (iRow - 2001) * 16
+                    Case 3001 : iSlot = 4225
+                    Case Else : iSlot = -1
+                End Select
+
+                bOk = (iSlot > 0) And (sVal.Length = 3 + If(iSlot = 4225, 2, 16))
+                For i = 3 To sVal.Length - 1
+                    If bOk Then
+                        DownLoadBuffer(iSlot + i - 3).Data = Dic.Hex2Int(16, sVal(i))
+                        bOk = (sVal(i).Length = 4) And (DownLoadBuffer(iSlot + i - 3).Data >= 0)
+                    End If
+                Next
+                iCount += sVal.Length - 3
+
+            End If
+
+        Loop
+
+        sr.Close()
+
+        If Not bOk Or iCount <> 4226 Then
+            Map.logPrintf("ParamAblaufsteuerungInstallation: Ungueltige NA3-Datei, Zeile " & iLine)
+            Return (False)
+        End If
+
+        Return (True)
+
+    End Function
+
+    ''' <summary>
+    ''' This reads a .SAT file, a binary dump of the same 4226 words in slot order (program, GPIN,
+    ''' gear factor), each word high byte first, into DownLoadBuffer(1..4226). Any other length
+    ''' returns False.
+    ''' </summary>
+    Private Function ReadBinarySATFile(ByVal sFName As String) As Boolean
+
+        Dim bData() As Byte
+
+        SetAblaufAddresses()
+
+        Try
+            bData = File.ReadAllBytes(sFName)
+        Catch ex As Exception
+            Map.logPrintf("ParamAblaufsteuerungInstallation: Zugriff zum file verweigert! ")
+            Return (False)
+        End Try
+
+        If bData.Length <> 2 * 4226 Then
+            Map.logPrintf("ParamAblaufsteuerungInstallation: Ungueltige SAT-Datei, Laenge " & bData.Length)
+            Return (False)
+        End If
+
+        For i As Integer = 1 To 4226
+            DownLoadBuffer(i).Data = bData(2 * i - 2) * 256 + bData(2 * i - 1)
+        Next
+
+        Return (True)
+
+    End Function
+
 #End Region
 
 #Region "Buttons"
@@ -1156,6 +1279,43 @@ Partial Public Class ParamSoftwareFlowControlInstallation
 
         End If
 
+
+    End Sub
+
+    ''' <summary>
+    ''' After the file dialog, AblaufRead reads the 4226 words of SetAblaufAddresses back block by
+    ''' block and ends in SaveAblaufsteuerungToFile. Wired by AddHandler in the constructor.
+    ''' </summary>
+    Private Sub BN_Save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        If PageActiveFlag Then
+
+            AllHide()
+            TimeCounter = 0
+            TimeCounter2 = 0
+            ' The same fixed 120 s timeout as loading.
+            BLOCK_TRANSF_TIME = 120000
+
+            SaveFileDialog.Filter = "Ablaufsteuerung Programme (*.NA3)|*.NA3"
+
+            If (SaveFileDialog.ShowDialog() = DialogResult.OK) Then
+
+                SetAblaufAddresses()
+                m_TotalDownLoad = DownLoadBuffer.Length - 1
+                m_MaxSubBlock = ((m_TotalDownLoad + MAX_VALUE_DOWN_LD - 1) \ MAX_VALUE_DOWN_LD) - 1
+                PB_Install.Maximum = m_MaxSubBlock
+
+                AllButtonEnable(False)
+
+                m_Action = E_Action.AblaufRead
+                ' 4226 values always fill the first block.
+                m_iSubBlock = 0
+                ReadTheRAM(m_iSubBlock)
+                m_bWaiting = True
+
+            End If
+
+        End If
 
     End Sub
 

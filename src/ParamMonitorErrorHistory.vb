@@ -20,6 +20,15 @@ Public Class ParamMonitorErrorHistory
 
     Private DatenTransfer As Integer = 128
 
+    ' Fehlerpuffer im XRAM: 64 Eintraege zu je zwei XWORDs (Stunde, Fehlercode)
+    Private Const FEHLERPUFFER_BASIS As Integer = &H1F80
+
+    Private Sub ParamInit()
+        For i As Integer = 1 To 64
+            FehlerPuffer(i) = New T_ERR_ENTRY(FEHLERPUFFER_BASIS + 2 * (i - 1))
+        Next
+    End Sub
+
     Public Sub New(ByRef d As C_Dictionary, ByRef m As C_NBMap, ByRef t As Timer) 'ND30Param
         MyBase.New(d, m)
 

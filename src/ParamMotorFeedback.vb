@@ -424,8 +424,8 @@ Partial Public Class ParamMotorFeedback
         Dim iD_P, iD_N, iZ_P, iZ_N As Integer
 
         H8Map = MemMap.getMapContent(&H110, C_NBMap.E_ObjSize.ND_WORD)
-        Obj1 = MemMap.getMapContent(&HFF4A, C_NBMap.E_ObjSize.ND_BYTE)
-        F1 = MemMap.getMapContent(&HFF25, C_NBMap.E_ObjSize.ND_BYTE)
+        Obj1 = MemMap.getMapContent(&HFF2A, C_NBMap.E_ObjSize.ND_BYTE)
+        F1 = MemMap.getMapContent(&HFF05, C_NBMap.E_ObjSize.ND_BYTE)
 
         rFile.WriteLine("<h3>" & getTitle() & "</h3>")
         rFile.WriteLine("<table border=1 cellpadding=5>")

@@ -660,6 +660,11 @@ Partial Public Class ParamSoftwareCustomerProgram
 
     End Function
 
+    ' One line of the HEX file into the buffer, at this page's block (see C_ParamPage.HexLineToBuffer).
+    Private Function CheckLineValidity(ByVal sLine As String, ByVal iLine As Integer, ByRef buf() As T_AddrData) As Boolean
+        Return HexLineToBuffer(sLine, iLine, m_iBlock, buf)
+    End Function
+
 
 #End Region
 

@@ -215,7 +215,7 @@ Public Class ParamSoftwareEndatInstall
 
     Private Sub ParamInit()
         MyMessageResource = New System.Resources.ResourceManager("ND30Cfg.ParamEndat21Msg", GetType(ParamSoftwareEndatInstall).Assembly)  'Sprache an Umgebung anpassen
-        m_sLoc = "C:\Programme\EVTEZA\ND30Cfg\SoftwareExtension\endat11.HEX"
+        m_sLoc = IO.Path.Combine(IO.Path.GetDirectoryName(GetType(ParamSoftwareEndatInstall).Assembly.Location), "SoftwareExtension", "endat11.HEX")   'SoftwareExtension im Programmverzeichnis
         m_iBlock = 6    'Wert des Parameters zur Identifikation des zu transferierenden Blocks
     End Sub
 
@@ -363,6 +363,13 @@ Public Class ParamSoftwareEndatInstall
 
         'zur Sicherheit prüfen, ob das gefundene Programm ein EnDat-Programm ist
         Return DoIReadCorrectHexFile()
+    End Function
+
+    ''' <summary>
+    ''' Eine Zeile der Hex-Datei in den Puffer übernehmen, im Block m_iBlock (C_ParamPage.HexLineToBuffer)
+    ''' </summary>
+    Private Function CheckLineValidity(ByVal sLine As String, ByVal iLine As Integer, ByRef buf() As T_AddrData) As Boolean
+        Return HexLineToBuffer(sLine, iLine, m_iBlock, buf)
     End Function
 
     ''' <summary>

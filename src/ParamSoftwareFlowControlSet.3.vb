@@ -91,6 +91,93 @@ Partial Public Class ParamSoftwareFlowControlSet
     ' Ist False in dem Moment, wo der Textinhalt schon übernommen wurde.
     ' Vermeidet unnötiges Überschreiben in TextBoxInhaltUebernehmen
 
+    ' Schleifenzaehler
+    Private i As Integer
+
+#End Region
+
+#Region "ParamActive / ParamUpdate"
+    Public Overrides Sub ParamActive()
+        ' Index 1-16: Programmsatz NUD_Satznummer (wie NUD_Satznummer_ValueChanged), 17-25 wie ParamUpdate
+        Map.setMaxIndex(C_NBMap.E_MainIndex.LOCAL, 25)
+        For i = 1 To 16
+            Map.setObj(C_NBMap.E_MainIndex.LOCAL, i, m_iAddrOffset + i - 1 + NUD_Satznummer.Value * 16, C_NBMap.E_ObjSize.ND_XWORD)
+        Next
+        Map.setObj(C_NBMap.E_MainIndex.LOCAL, 17, &HC04E, C_NBMap.E_ObjSize.ND_LONG)  ' Getriebefaktor 2^-16 Umdr./xxx
+        Map.setObj(C_NBMap.E_MainIndex.LOCAL, 18, &HFF05, C_NBMap.E_ObjSize.ND_BYTE)  ' Feedback
+        Map.setObj(C_NBMap.E_MainIndex.LOCAL, 19, &HFE8B, C_NBMap.E_ObjSize.ND_BYTE)  ' Geraetedaten, Bit7-4 HW-Version
+        Map.setObj(C_NBMap.E_MainIndex.LOCAL, 20, 65327, C_NBMap.E_ObjSize.ND_BYTE)   ' LKd
+        Map.setObj(C_NBMap.E_MainIndex.LOCAL, 21, 65328, C_NBMap.E_ObjSize.ND_BYTE)   ' LKp
+        Map.setObj(C_NBMap.E_MainIndex.LOCAL, 22, 65329, C_NBMap.E_ObjSize.ND_BYTE)   ' nKd
+        Map.setObj(C_NBMap.E_MainIndex.LOCAL, 23, 65330, C_NBMap.E_ObjSize.ND_BYTE)   ' nKp
+        Map.setObj(C_NBMap.E_MainIndex.LOCAL, 24, 65331, C_NBMap.E_ObjSize.ND_BYTE)   ' nKi
+        Map.setObj(C_NBMap.E_MainIndex.LOCAL, 25, &HFF35, C_NBMap.E_ObjSize.ND_BYTE)  ' Hoechststrom (mMax)
+        MyBase.ParamActive()
+    End Sub
+
+    Public Overrides Function ParamUpdate() As Boolean
+        If Map.isValid(C_NBMap.E_MainIndex.LOCAL) Then
+            For i = 1 To 16
+                m_iSatz(i) = Map.getData(C_NBMap.E_MainIndex.LOCAL, i)
+            Next
+            m_lGearFactor = Map.getData(C_NBMap.E_MainIndex.LOCAL, 17) And &HFFFFFFFFL
+            m_iFeedback = Map.getData(C_NBMap.E_MainIndex.LOCAL, 18)
+            m_iHwVersion = Dic.My_SHLR(Map.getData(C_NBMap.E_MainIndex.LOCAL, 19), 4)
+            m_iLKd = Map.getData(C_NBMap.E_MainIndex.LOCAL, 20)
+            m_iLKp = Map.getData(C_NBMap.E_MainIndex.LOCAL, 21)
+            m_inKd = Map.getData(C_NBMap.E_MainIndex.LOCAL, 22)
+            m_inKp = Map.getData(C_NBMap.E_MainIndex.LOCAL, 23)
+            m_inKi = Map.getData(C_NBMap.E_MainIndex.LOCAL, 24)
+            m_imMax = Map.getData(C_NBMap.E_MainIndex.LOCAL, 25)
+            Select Case m_lGearFactor
+                Case 0 : m_sDistUnit = "°"
+                Case 4294967295 : m_sDistUnit = "Inc"
+                Case Else : m_sDistUnit = "mm"
+            End Select
+            ' 100% Strom = Nennstrom / Effektivstromfaktor (wie TB_mmax in TextBoxInhaltUebernehmen)
+            m_Sentence.SetMyData(m_iSatz, Dic.Nennstrom(m_iHwVersion) / Dic.Effektivstromfaktor(m_iHwVersion))
+            Select Case m_Sentence.Funktion
+                Case 0 : ReferenceFahrtDisplay()
+                Case 1 : PositionierungDisplay()
+                Case 2 : TippenDisplay()
+                Case 3 : FehlerLoeschenDisplay()
+                Case 4 : ProfilDisplay()
+                Case 5 : TeachInDisplay()
+                Case 7 : AnalogVorgabeDisplay()
+                Case 8 : FRVorgabeDisplay()
+                Case &HA : IstwertSetzenDisplay()
+                Case &HB : NullsucheDisplay()
+                Case &HC : AutojustageDisplay()
+                Case &HD : AutokommDisplay()
+            End Select
+            ' Felder aller Funktionen: GPOB, Start, Verkettung, Gruppe, Reglerwerte
+            For i = 0 To 6
+                CheckBoxArrayB(i).Checked = (m_Sentence.GPOB And (1 << i)) <> 0
+            Next
+            CB_WithStart.Checked = m_Sentence.MitStart
+            If Not m_bIsTBModify(TB_Continue.Tag) Then TB_Continue.Text = m_Sentence.NextLine.ToString("0")
+            If Not m_bIsTBModify(TB_Group.Tag) Then TB_Group.Text = m_Sentence.Group.ToString("0")
+            GainDisplay(TB_LKd, m_Sentence.LKd)
+            GainDisplay(TB_LKp, m_Sentence.LKp)
+            GainDisplay(TB_nKd, m_Sentence.nKd)
+            GainDisplay(TB_nKp, m_Sentence.nKp)
+            GainDisplay(TB_nKi, m_Sentence.nKi)
+            GainDisplay(TB_mmax, m_Sentence.mMax)
+        End If
+        Dim bRet As Boolean = NeedNoReset
+        NeedNoReset = True
+        Return bRet
+    End Function
+
+    ' Reglerwert in % anzeigen, 0 als "-" (wie TextBoxInhaltUebernehmen es zuruecknimmt)
+    Private Sub GainDisplay(ByVal tb As TextBox, ByVal dValue As Double)
+        If m_bIsTBModify(tb.Tag) Then Exit Sub
+        If dValue = 0 Then
+            tb.Text = "-"
+        Else
+            tb.Text = dValue.ToString("0.0")
+        End If
+    End Sub
 #End Region
 
 #Region "MyDisplay"
@@ -675,6 +762,22 @@ Partial Public Class ParamSoftwareFlowControlSet
         VisibleGPOA(False) ' =False
     End Sub
 
+#End Region
+
+#Region "MyGPOA"
+    ' GPOA Checkboxen ein-/ausblenden
+    Private Sub VisibleGPOA(ByVal bVisible As Boolean)
+        For i = 0 To 6
+            CheckBoxArrayA(i).Visible = bVisible
+        Next
+    End Sub
+
+    ' GPOA Checkboxen aus dem Highbyte von Wort12 setzen
+    Private Sub DecodeGPOA(ByVal iGPOA As Integer)
+        For i = 0 To 6
+            CheckBoxArrayA(i).Checked = (iGPOA And (1 << i)) <> 0
+        Next
+    End Sub
 #End Region
 
 #End Region  '== MyDisplay

@@ -102,6 +102,35 @@ Partial Public Class ParamSoftwareFlowControlSet
         MyBase.Dispose(disposing)
     End Sub
 
+    Private Sub ParamInit()
+        MyTextResource = New ResourceManager("ND30Cfg.ParamAblaufsteuerungSatzTexts", GetType(ParamSoftwareFlowControlSet).Assembly)
+        CheckBoxArrayA = New CheckBox() {CB_GPOA0, CB_GPOA1, CB_GPOA2, CB_GPOA3, CB_GPOA4, CB_GPOA5, CB_GPOA6}
+        CheckBoxArrayB = New CheckBox() {CB_GPOB0, CB_GPOB1, CB_GPOB2, CB_GPOB3, CB_GPOB4, CB_GPOB5, CB_GPOB6}
+        'Registery oeffnen
+        Try
+            Dim key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Evteza\ND30Cfg\Ablaufsteuerung")
+            'Wert aus Registry laden
+            NUD_Satznummer.Value = CType(key.GetValue("Satznummer", 0), Integer)
+            key.Close()
+        Catch ex As Exception
+            NUD_Satznummer.Value = 0
+            Map.logPrintf("ParamAblaufsteuerungSatz: Fail to read Registry!")
+        End Try
+    End Sub
+
+    Private Function WriteToRegistry() As Boolean
+        Try
+            Dim key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Evteza\ND30Cfg\Ablaufsteuerung")
+            'Wert in Registry speichern
+            key.SetValue("Satznummer", CInt(NUD_Satznummer.Value))
+            key.Close()
+        Catch ex As Exception
+            Map.logPrintf("ParamAblaufsteuerungSatz: Fail to write Registry!")
+            Return False
+        End Try
+        Return True
+    End Function
+
 End Class
 '******************************************************************************
 '*                                  THE  END                                  *

@@ -412,6 +412,13 @@ Public Class ParamSoftwareLimitSpeedGeneral
         Return DoIReadCorrectHexFile()
     End Function
 
+    ''' <summary>
+    ''' One line of the HEX file into the buffer, at block m_iBlock (see C_ParamPage.HexLineToBuffer).
+    ''' </summary>
+    Private Function CheckLineValidity(ByVal sLine As String, ByVal iLine As Integer, ByRef buf() As T_AddrData) As Boolean
+        Return HexLineToBuffer(sLine, iLine, m_iBlock, buf)
+    End Function
+
     Private Sub BackupPointers(ByVal State As E_DownLoadState)
         Map.setMaxIndex(C_NBMap.E_MainIndex.LOCAL_DATA, 6)
         Map.setObj(C_NBMap.E_MainIndex.LOCAL_DATA, 1, &HFEA4, C_NBMap.E_ObjSize.ND_WORD)

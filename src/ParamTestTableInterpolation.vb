@@ -524,6 +524,62 @@ Public Class ParamTestTableInterpolation
 
     End Sub
 
+    ' Reads the NT3 file into DownLoadBuffer(1..N). The file is NOVODRIVE text like the ND3 and NA3
+    ' files: each row "[1001] -4000..400F:  VVVV VVVV ..." holds one 4-digit hex value per XWORD
+    ' address from 4000 to 400F. Lines without a colon (title, "[1000] *Tabelle", comments) are
+    ' skipped. A malformed row, a value count not matching its address range, or no value at all
+    ' returns False. The time budget follows the file size, as for the HEX files.
+    Private Function ReadFileNT3(ByVal sFileName As String) As Boolean
+        Dim sr As IO.StreamReader
+        Dim sLine As String
+        Dim sVal() As String
+        Dim i, iLast, iLine As Integer
+        Dim bOk As Boolean = True
+
+        Try
+            sr = New IO.StreamReader(sFileName, System.Text.Encoding.ASCII, False, 512)
+            Select Case New IO.FileInfo(sFileName).Length
+                Case 0 To 20000
+                    BLOCK_TRANSF_TIME = 60000
+                Case 20001 To 60000
+                    BLOCK_TRANSF_TIME = 120000
+                Case Else
+                    BLOCK_TRANSF_TIME = 180000
+            End Select
+        Catch ex As Exception
+            Map.logPrintf("ParamTabelleninterpolation: Zugriff zum NT3 file verweigert!")
+            Return False
+        End Try
+
+        Do While bOk And sr.Peek() > -1
+            sLine = sr.ReadLine()
+            iLine += 1
+            If sLine.StartsWith("[") And sLine.IndexOf(":") > 0 Then
+                ' Gives "[1001]", start address, end address and the values.
+                sVal = sLine.Split(New Char() {"-"c, "."c, ":"c, " "c}, StringSplitOptions.RemoveEmptyEntries)
+                bOk = sVal.Length > 3
+                For i = 1 To sVal.Length - 1
+                    bOk = bOk And (sVal(i).Length = 4) And (Dic.Hex2Int(16, sVal(i)) >= 0)
+                Next
+                bOk = bOk AndAlso (Dic.Hex2Int(16, sVal(2)) - Dic.Hex2Int(16, sVal(1)) = sVal.Length - 4)
+                If bOk Then
+                    iLast = DownLoadBuffer.Length
+                    ReDim Preserve DownLoadBuffer(iLast + sVal.Length - 4)
+                    For i = 3 To sVal.Length - 1
+                        DownLoadBuffer(iLast + i - 3) = New T_AddrData(Dic.Hex2Int(16, sVal(1)) + i - 3, Dic.Hex2Int(16, sVal(i)))
+                    Next
+                End If
+            End If
+        Loop
+        sr.Close()
+
+        If Not bOk Or DownLoadBuffer.Length < 2 Then
+            Map.logPrintf("ParamTabelleninterpolation: Invalid NT3 file, line " & iLine)
+            Return False
+        End If
+        Return True
+    End Function
+
     Private Sub ActivateTraceFunction(ByVal iState As Boolean)
 
         If (iState) Then

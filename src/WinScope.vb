@@ -212,6 +212,9 @@ Public Class WinScope
         ElseIf m_b16BitCh12 And m_b16BitCh34 Then
             DatAqcu16_16(NewScopeData, m_Channel1Data, m_Channel2Data, m_Channel3Data, m_Channel4Data, Ch1Signed, Ch2Signed, Ch3Signed, Ch4Signed)
         End If
+        ' Spectrum of channel 1, ready for GetPlottedData and the FFT view before the next
+        ' UpdateScreen.
+        FrequenzAnalysis(m_Channel1Data)
         SignalUpdate(RedrawState.ContextChanged)
     End Sub
 
@@ -254,6 +257,81 @@ Public Class WinScope
 
             Case Else
         End Select
+    End Sub
+
+    ''' <summary>
+    ''' Paints m_Image: frame and 8 x 8 grid of the axes, the enabled channels 1 to 4 (zero line in
+    ''' the middle for signed types, at the bottom otherwise, m_iIncPerDivAtTime per division,
+    ''' clipped at the frame), the spectrum of channel 1 when channel 5 is enabled, the legend
+    ''' below the axes and the trigger mark. In 16-bit mode channels 2 and 4 carry the same data
+    ''' as 1 and 3 and are not drawn again.
+    ''' </summary>
+    Private Sub BitmapRedraw()
+        Dim g As Graphics = Graphics.FromImage(m_Image)
+        Dim Data()() As Integer = {m_Channel1Data, m_Channel2Data, m_Channel3Data, m_Channel4Data}
+        Dim Types() As C_Dictionary.E_DataType = {m_Ch1Type, m_Ch2Type, m_Ch3Type, m_Ch4Type}
+        Dim Names() As String = {m_sSignal1Name, m_sSignal2Name, m_sSignal3Name, m_sSignal4Name, m_SignalFreqName & "      " & m_sFreqBaseName}
+        Dim Colors() As Color = {Color.Yellow, Color.Lime, Color.Cyan, Color.Magenta, Color.Orange}
+        Dim bShow(4) As Boolean
+        Dim bGrid As Boolean = m_bEnable(5)
+        Dim Bottom As Single = m_Border + LengthAxesY
+        Dim DivX As Single = LengthAxesX / 8.0F
+        Dim DivY As Single = LengthAxesY / 8.0F
+        Dim Pts(SCPLEN - 1) As PointF
+        Dim FreqPts(N \ 2 - 1) As PointF
+        Dim Zero, x As Single
+        Dim i, ch As Integer
+
+        g.Clear(Color.Black)
+        For ch = 0 To 3
+            bShow(ch) = m_bEnable(ch + 1) And Not ((ch = 1 And m_b16BitCh12) Or (ch = 3 And m_b16BitCh34))
+            bGrid = bGrid Or (bShow(ch) And DoNeedGrid(Types(ch)))
+        Next
+        bShow(4) = m_bEnable(5)
+        If bGrid Then
+            Dim GridPen As New Pen(Color.DimGray)
+            GridPen.DashStyle = Drawing2D.DashStyle.Dot
+            For i = 1 To 7
+                g.DrawLine(GridPen, m_Border + i * DivX, m_Border, m_Border + i * DivX, Bottom)
+                g.DrawLine(GridPen, m_Border, m_Border + i * DivY, m_Border + LengthAxesX, m_Border + i * DivY)
+            Next
+        End If
+        g.DrawRectangle(Pens.Gray, m_Border, m_Border, LengthAxesX, LengthAxesY)
+
+        For ch = 0 To 3
+            If bShow(ch) Then
+                Zero = If(IsChannelSigned(Types(ch)), m_Border + LengthAxesY / 2.0F, Bottom)
+                For i = 0 To SCPLEN - 1
+                    Pts(i) = New PointF(m_Border + i * LengthAxesX / CSng(SCPLEN - 1), _
+                                        Math.Min(Math.Max(Zero - Data(ch)(i) * DivY / m_iIncPerDivAtTime, m_Border), Bottom))
+                Next
+                g.DrawLines(New Pen(Colors(ch)), Pts)
+            End If
+        Next
+        ' The spectrum runs from bin 0 to N / 2 - 1 (half the sample rate) across the axes.
+        If bShow(4) Then
+            For i = 0 To N \ 2 - 1
+                FreqPts(i) = New PointF(m_Border + i * LengthAxesX / CSng(N \ 2 - 1), _
+                                        Math.Min(Math.Max(Bottom - CSng(m_freq(i)) * DivY / m_iIncPerDivAtFreq, m_Border), Bottom))
+            Next
+            g.DrawLines(New Pen(Colors(4)), FreqPts)
+        End If
+
+        ' Legend: time base under the axes, then the names in two columns and three rows.
+        g.DrawString(m_sTimeBaseName, Font, Brushes.Gray, m_Border, Bottom + 5)
+        For ch = 0 To 4
+            If bShow(ch) Then
+                g.DrawString(Names(ch), Font, New SolidBrush(Colors(ch)), m_Border + (ch Mod 2) * LengthAxesX / 2.0F, Bottom + m_Border + (ch \ 2) * 20)
+            End If
+        Next
+
+        ' The trigger lies at sample -20 * delay (see ParamScopeSignal.ParamUpdateScope), so a
+        ' positive delay puts it before the record and no mark is drawn.
+        If m_bTriggerVisible And m_TriggerMode <> E_TriggerMode.AutoTrigger And m_iTriggerDelay <= 0 Then
+            x = m_Border - m_iTriggerDelay * 20 * LengthAxesX / CSng(SCPLEN - 1)
+            g.FillPolygon(Brushes.Red, New PointF() {New PointF(x - 5, m_Border - 10), New PointF(x + 5, m_Border - 10), New PointF(x, m_Border)})
+        End If
+        g.Dispose()
     End Sub
 
     Sub GetPlottedData(ByRef Ch1() As Integer, _

@@ -1,0 +1,102 @@
+Imports System.Net
+Imports System.Net.Sockets
+Imports MI = ND30Cfg.C_NBMap.E_MainIndex
+Imports SZ = ND30Cfg.C_NBMap.E_ObjSize
+
+' C_NBMap against the NBServer stand-in (stubs/NBServer), started in-process on a free port.
+Public Class NBServerTests
+    Implements IDisposable
+
+    Private ReadOnly Server As New NBServer.C_NBServer()
+    Private ReadOnly Map As C_NBMap
+
+    Public Sub New()
+        Dim l As New TcpListener(IPAddress.Loopback, 0)
+        l.Start()
+        Dim Port As Integer = CType(l.LocalEndpoint, IPEndPoint).Port
+        l.Stop()
+        Server.Start(Port)
+        Map = New C_NBMap(Port)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Map.close()
+        Server.Stop()
+    End Sub
+
+    ' Sends table mi (writes first, then reads) and waits for all replies.
+    Private Sub Exchange(ByVal Table As MI)
+        Map.send(Table)
+        Dim t As Date = Now
+        Do Until Map.isValid(Table) Or (Now - t).TotalSeconds > 5
+            Threading.Thread.Sleep(10)
+        Loop
+        Assert.True(Map.isValid(Table))
+    End Sub
+
+    Private Sub Slots(ByVal Table As MI, ByVal ParamArray spec() As Object)
+        Map.setMaxIndex(Table, spec.Length \ 2)
+        For i As Integer = 0 To spec.Length - 1 Step 2
+            Map.setObj(Table, i \ 2 + 1, CInt(spec(i)), CType(spec(i + 1), SZ))
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub EachObjectSizeReadsBackWhatWasWritten()
+        Dim Got(6) As Integer
+        Slots(MI.LOCAL, &HC100, SZ.ND_BYTE, &HC102, SZ.ND_WORD, &HC110, SZ.ND_XWORD, &HC104, SZ.ND_LONG, &HC108, SZ.ND_LONG)
+        Map.setData(MI.LOCAL, 1, &HA5)
+        Map.setData(MI.LOCAL, 2, &H1234)
+        Map.setData(MI.LOCAL, 3, &HBEEF)
+        Map.setData(MI.LOCAL, 4, &H12345678)
+        Map.setData(MI.LOCAL, 5, -2)
+        Exchange(MI.LOCAL)
+        ' Read through another table, so the values come from the drive; words and longs are
+        ' big-endian there, and the XWORD lies apart in XRAM.
+        Slots(MI.PARAMETER, &HC100, SZ.ND_BYTE, &HC102, SZ.ND_WORD, &HC110, SZ.ND_XWORD, &HC104, SZ.ND_LONG, _
+              &HC108, SZ.ND_LONG, &HC104, SZ.ND_BYTE, &HC110, SZ.ND_WORD)
+        Exchange(MI.PARAMETER)
+        For i As Integer = 0 To 6
+            Got(i) = Map.getData(MI.PARAMETER, i + 1)
+        Next
+        Assert.Equal(New Integer() {&HA5, &H1234, &HBEEF, &H12345678, -2, &H12, 0}, Got)
+    End Sub
+
+    <Fact>
+    Public Sub FlagWritesSetAndClearOnlyTheirBits()
+        ' The AND telegram carries NOT mask, a negative long.
+        Slots(MI.LOCAL, &HFF10, SZ.ND_BYTE)
+        Map.setData(MI.LOCAL, 1, &H5A)
+        Exchange(MI.LOCAL)
+        Slots(MI.GLOBAL, &HFF10, SZ.ND_FLAG)
+        Map.SetBitData(MI.GLOBAL, 1, &H81)
+        Exchange(MI.GLOBAL)
+        Map.ClrBitData(MI.GLOBAL, 1, &H18)
+        Exchange(MI.GLOBAL)
+        Exchange(MI.GLOBAL)
+        Assert.Equal(&HC3, Map.getData(MI.GLOBAL, 1))
+    End Sub
+
+    <Fact>
+    Public Sub ReadAnsweringAWriteKeepsTheWrittenValueUntilTheNextRead()
+        ' Arming the scope: the drive sets bit 7 at once, the program sees it one read later.
+        Slots(MI.SCOPE, &HFF7A, SZ.ND_BYTE)
+        Map.setData(MI.SCOPE, 1, &H40)
+        Exchange(MI.SCOPE)
+        Assert.Equal(&H40, Map.getData(MI.SCOPE, 1))
+        Exchange(MI.SCOPE)
+        Assert.Equal(&HC0, Map.getData(MI.SCOPE, 1))
+    End Sub
+
+    <Fact>
+    Public Sub AddressesOutsideTheAreasAreNotSent()
+        ' A word write below &HC000 never reaches the drive; a long read in the first read area
+        ' gives all ones without asking it.
+        Slots(MI.LOCAL, &H150, SZ.ND_WORD, &H150, SZ.ND_LONG)
+        Map.setData(MI.LOCAL, 1, &H1234)
+        Exchange(MI.LOCAL)
+        Exchange(MI.LOCAL)
+        Assert.Equal(0, Map.getData(MI.LOCAL, 1))
+        Assert.Equal(-1, Map.getData(MI.LOCAL, 2))
+    End Sub
+End Class
