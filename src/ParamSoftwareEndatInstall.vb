@@ -215,7 +215,7 @@ Public Class ParamSoftwareEndatInstall
 
     Private Sub ParamInit()
         MyMessageResource = New System.Resources.ResourceManager("ND30Cfg.ParamEndat21Msg", GetType(ParamSoftwareEndatInstall).Assembly)  'Sprache an Umgebung anpassen
-        m_sLoc = IO.Path.Combine(IO.Path.GetDirectoryName(GetType(ParamSoftwareEndatInstall).Assembly.Location), "SoftwareExtension", "endat11.HEX")   'SoftwareExtension im Programmverzeichnis
+        m_sLoc = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "SoftwareExtension", "endat11.HEX")   'SoftwareExtension im Programmverzeichnis
         m_iBlock = 6    'Wert des Parameters zur Identifikation des zu transferierenden Blocks
     End Sub
 

@@ -765,8 +765,9 @@ Partial Public Class ParamSoftwareFlowControlSet
 #End Region
 
 #Region "MyGPOA"
-    ' GPOA Checkboxen ein-/ausblenden
+    ' GPOA Checkboxen (Param7) ein-/ausblenden
     Private Sub VisibleGPOA(ByVal bVisible As Boolean)
+        LB_Param7.Visible = bVisible
         For i = 0 To 6
             CheckBoxArrayA(i).Visible = bVisible
         Next

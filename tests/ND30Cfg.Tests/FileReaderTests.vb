@@ -55,7 +55,7 @@ Public Class FileReaderTests
     End Function
 
     Private Function Ext(ByVal Name As String) As String
-        Return Path.Combine(Path.GetDirectoryName(GetType(C_ParamPage).Assembly.Location), "SoftwareExtension", Name)
+        Return Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "SoftwareExtension", Name)
     End Function
 
     Private Function Msg(ByVal Res As String, ByVal Key As String) As String
@@ -191,8 +191,8 @@ Public Class FileReaderTests
         Dim p As ParamSoftwareEndatInstall = Open(New ParamSoftwareEndatInstall(Dic, Map, Tick))
         p.BN_Install.PerformClick()
         Expect(p, p.LB_InstalMsg, Msg("ParamEndat21Msg", "LD_Success"))
-        Run(p, Function() p.CB_Activate.Enabled)
-        Assert.Equal("1.1", p.LB_EndatSwVersion.Text)
+        ' The ID words are in RAM: the version word &H0101 shows, and the extension can be activated.
+        Run(p, Function() p.LB_EndatSwVersion.Text = "1.1")
         ClickCheckBox(p.CB_Activate)
         Run(p, Function() p.CB_Activate.CheckState = CheckState.Checked)
     End Sub
@@ -258,7 +258,7 @@ Public Class FileReaderTests
         ' An NT3 row with fewer values than its address range: the table is called bad.
         Drive(Of Byte)("Mem")(&HC0EF) = &H80
         Drive(Of Byte)("Mem")(272) = 50
-        File.WriteAllLines(Path.Combine(Dir, "T.NT3"), {"[1001] -4000..4003:  0001 0002 0003"})
+        File.WriteAllLines(Path.Combine(Dir, "T.NT3"), {"[1001] -6000..6003:  0001 0002 0003"})
         SetReg("InterpolationTable", "Location", Path.Combine(Dir, "T.NT3"))
         p.ParamDeactive()
         Host.Controls.Remove(p)
@@ -266,6 +266,6 @@ Public Class FileReaderTests
         Run(t, Function() t.Enabled)
         t.BN_Download.PerformClick()
         Expect(t, t.LB_Messages, Msg("ParamTabellenInterpolationMsg", "BadTable"))
-        Assert.Equal(0, Drive(Of Integer)("XRam")(&H4000))
+        Assert.Equal(0, Drive(Of Integer)("XRam")(&H6000))
     End Sub
 End Class
