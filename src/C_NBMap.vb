@@ -446,7 +446,7 @@ Public Class C_NBMap
         Int2Stream(SendBuffer, 21, MakeChecksum(SendBuffer, 21))
         Try
             ClientSocket.Send(SendBuffer, 25, System.Net.Sockets.SocketFlags.None)
-            SentCount(mi) += 1
+            Threading.Interlocked.Increment(SentCount(mi))
         Catch except As Exception
             logPrintf("C_NBMap: Exception during send. (Code " & -6005 & ")")
             close()
@@ -487,8 +487,8 @@ Public Class C_NBMap
             ErrCount(mi) = 0
         End If
 
-        ' Reset counting of sent telegrams for this object
-        SentCount(mi) = 0
+        ' Reset counting of sent telegrams for this object; the 1 holds the table invalid until all are sent
+        SentCount(mi) = 1
 
         ' first write all new write data for sub-objects structure to hardware
         For i = StartSubIndex To EndSubIndex
@@ -531,6 +531,7 @@ Public Class C_NBMap
             table(mi).slot(i).Access.ReleaseMutex()
         Next i
 
+        If Threading.Interlocked.Decrement(SentCount(mi)) = 0 And ErrCount(mi) = 0 Then table(mi).valid = True
     End Sub
 #End Region ' Send
 
@@ -765,7 +766,7 @@ Public Class C_NBMap
             End If
         End If
 
-        SentCount(mi) -= 1
+        Threading.Interlocked.Decrement(SentCount(mi))
 
         ' If no outstanding replies and no errors, then set object valid
         If SentCount(mi) = 0 And ErrCount(mi) = 0 And ClientSocket.Connected Then

@@ -201,7 +201,7 @@ Partial Public Class C_ParamPage
         Dim i, iSum, iAddr, iLast As Integer
         Dim bOk As Boolean = sLine.StartsWith(":") And (sLine.Length Mod 2) = 1
         For i = 0 To iByte.Length - 1
-            iByte(i) = Dic.Hex2Int(8, sLine.Substring(1 + 2 * i, 2), 2)
+            iByte(i) = Dic.Hex2Int(8, sLine.Substring(1 + 2 * i, 2))
             bOk = bOk And iByte(i) >= 0
             iSum += iByte(i)
         Next

@@ -52,7 +52,7 @@ Public Class ParamSoftwareLimitSpeedGeneral
         End Sub
     End Structure
     ''' <summary>
-    ''' Index 0 holds the first file line and the last index holds the end entry; the payload is 1
+    ''' Index 0 is unused and the last index holds the end entry; the payload is 1
     ''' to Length - 2.
     ''' </summary>
     Private DownLoadBuffer(0) As T_AddrData
@@ -291,7 +291,7 @@ Public Class ParamSoftwareLimitSpeedGeneral
                     Map.setData(C_NBMap.E_MainIndex.LOCAL_DATA, WriteIndex, &H52)
                     WriteIndex += 1
                 End If
-                ' Index 0 of DownLoadBuffer holds the first file line, so entry k of sub-block n
+                ' Index 0 of DownLoadBuffer is unused, so entry k of sub-block n
                 ' sits at n * 256 + k + 1.
                 iAddr = DownLoadBuffer(SubBlockNum * Me.MAX_VALUE_DOWN_LD + ReadIndex + 1).Address
                 iData = DownLoadBuffer(SubBlockNum * Me.MAX_VALUE_DOWN_LD + ReadIndex + 1).Data

@@ -44,10 +44,12 @@ Public Class DictionaryTests
         Assert.True(Done())
     End Sub
 
+    ' One main timer tick for page p: update from the last complete exchange, then the next one.
     Private Function Cycle(ByVal p As C_ParamPage) As Action
         Return Sub()
-                   Map.send(MI.LOCAL, -1, -1)
+                   If Not Map.receive(MI.LOCAL) Then Exit Sub
                    p.ParamUpdate()
+                   Map.send(MI.LOCAL, -1, -1)
                End Sub
     End Function
 
@@ -103,6 +105,11 @@ Public Class DictionaryTests
     <Fact>
     Public Sub MonitorShowsAndWritesThePickedRegister()
         SetWord(&HFE60, &HFFFE)
+        ' The slots the monitor leaves free keep what the page before it mapped.
+        Map.setMaxIndex(MI.LOCAL, 12)
+        For i As Integer = 1 To 12
+            Map.setObj(MI.LOCAL, i, &HFF05, C_NBMap.E_ObjSize.ND_BYTE)
+        Next
         Dim p As New ParamMonitor(Dic, Map, 1)
         Dim f As New Form()
         f.Controls.Add(p)
@@ -110,7 +117,11 @@ Public Class DictionaryTests
         p.ParamActive()
         Dim Btn As Control = p.Controls.Find("1", False).First(Function(c) TypeOf c Is Button)
         Dim Value As Control = p.Controls.Find("1", False).First(Function(c) TypeOf c Is TextBox)
-        Pick(Sub(d) d.TB_Auswahl.Text = "Sollwert", Sub() CType(Btn, Button).PerformClick())
+        Pick(Sub(d)
+                 d.RB_Variable.PerformClick()
+                 d.TB_Auswahl.Text = ""
+                 d.TB_Auswahl.Text = "Sollwert"
+             End Sub, Sub() CType(Btn, Button).PerformClick())
         Until(Function() Value.Text = "-2", Cycle(p))
         Value.Text = "300"
         PressEnter(Value)
@@ -183,6 +194,15 @@ Public Class DictionaryTests
     Public Sub EveryPageReportNamesTheRegistersItReads()
         Dim MemMap As New C_ND30MemoryMap(Dic, Map)
         Dim Bad As String = ""
+        ' The ramp report reads the registers its pointers name: load the pointers first.
+        SetWord(&HFEA8, &HFEFA) : SetWord(&HFEAA, &HFEFC) : SetWord(&HFEC4, &HFEFE)
+        Map.setMaxIndex(MI.PARAMETER, 3)
+        Map.setObj(MI.PARAMETER, 1, &HFEA8, C_NBMap.E_ObjSize.ND_WORD)
+        Map.setObj(MI.PARAMETER, 2, &HFEAA, C_NBMap.E_ObjSize.ND_WORD)
+        Map.setObj(MI.PARAMETER, 3, &HFEC4, C_NBMap.E_ObjSize.ND_WORD)
+        Map.send(MI.PARAMETER, -1, -1)
+        Until(Function() Map.isValid(MI.PARAMETER))
+        MemMap.CopyNBMapParamToMemoryMap()
         For Each t As Type In GetType(C_ParamPage).Assembly.GetTypes()
             Dim c As ConstructorInfo = t.GetConstructor({GetType(C_Dictionary).MakeByRefType(), GetType(C_NBMap).MakeByRefType()})
             If Not t.IsSubclassOf(GetType(C_ParamPage)) Or c Is Nothing Or t Is GetType(ParamEDCommands) Then Continue For
