@@ -120,8 +120,8 @@ End Structure
     ''' than or equal to the caller's key, so PRIVATE_OBJECTS sees all.
     ''' </summary>
     Public Enum E_AccessLevel As Integer
-        FACTORY = 2
         PRIVATE_OBJECTS = 2
+        FACTORY = 2
         REG_PROTECTED = 1
         REG_PUBLIC = 0
     End Enum

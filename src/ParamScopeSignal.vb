@@ -1777,12 +1777,12 @@ Public Class ParamScopeSignal
             kCheerOut.SetValue("Channel2", CB_Kanal2.Text, RegistryValueKind.String)
             kCheerOut.SetValue("Channel5", CB_Trigger.Text, RegistryValueKind.String)
 
-            kCheerOut.SetValue("Channel1Enable", CB_Enable1.Checked, RegistryValueKind.String)
-            kCheerOut.SetValue("Channel2Enable", CB_Enable2.Checked, RegistryValueKind.String)
-            kCheerOut.SetValue("Channel1Bit16", CB_16Bit1.Checked, RegistryValueKind.String)
-            kCheerOut.SetValue("ZoomCh1", CB_Lupe1.Checked, RegistryValueKind.String)
-            kCheerOut.SetValue("ZoomCh2", CB_Lupe2.Checked, RegistryValueKind.String)
-            kCheerOut.SetValue("ZoomCh5", CB_Lupe3.Checked, RegistryValueKind.String)
+            kCheerOut.SetValue("Channel1Enable", CB_Enable1.Checked.ToString, RegistryValueKind.String)
+            kCheerOut.SetValue("Channel2Enable", CB_Enable2.Checked.ToString, RegistryValueKind.String)
+            kCheerOut.SetValue("Channel1Bit16", CB_16Bit1.Checked.ToString, RegistryValueKind.String)
+            kCheerOut.SetValue("ZoomCh1", CB_Lupe1.Checked.ToString, RegistryValueKind.String)
+            kCheerOut.SetValue("ZoomCh2", CB_Lupe2.Checked.ToString, RegistryValueKind.String)
+            kCheerOut.SetValue("ZoomCh5", CB_Lupe3.Checked.ToString, RegistryValueKind.String)
 
             kCheerOut.SetValue("TimeBase", CB_ZeitBasis.SelectedIndex, RegistryValueKind.DWord)
             kCheerOut.SetValue("YResolutionAtTime", CB_IncDiv.SelectedIndex, RegistryValueKind.DWord)
@@ -1810,7 +1810,7 @@ Public Class ParamScopeSignal
 
             kCheerOut.SetValue("Notes", TB_Note.Text, RegistryValueKind.String)
 
-            kCheerOut.SetValue("FreqOn", CB_EnableFrequenzAnalysisCh1.Checked, RegistryValueKind.String)
+            kCheerOut.SetValue("FreqOn", CB_EnableFrequenzAnalysisCh1.Checked.ToString, RegistryValueKind.String)
             kCheerOut.SetValue("YResolutionAtFreq", CB_IncFreqDiv.SelectedIndex, RegistryValueKind.DWord)
 
             kCheerOut.Close()

@@ -133,10 +133,11 @@ Public Class DictionaryTests
     Public Sub RamEditorShowsNameClassAndAccess()
         Dim p As New ParamMonitorRAMEditor(Dic, Map)
         p.ParamActive()
-        p.TB_Address.Text = "FE8C"
+        p.TB_Address.Text = "FF86"
         PressEnter(p.TB_Address)
-        Until(Function() p.LB_Name.Text = "RSTD", Cycle(p))
-        Assert.Equal({"REG_PROTECTED", "READ_WRITE"}, {p.LB_AccessLevel.Text, p.LB_AccessType.Text})
+        Until(Function() p.LB_Name.Text = "PCR", Cycle(p))
+        ' Level 2 reads as PRIVATE_OBJECTS, not its other name FACTORY.
+        Assert.Equal({"PRIVATE_OBJECTS", "READ_ONLY"}, {p.LB_AccessLevel.Text, p.LB_AccessType.Text})
     End Sub
 
     <Fact>

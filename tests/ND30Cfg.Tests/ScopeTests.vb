@@ -37,4 +37,39 @@ Public Class ScopeTests
         Assert.InRange(f(192), 98.0, 102.0)
         Assert.InRange(f(384), 0.0, 1.0)
     End Sub
+
+    <Fact>
+    Public Sub PresetSavesAndLoadsTheChannelSettings()
+        Dim Server As New NBServer.C_NBServer()
+        Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        l.Start()
+        Dim Port As Integer = CType(l.LocalEndpoint, Net.IPEndPoint).Port
+        l.Stop()
+        Server.Start(Port)
+        Dim Map As New C_NBMap(Port)
+        Dim Dic As New C_Dictionary()
+        Dim Host As New Windows.Forms.Form()
+        Dim p As New ParamScopeSignal(Dic, Map, New WinScope(Map, Dic))
+        Try
+            Host.Controls.Add(p)
+            Host.Show()
+            p.ParamActive()
+            p.TC_Oscilloscope.SelectedTab = p.TP_Settings
+            p.NUD_Setting.Value = 9
+            p.CB_Enable2.Checked = False
+            p.CB_Lupe1.Checked = True
+            p.BN_Save.PerformClick()
+            p.CB_Enable2.Checked = True
+            p.CB_Lupe1.Checked = False
+            p.BN_Load.PerformClick()
+            Assert.False(p.CB_Enable2.Checked)
+            Assert.True(p.CB_Lupe1.Checked)
+        Finally
+            p.ParamDeactive()
+            Host.Dispose()
+            Map.close()
+            Server.Stop()
+            Microsoft.Win32.Registry.CurrentUser.DeleteSubKeyTree("Software\Evteza\ND30Cfg\Scope\9", False)
+        End Try
+    End Sub
 End Class
