@@ -11,38 +11,9 @@ Imports AT = ND30Cfg.C_Dictionary.E_AccessType
 ' The register dictionary as the pages, the register picker and the report use it, against the
 ' NBServer stand-in.
 Public Class DictionaryTests
-    Implements IDisposable
+    Inherits DriveTest
 
-    Private ReadOnly Server As New NBServer.C_NBServer()
-    Private ReadOnly Map As C_NBMap
-    Private ReadOnly Dic As New C_Dictionary()
-    Private ReadOnly Port As Integer
-    Private ReadOnly Mem As Byte()
-
-    Public Sub New()
-        Dim l As New TcpListener(IPAddress.Loopback, 0)
-        l.Start()
-        Port = CType(l.LocalEndpoint, IPEndPoint).Port
-        l.Stop()
-        Server.Start(Port)
-        Map = New C_NBMap(Port)
-        Mem = CType(GetType(NBServer.C_NBServer).GetField("Mem", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Server), Byte())
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Map.close()
-        Server.Stop()
-    End Sub
-
-    Private Shared Sub Until(ByVal Done As Func(Of Boolean), Optional ByVal Tick As Action = Nothing)
-        Dim t As Date = Now
-        Do Until Done() Or (Now - t).TotalSeconds > 20
-            If Tick IsNot Nothing Then Tick()
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        Loop
-        Assert.True(Done())
-    End Sub
+    Private ReadOnly Mem As Byte() = Drive(Of Byte)("Mem")
 
     ' One main timer tick for page p: update from the last complete exchange, then the next one.
     Private Function Cycle(ByVal p As C_ParamPage) As Action
@@ -175,20 +146,9 @@ Public Class DictionaryTests
     Public Sub StatusBarTooltipsNameErrorAndWarning()
         SetWord(&HFE00, &H123)
         SetWord(&HFE10, &HE9A)
-        Dim Reg As RegistryKey = Registry.CurrentUser.CreateSubKey("Software\Evteza\NBServer")
-        Dim OldPort As Object = Reg.GetValue("TCPPort")
-        Reg.SetValue("TCPPort", Port)
-        Dim w As MainWindow = Nothing
-        Try
-            w = New MainWindow()
-            w.Show()
-            Until(Function() w.TT_Status.GetToolTip(w.SBP_Error) = "Error: Power stage / DC link")
-            Assert.Equal("Warning: E9A", w.TT_Status.GetToolTip(w.SBP_Warning))
-        Finally
-            If w IsNot Nothing Then w.Dispose()
-            If OldPort Is Nothing Then Reg.DeleteValue("TCPPort") Else Reg.SetValue("TCPPort", OldPort)
-            Reg.Close()
-        End Try
+        Dim w As MainWindow = Start(Of MainWindow)()
+        Until(Function() w.TT_Status.GetToolTip(w.SBP_Error) = "Error: Power stage / DC link")
+        Assert.Equal("Warning: E9A", w.TT_Status.GetToolTip(w.SBP_Warning))
     End Sub
 
     <Fact>

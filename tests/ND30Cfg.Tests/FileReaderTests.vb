@@ -1,7 +1,5 @@
 Imports System.IO
 Imports System.Linq
-Imports System.Net
-Imports System.Net.Sockets
 Imports System.Windows.Forms
 Imports Microsoft.Win32
 Imports MI = ND30Cfg.C_NBMap.E_MainIndex
@@ -9,30 +7,20 @@ Imports MI = ND30Cfg.C_NBMap.E_MainIndex
 ' The HEX, NA3, SAT and NT3 jobs of the software and test pages against the NBServer stand-in,
 ' each page ticked as MainWindow.MainTimer_Tick does it and driven through its own buttons.
 Public Class FileReaderTests
-    Implements IDisposable
+    Inherits DriveTest
 
-    Private ReadOnly Server As New NBServer.C_NBServer()
-    Private ReadOnly Map As C_NBMap
-    Private ReadOnly Dic As New C_Dictionary()
     Private ReadOnly Tick As New Timer() With {.Interval = 100}
     Private ReadOnly Host As New Form()
     Private ReadOnly Dir As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
     Private ReadOnly OldValues As New Dictionary(Of String, Object)
 
     Public Sub New()
-        Dim l As New TcpListener(IPAddress.Loopback, 0)
-        l.Start()
-        Dim Port As Integer = CType(l.LocalEndpoint, IPEndPoint).Port
-        l.Stop()
-        Server.Start(Port)
-        Map = New C_NBMap(Port)
         Host.Show()
     End Sub
 
-    Public Sub Dispose() Implements IDisposable.Dispose
+    Public Overrides Sub Dispose()
         Host.Close()
-        Map.close()
-        Server.Stop()
+        MyBase.Dispose()
         Directory.Delete(Dir, True)
         For Each v As KeyValuePair(Of String, Object) In OldValues
             Dim k As RegistryKey = Registry.CurrentUser.CreateSubKey("Software\Evteza\ND30Cfg\" & v.Key.Split("|"c)(0))
@@ -48,11 +36,6 @@ Public Class FileReaderTests
         k.SetValue(Name, Value)
         k.Close()
     End Sub
-
-    ' The stand-in's drive: "Mem" (bytes) or "XRam" (words), to preset and to look into.
-    Private Function Drive(Of T)(ByVal Name As String) As T()
-        Return CType(GetType(NBServer.C_NBServer).GetField(Name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Server), T())
-    End Function
 
     Private Function Ext(ByVal Name As String) As String
         Return Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "SoftwareExtension", Name)

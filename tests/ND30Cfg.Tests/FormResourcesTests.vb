@@ -1,12 +1,10 @@
-Imports System.Net
-Imports System.Net.Sockets
 Imports System.Windows.Forms
-Imports Microsoft.Win32
 
 ' The form resources (src/*.resx): MainWindow's own start builds every page and dialog from them,
 ' the tree lists the pages under their titles, and every shown control lies in its container
 ' without covering another.
 Public Class FormResourcesTests
+    Inherits DriveTest
 
     ' MainWindow with its pages and dialogs in reach.
     Private Class Window
@@ -48,46 +46,27 @@ Public Class FormResourcesTests
 
     <Fact>
     Public Sub MainWindowBuildsEveryPageAndDialogReadable()
-        ' MainWindow's map connects to the TCP port in the registry: point it at a stand-in.
-        Dim Server As New NBServer.C_NBServer()
-        Dim l As New TcpListener(IPAddress.Loopback, 0)
-        l.Start()
-        Dim Port As Integer = CType(l.LocalEndpoint, IPEndPoint).Port
-        l.Stop()
-        Server.Start(Port)
-        Dim Reg As RegistryKey = Registry.CurrentUser.CreateSubKey("Software\Evteza\NBServer")
-        Dim OldPort As Object = Reg.GetValue("TCPPort")
-        Reg.SetValue("TCPPort", Port)
-        Dim w As Window = Nothing
-        Try
-            w = New Window()
-            w.Show()
-            AssertLaidOut("MainWindow", w)
-            Dim Tree As TreeView = Nothing
-            For Each c As Control In w.Controls
-                If TypeOf c Is TreeView Then Tree = CType(c, TreeView)
-            Next
-            Dim Found As New Dictionary(Of Integer, String)
-            Leaves(Tree.Nodes, "", Found)
+        Dim w As Window = Start(Of Window)()
+        AssertLaidOut("MainWindow", w)
+        Dim Tree As TreeView = Nothing
+        For Each c As Control In w.Controls
+            If TypeOf c Is TreeView Then Tree = CType(c, TreeView)
+        Next
+        Dim Found As New Dictionary(Of Integer, String)
+        Leaves(Tree.Nodes, "", Found)
 
-            Assert.Equal(65, w.Pages.Length)
-            For i As Integer = 1 To w.Pages.Length - 1
-                Dim p As C_ParamPage = w.Pages(i)
-                If p.VisibleAbUserLevel = 0 Then Assert.Equal(p.getTitle(), Found(i))
-                p.Show()
-                AssertLaidOut(p.GetType().Name, p)
-                p.Hide()
-            Next
-            For Each d As Form In w.Dialogs
-                d.Show()
-                AssertLaidOut(d.GetType().Name, d)
-                d.Dispose()
-            Next
-        Finally
-            If w IsNot Nothing Then w.Dispose()
-            Server.Stop()
-            If OldPort Is Nothing Then Reg.DeleteValue("TCPPort") Else Reg.SetValue("TCPPort", OldPort)
-            Reg.Close()
-        End Try
+        Assert.Equal(65, w.Pages.Length)
+        For i As Integer = 1 To w.Pages.Length - 1
+            Dim p As C_ParamPage = w.Pages(i)
+            If p.VisibleAbUserLevel = 0 Then Assert.Equal(p.getTitle(), Found(i))
+            p.Show()
+            AssertLaidOut(p.GetType().Name, p)
+            p.Hide()
+        Next
+        For Each d As Form In w.Dialogs
+            d.Show()
+            AssertLaidOut(d.GetType().Name, d)
+            d.Dispose()
+        Next
     End Sub
 End Class

@@ -1,38 +1,9 @@
-Imports System.Net
-Imports System.Net.Sockets
 Imports MI = ND30Cfg.C_NBMap.E_MainIndex
 Imports SZ = ND30Cfg.C_NBMap.E_ObjSize
 
 ' C_NBMap against the NBServer stand-in (stubs/NBServer), started in-process on a free port.
 Public Class NBServerTests
-    Implements IDisposable
-
-    Private ReadOnly Server As New NBServer.C_NBServer()
-    Private ReadOnly Map As C_NBMap
-
-    Public Sub New()
-        Dim l As New TcpListener(IPAddress.Loopback, 0)
-        l.Start()
-        Dim Port As Integer = CType(l.LocalEndpoint, IPEndPoint).Port
-        l.Stop()
-        Server.Start(Port)
-        Map = New C_NBMap(Port)
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Map.close()
-        Server.Stop()
-    End Sub
-
-    ' Sends table mi (writes first, then reads) and waits for all replies.
-    Private Sub Exchange(ByVal Table As MI)
-        Map.send(Table)
-        Dim t As Date = Now
-        Do Until Map.isValid(Table) Or (Now - t).TotalSeconds > 5
-            Threading.Thread.Sleep(10)
-        Loop
-        Assert.True(Map.isValid(Table))
-    End Sub
+    Inherits DriveTest
 
     Private Sub Slots(ByVal Table As MI, ByVal ParamArray spec() As Object)
         Map.setMaxIndex(Table, spec.Length \ 2)

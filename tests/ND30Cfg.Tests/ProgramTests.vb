@@ -1,47 +1,11 @@
 Imports System.IO
-Imports Microsoft.Win32
-Imports System.Net
-Imports System.Net.Sockets
 Imports System.Windows.Forms
 Imports MI = ND30Cfg.C_NBMap.E_MainIndex
 
 ' Jobs of MainWindow, the error history and the parameter file dialog against the NBServer
 ' stand-in.
 Public Class ProgramTests
-    Implements IDisposable
-
-    Private ReadOnly Server As New NBServer.C_NBServer()
-    Private ReadOnly Map As C_NBMap
-    Private ReadOnly Dic As New C_Dictionary()
-    Private ReadOnly Port As Integer
-
-    Public Sub New()
-        Dim l As New TcpListener(IPAddress.Loopback, 0)
-        l.Start()
-        Port = CType(l.LocalEndpoint, IPEndPoint).Port
-        l.Stop()
-        Server.Start(Port)
-        Map = New C_NBMap(Port)
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Map.close()
-        Server.Stop()
-    End Sub
-
-    Private Function Drive(Of T)(ByVal Name As String) As T()
-        Return CType(GetType(NBServer.C_NBServer).GetField(Name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Server), T())
-    End Function
-
-    Private Shared Sub Until(ByVal Done As Func(Of Boolean), Optional ByVal Tick As Action = Nothing)
-        Dim t As Date = Now
-        Do Until Done() Or (Now - t).TotalSeconds > 20
-            If Tick IsNot Nothing Then Tick()
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        Loop
-        Assert.True(Done())
-    End Sub
+    Inherits DriveTest
 
     <Fact>
     Public Sub ErrorHistoryListsTheDrivesEntriesNewestFirst()
@@ -87,24 +51,18 @@ Public Class ProgramTests
     Public Sub MainWindowTicksWithAHotDriveAndCopiesThePageReport()
         Dim Mem As Byte() = Drive(Of Byte)("Mem")
         Mem(&HFFF8) = &H80 : Mem(&HFFF9) = &H40   ' temperature long with bit 31 set
-        Dim Reg As RegistryKey = Registry.CurrentUser.CreateSubKey("Software\Evteza\NBServer")
-        Dim OldPort As Object = Reg.GetValue("TCPPort")
-        Reg.SetValue("TCPPort", Port)
         Dim Failed As Exception = Nothing
         Dim OnError As Threading.ThreadExceptionEventHandler = Sub(s, e) Failed = e.Exception
         AddHandler Application.ThreadException, OnError
-        Dim w As New MainWindow()
         Try
-            w.Show()
+            Dim w As MainWindow = Start(Of MainWindow)()
             Until(Function() w.SBP_TempNd31.Text.EndsWith("C") Or Failed IsNot Nothing)
             Assert.Null(Failed)
             w.TC_ParamTree.SelectedNode = w.TC_ParamTree.Nodes(0).Nodes(0)
             w.MenuItem21.PerformClick()
             Assert.Contains("Page Name :    General / Info", Clipboard.GetText())
         Finally
-            w.Dispose()
             RemoveHandler Application.ThreadException, OnError
-            If OldPort Is Nothing Then Reg.DeleteValue("TCPPort") Else Reg.SetValue("TCPPort", OldPort)
         End Try
     End Sub
 End Class

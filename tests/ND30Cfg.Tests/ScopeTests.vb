@@ -1,9 +1,11 @@
 Imports System.Drawing
 
 Public Class ScopeTests
+    Inherits DriveTest
+
     ' 700 x 500 window: bitmap 690 x 470, axes from (30, 30), 630 x 345 px, 8 divisions of 43.125 px.
     Private Function Record(ByVal Ch1 As Func(Of Integer, Integer), ByVal Ch2 As Integer) As WinScope
-        Dim scp As New WinScope(Nothing, New C_Dictionary())
+        Dim scp As New WinScope(Nothing, Dic)
         Dim d(128) As Long
         scp.Size = New Size(700, 500)
         scp.SetSignalEnable(1, True)
@@ -40,14 +42,6 @@ Public Class ScopeTests
 
     <Fact>
     Public Sub PresetSavesAndLoadsTheChannelSettings()
-        Dim Server As New NBServer.C_NBServer()
-        Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
-        l.Start()
-        Dim Port As Integer = CType(l.LocalEndpoint, Net.IPEndPoint).Port
-        l.Stop()
-        Server.Start(Port)
-        Dim Map As New C_NBMap(Port)
-        Dim Dic As New C_Dictionary()
         Dim Host As New Windows.Forms.Form()
         Dim p As New ParamScopeSignal(Dic, Map, New WinScope(Map, Dic))
         Try
@@ -67,8 +61,6 @@ Public Class ScopeTests
         Finally
             p.ParamDeactive()
             Host.Dispose()
-            Map.close()
-            Server.Stop()
             Microsoft.Win32.Registry.CurrentUser.DeleteSubKeyTree("Software\Evteza\ND30Cfg\Scope\9", False)
         End Try
     End Sub
