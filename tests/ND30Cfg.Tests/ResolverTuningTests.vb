@@ -75,13 +75,15 @@ Public Class ResolverTuningTests
         Mem(a) = 60
         t = Now
         Until(Function() (Now - t).TotalSeconds > 2)
-        Assert.True(p.CB_Hold.Checked)
         Assert.Equal(Shown, Channel1(p))
+        Assert.True(p.CB_Hold.Checked)
     End Sub
 
     <Fact>
     Public Sub CopyPutsTheRecordingOnTheClipboard()
+        Drive(Of Byte)("Mem")(Dic.RegisterByName("nist", C_Dictionary.E_AccessLevel.PRIVATE_OBJECTS).Adress + 1) = 20
         Dim p As C_ParamResolverTuning = Open()
+        Until(Function() Channel1(p) <> 0)
         Clipboard.SetText("-")
         p.BN_Copy.PerformClick()
         Assert.Contains("Ch1 (Type) :  nist", Clipboard.GetText())
