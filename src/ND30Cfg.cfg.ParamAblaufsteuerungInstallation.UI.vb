@@ -124,7 +124,7 @@ Partial Public Class ParamSoftwareFlowControlInstallation
             m_iGearFactLw = Map.getData(C_NBMap.E_MainIndex.LOCAL, 2)
             m_iBank = Map.getData(C_NBMap.E_MainIndex.LOCAL, 3)
 
-            ' value 490 (0x1FA) in the FrREAD is No Operation
+            ' value 490 (0x1EA) in the FrREAD is No Operation
             Dim iFrREAD As Integer = Map.getData(C_NBMap.E_MainIndex.LOCAL, 4)
             ' The box is Checked only for bank 64 with FrREAD &HD000, the pair CB_Activate_Click
             ' writes. FrREAD &HD000 with any other bank shows Indeterminate.
@@ -543,17 +543,17 @@ Partial Public Class ParamSoftwareFlowControlInstallation
             Case E_DownLoadState.ReadPointer
 
             Case E_DownLoadState.SwitchOffPnt
-                Map.setData(C_NBMap.E_MainIndex.LOCAL_DATA, 1, &H1FA)
+                Map.setData(C_NBMap.E_MainIndex.LOCAL_DATA, 1, &H1EA)
                 ' 490 No Operation
-                Map.setData(C_NBMap.E_MainIndex.LOCAL_DATA, 2, &H1FA)
+                Map.setData(C_NBMap.E_MainIndex.LOCAL_DATA, 2, &H1EA)
                 ' 490 No Operation
-                Map.setData(C_NBMap.E_MainIndex.LOCAL_DATA, 3, &H1FA)
+                Map.setData(C_NBMap.E_MainIndex.LOCAL_DATA, 3, &H1EA)
                 ' 490 No Operation
-                Map.setData(C_NBMap.E_MainIndex.LOCAL_DATA, 4, &H1FA)
+                Map.setData(C_NBMap.E_MainIndex.LOCAL_DATA, 4, &H1EA)
                 ' 490 No Operation
-                Map.setData(C_NBMap.E_MainIndex.LOCAL_DATA, 5, &H1FA)
+                Map.setData(C_NBMap.E_MainIndex.LOCAL_DATA, 5, &H1EA)
                 ' 490 No Operation
-                Map.setData(C_NBMap.E_MainIndex.LOCAL_DATA, 6, &H1FA)
+                Map.setData(C_NBMap.E_MainIndex.LOCAL_DATA, 6, &H1EA)
                 ' 490 No Operation
 
             Case E_DownLoadState.RestorePointer
@@ -1272,7 +1272,7 @@ Partial Public Class ParamSoftwareFlowControlInstallation
             Else
 
                 'disable
-                Map.setData(C_NBMap.E_MainIndex.LOCAL, 4, &H1FA)
+                Map.setData(C_NBMap.E_MainIndex.LOCAL, 4, &H1EA)
                 ' 490 No Operation
 
             End If

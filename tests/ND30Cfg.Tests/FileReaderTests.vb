@@ -120,6 +120,9 @@ Public Class FileReaderTests
         Expect(p, p.LB_InstalMsg, Msg("ParamAblaufsteuerungMsg", "VER_Success"))
         ClickCheckBox(p.CB_Activate)
         Run(p, Function() p.CB_Activate.CheckState = CheckState.Checked)
+        ' Switched off, the read pointer (&HFEA2) goes back to the no-operation routine 490.
+        ClickCheckBox(p.CB_Activate)
+        Run(p, Function() Drive(Of Byte)("Mem")(&HFEA2) * 256 + Drive(Of Byte)("Mem")(&HFEA3) = 490)
     End Sub
 
     <Fact>
