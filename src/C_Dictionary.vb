@@ -1197,15 +1197,15 @@ End Structure
 
     ''' <summary>
     ''' The path keeps its trailing backslash. Without a backslash the path is empty and the whole
-    ''' string is the name. Example: "C:\a\b.txt" gives "C:\a\" and "b.txt". Only '\' counts as a
-    ''' separator.
+    ''' string is the name. Example: "C:\a\b.txt" gives "C:\a\" and "b.txt". '\' and the machine's
+    ''' directory separator count as separators.
     ''' </summary>
     Public Sub SplitPath(ByVal sFull As String, ByRef sPath As String, ByRef sFName As String)
         sPath = ""
         sFName = sFull
         Dim i As Integer
         While True
-            i = sFName.IndexOf("\")
+            i = sFName.IndexOfAny(New Char() {"\"c, IO.Path.DirectorySeparatorChar})
             If i = -1 Then Exit While
             sPath += sFName.Substring(0, i + 1)
             sFName = sFName.Remove(0, i + 1)

@@ -431,6 +431,9 @@ Public Class C_NBMap
                     cmd = 2
                 End If
 
+            Case Else
+                ' A slot without an object (size 0) sends nothing.
+                Return 0
         End Select
 
 

@@ -312,7 +312,7 @@ LoadFehler:
         Dim end_line As Integer = -1
         Dim DevTypLine As Integer = -1
         Dim sline As String
-        Dim txt(2) As String
+        Dim txt() As String = {"", "", ""}
         Dim table_text As Integer
         Dim TextData As String
         Try
@@ -1330,11 +1330,11 @@ LoadFehler:
         If LoadFileMethod(sFPath + LPath.Text) Then
             m_OwnTimer.Start()
             BClose.Text = MyMessageResource.GetString("CancelText")
+            DisplayMyMessage("WaitMessage", 0)
         Else
             FileSelect.Enabled = True
             BLoad.Enabled = True
         End If
-        DisplayMyMessage("WaitMessage", 0)
     End Sub
     Private Sub BStore_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BStore.Click
         AllInfoHide()

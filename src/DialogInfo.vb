@@ -21,17 +21,17 @@ Public Class DialogInfo
 
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Me.Hide()
+        Me.Close()
     End Sub
 
     ''' <summary>
-    ''' Cancelling keeps this instance undisposed so MyShowDialog can show it again; hiding still
-    ''' ends ShowDialog.
+    ''' Closing the modal dialog ends ShowDialog and only hides it, so MyShowDialog can show this
+    ''' instance again. Shown without ShowDialog, it is hidden instead of closed.
     ''' </summary>
     Private Sub DialogInfo_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         'Wenn Formular geschlossen wird nicht schliessen sondern nur verstecken
-        e.Cancel = True
-        Me.Hide()
+        e.Cancel = Not Me.Modal
+        If e.Cancel Then Me.Hide()
     End Sub
 
     Public Sub MyShowDialog()

@@ -823,22 +823,24 @@ Partial Public Class ParamSoftwareFlowControlInstallation
                 Else
 
                     ' The file is written only after the last block has been read back into
-                    ' DownLoadBuffer.
-                    If (SaveAblaufsteuerungToFile(SaveFileDialog.FileName) = True) Then
+                    ' DownLoadBuffer, and only on the first tick; later ticks count the display time.
+                    TimeCounter2 += m_MainTimer.Interval
+                    If (TimeCounter2 = m_MainTimer.Interval) Then
+                        If (SaveAblaufsteuerungToFile(SaveFileDialog.FileName) = True) Then
 
-                        LB_InstalMsg.ForeColor = System.Drawing.Color.Blue
-                        LB_InstalMsg.Text = MyMessageResource.GetString("AblaufSv_Success")
+                            LB_InstalMsg.ForeColor = System.Drawing.Color.Blue
+                            LB_InstalMsg.Text = MyMessageResource.GetString("AblaufSv_Success")
 
-                    Else
+                        Else
 
-                        LB_InstalMsg.ForeColor = System.Drawing.Color.Red
-                        LB_InstalMsg.Text = MyMessageResource.GetString("AblaufSv_Fail")
+                            LB_InstalMsg.ForeColor = System.Drawing.Color.Red
+                            LB_InstalMsg.Text = MyMessageResource.GetString("AblaufSv_Fail")
 
+                        End If
                     End If
 
                     PB_Install.Value = PB_Install.Maximum
 
-                    TimeCounter2 += m_MainTimer.Interval
                     If (TimeCounter2 > DisplayTime) Then
                         AllHide()
                         m_bWaiting = False

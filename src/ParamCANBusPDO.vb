@@ -214,6 +214,7 @@ Public Class ParamCANBusPDO
                             tmpstr = tmpstr.Substring(0, iTemp)
                         End If
                         iTemp = Dic.Hex2Int(12, tmpstr, 2)
+                        If iTemp = -1 Then Exit Try
                         tmpstr = Dic.Int2Bin(12, iTemp)
                         ' The 12-digit binary string drops its top bit, so only 11 bits are kept.
                         ' Bits 10..3 go to cANTime and bits 2..0 to cANIDLSB; for example 123h
@@ -254,6 +255,7 @@ Public Class ParamCANBusPDO
                             tmpstr = tmpstr.Substring(0, iTemp)
                         End If
                         iTemp = Dic.Hex2Int(12, tmpstr, 2)
+                        If iTemp = -1 Then Exit Try
                         tmpstr = Dic.Int2Bin(12, iTemp)
                         iTemp = Dic.Bin2Int(8, tmpstr.Substring(1, 8))
                         Map.setData(C_NBMap.E_MainIndex.LOCAL, 2, iTemp)
@@ -290,6 +292,7 @@ Public Class ParamCANBusPDO
                             tmpstr = tmpstr.Substring(0, iTemp)
                         End If
                         iTemp = Dic.Hex2Int(12, tmpstr, 2)
+                        If iTemp = -1 Then Exit Try
                         tmpstr = Dic.Int2Bin(12, iTemp)
                         iTemp = Dic.Bin2Int(8, tmpstr.Substring(1, 8))
                         Map.setData(C_NBMap.E_MainIndex.LOCAL, 3, iTemp)

@@ -119,6 +119,7 @@ Public Class ParamCANBusSDO
                         End If
 
                         iCanCmd = Dic.Hex2Int(12, strBinary, 2)
+                        If iCanCmd = -1 Then Exit Try
                         strBinary = Dic.Int2Bin(12, iCanCmd)
                         ' Character 0 of the 12-digit string is bit 11 and is dropped. Characters
                         ' 1..8 are ID bits 10..3, so entering 325h writes 64h to register 1.

@@ -275,10 +275,12 @@ UpdateEnd:
 
         TagIndex = CType(CType(sender, ComboBox).Tag, Integer)
 
-        If m_sPrevText(TagIndex) = CType(sender, ComboBox).Name Then Exit Sub
+        If m_sPrevText(TagIndex) = CType(sender, ComboBox).Text Then Exit Sub
 
-        ' Selection changes made by code before the user has opened this list are ignored.
+        ' Selection changes made by code are ignored: only the first change after the user has
+        ' opened this list writes.
         If m_bBeforeDropDown(TagIndex) = False Then Exit Sub
+        m_bBeforeDropDown(TagIndex) = False
         Dim objCombo As ComboBox = CType(sender, ComboBox)
         Select Case objCombo.SelectedItem.ToString
             Case "MSB"

@@ -192,8 +192,8 @@ Public Class ParamIOAnalogInput2
             ' 0.5    160
 
             ' 0.5        888,888
-            If m_iAnIn2Fakt > 128 Then
-                ' Only values above 128 are turned negative here, e.g. 200 gives -55. A negative
+            If m_iAnIn2Fakt > 127 Then
+                ' Only values above 127 are turned negative here, e.g. 200 gives -55. A negative
                 ' factor is shown with a yellow track bar.
                 m_iAnIn2Fakt = 0 - (255 - m_iAnIn2Fakt)
                 Me.TB_An2_Skalierung.BackColor = Color.Yellow

@@ -45,13 +45,13 @@ Public Class ParamIOEncoderOutput
             If ((m_iFeedback And &H4) = 0) Then
                 ' When bit &H4 of the feedback byte is set, the group is disabled and shows "--".
                 GB_EncEmul.Enabled = True
-                If ((m_iImpulseZahl <= 1024) And ((m_iImpulseZahl >= 0))) Then
+                If ((m_iImpulseZahl <= 1024) And ((m_iImpulseZahl >= 1))) Then
                     LB_Enc_Puls.Text = m_iImpulseZahl.ToString("0")
                     TB_Encoder.Value = m_iImpulseZahl
                     TB_Encoder.BackColor = Control.DefaultBackColor
                 Else
-                    ' Negative values and values above 1024 are shown in red, and the slider is
-                    ' parked at its minimum.
+                    ' Values below 1 and above 1024 are shown in red, and the slider is parked at
+                    ' its minimum.
                     LB_Enc_Puls.Text = "???"
                     TB_Encoder.Value = TB_Encoder.Minimum
                     TB_Encoder.BackColor = Color.Red

@@ -217,6 +217,7 @@ Public Class ParamMonitorRAMEditor
                         Try
                             Dim iData As Integer
                             iData = Dic.Hex2Int(iSize, CType(sender, TextBox).Text, 2)
+                            If iData = -1 Then Exit Try
                             Map.setData(C_NBMap.E_MainIndex.LOCAL, 1, iData)
                         Catch ex As Exception
 

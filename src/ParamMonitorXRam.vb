@@ -236,6 +236,7 @@ Partial Public Class ParamMonitorXRam
                         If txtName.IndexOf("TB_Addr") > -1 Then
                             ' The register address text box
                             newVal = Dic.Hex2Int(16, CType(sender, TextBox).Text, 2)
+                            If newVal = -1 Then Exit Try
                             ' The order is m_Data, then the map, then the registry. If the map
                             ' call throws, the registry keeps the previous address.
                             m_Data(index).XAddress = newVal
@@ -248,6 +249,7 @@ Partial Public Class ParamMonitorXRam
                         ElseIf txtName.IndexOf("TB_Value") > -1 Then
                             ' The register value text box
                             newVal = Dic.Hex2Int(16, CType(sender, TextBox).Text, 2)
+                            If newVal = -1 Then Exit Try
                             ' Values are written only to the map and are never persisted. The next
                             ' refresh shows what the map reads back.
                             m_Data(index).Value = newVal

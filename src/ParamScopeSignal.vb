@@ -517,6 +517,9 @@ Public Class ParamScopeSignal
                     cbComboBox.SelectedItem = sOldSelection
                     Exit Sub
                 End If
+            Else ' Abbruch -> alten Selection-string darstellen
+                cbComboBox.SelectedItem = sOldSelection
+                Exit Sub
             End If
         End If
 

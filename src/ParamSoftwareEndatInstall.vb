@@ -509,7 +509,8 @@ Public Class ParamSoftwareEndatInstall
     Private Function DoIReadCorrectHexFile() As Boolean
         Dim iID(4) As Integer
         ' The ID words at &H3006 to &H3009 are the same addresses ParamActive reads from the
-        ' device, so file and RAM contents pass the same IsItEndat test.
+        ' device, so file and RAM contents pass the same IsItEndat test. A file without them fails.
+        If SchAddrIndex(&H3006) < 0 Or SchAddrIndex(&H3007) < 0 Or SchAddrIndex(&H3008) < 0 Or SchAddrIndex(&H3009) < 0 Then Return False
         iID(1) = DownLoadBuffer(SchAddrIndex(&H3006)).Data
         iID(2) = DownLoadBuffer(SchAddrIndex(&H3007)).Data
         iID(3) = DownLoadBuffer(SchAddrIndex(&H3008)).Data

@@ -34,6 +34,8 @@ Partial Public Class ParamSoftwareFlowControlSet
                 Catch ex As Exception
                     If TB_Continue.Text = "-" Then
                         iLowerWord = 0
+                    Else
+                        Exit Sub
                     End If
                 End Try
                 ' The low byte of word 13 holds the continue value and the high byte is kept; the

@@ -98,8 +98,8 @@ Partial Public Class ParamSoftwareFlowControlSet
 
 #Region "ParamActive / ParamUpdate"
     Public Overrides Sub ParamActive()
-        ' Index 1-16: Programmsatz NUD_Satznummer (wie NUD_Satznummer_ValueChanged), 17-25 wie ParamUpdate
-        Map.setMaxIndex(C_NBMap.E_MainIndex.LOCAL, 25)
+        ' Index 1-16: Programmsatz NUD_Satznummer (wie NUD_Satznummer_ValueChanged), 17-27 wie ParamUpdate
+        Map.setMaxIndex(C_NBMap.E_MainIndex.LOCAL, 27)
         For i = 1 To 16
             Map.setObj(C_NBMap.E_MainIndex.LOCAL, i, m_iAddrOffset + i - 1 + NUD_Satznummer.Value * 16, C_NBMap.E_ObjSize.ND_XWORD)
         Next
@@ -112,11 +112,25 @@ Partial Public Class ParamSoftwareFlowControlSet
         Map.setObj(C_NBMap.E_MainIndex.LOCAL, 23, 65330, C_NBMap.E_ObjSize.ND_BYTE)   ' nKp
         Map.setObj(C_NBMap.E_MainIndex.LOCAL, 24, 65331, C_NBMap.E_ObjSize.ND_BYTE)   ' nKi
         Map.setObj(C_NBMap.E_MainIndex.LOCAL, 25, &HFF35, C_NBMap.E_ObjSize.ND_BYTE)  ' Hoechststrom (mMax)
+        Map.setObj(C_NBMap.E_MainIndex.LOCAL, 26, 272, C_NBMap.E_ObjSize.ND_BYTE)     ' H8-Version
+        Map.setObj(C_NBMap.E_MainIndex.LOCAL, 27, 274, C_NBMap.E_ObjSize.ND_WORD)
         MyBase.ParamActive()
     End Sub
 
     Public Overrides Function ParamUpdate() As Boolean
         If Map.isValid(C_NBMap.E_MainIndex.LOCAL) Then
+            ' Records lie from 14336 below H8 version 515, else from &H4000, as the Installation
+            ' page loads and saves them; a new start remaps objects 1-16 and is shown next time.
+            m_iH8Ver1 = Map.getData(C_NBMap.E_MainIndex.LOCAL, 26)
+            m_iH8Ver34 = Map.getData(C_NBMap.E_MainIndex.LOCAL, 27)
+            Dim iBase As Integer = If(Dic.GetH8SwVersion((m_iH8Ver1 << 24) Or m_iH8Ver34) < 515, 14336, &H4000)
+            If iBase <> m_iAddrOffset Then
+                m_iAddrOffset = iBase
+                For i = 1 To 16
+                    Map.setObj(C_NBMap.E_MainIndex.LOCAL, i, m_iAddrOffset + i - 1 + NUD_Satznummer.Value * 16, C_NBMap.E_ObjSize.ND_XWORD)
+                Next
+                Return NeedNoReset
+            End If
             For i = 1 To 16
                 m_iSatz(i) = Map.getData(C_NBMap.E_MainIndex.LOCAL, i)
             Next

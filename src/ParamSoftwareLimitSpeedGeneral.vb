@@ -543,16 +543,20 @@ Public Class ParamSoftwareLimitSpeedGeneral
                         ReadTheRAM(m_iSubBlock)
                     End If
                 Else
-                    ResultFName = Me.SaveFileDialog.FileName
-                    If SaveProgramToFile(ResultFName) Then
-                        LB_InstalMsg.ForeColor = Color.Blue
-                        LB_InstalMsg.Text = MyMessageResource.GetString("SAV_Success")
-                    Else
-                        LB_InstalMsg.ForeColor = Color.Red
-                        LB_InstalMsg.Text = MyMessageResource.GetString("SAV_Failed")
+                    ' The file is written on the first tick only, before a message box can let
+                    ' further ticks in; later ticks only count the display time.
+                    TimeCounter2 += m_MainTimer.Interval
+                    If TimeCounter2 = m_MainTimer.Interval Then
+                        ResultFName = Me.SaveFileDialog.FileName
+                        If SaveProgramToFile(ResultFName) Then
+                            LB_InstalMsg.ForeColor = Color.Blue
+                            LB_InstalMsg.Text = MyMessageResource.GetString("SAV_Success")
+                        Else
+                            LB_InstalMsg.ForeColor = Color.Red
+                            LB_InstalMsg.Text = MyMessageResource.GetString("SAV_Failed")
+                        End If
                     End If
                     PB_Install.Value = PB_Install.Maximum
-                    TimeCounter2 += m_MainTimer.Interval
                     If TimeCounter2 > DisplayTime Then
                         AllHide()
                         m_bWaiting = False
@@ -597,6 +601,8 @@ Public Class ParamSoftwareLimitSpeedGeneral
         Dim iID(4) As Integer
 
         ' [DownLoadBuffer] have allredy been loded with correct value
+        ' A file without the ID words fails like one with wrong ones.
+        If SchAddrIndex(8198) < 0 Or SchAddrIndex(8199) < 0 Or SchAddrIndex(8200) < 0 Or SchAddrIndex(8201) < 0 Then Return False
         iID(1) = DownLoadBuffer(Me.SchAddrIndex(8198)).Data
         iID(2) = DownLoadBuffer(Me.SchAddrIndex(8199)).Data
         iID(3) = DownLoadBuffer(Me.SchAddrIndex(8200)).Data
@@ -743,7 +749,7 @@ Public Class ParamSoftwareLimitSpeedGeneral
 
     ''' <summary>
     ''' Copies the pattern file record by record, replacing data with values read back. The first
-    ''' failing record returns False, and lines already written stay in the output.
+    ''' failing record returns False and deletes the output.
     ''' </summary>
     Private Function SaveProgramToFile(ByVal sFName As String) As Boolean
         Dim objInReader As System.IO.StreamReader = Nothing
@@ -778,6 +784,7 @@ Public Class ParamSoftwareLimitSpeedGeneral
                 objInReader.Close()
                 objOutWriter.Flush()
                 objOutWriter.Close()
+                System.IO.File.Delete(sFName)
                 Return False
             End If
             objOutWriter.WriteLine(sOutLine)

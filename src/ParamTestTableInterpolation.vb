@@ -645,9 +645,10 @@ Public Class ParamTestTableInterpolation
                         Select Case iIndex
 
                             Case 1
-                                ' A parse or write failure is swallowed, so the drive value stays
-                                ' unchanged and the next refresh shows it again.
-                                Map.setData(C_NBMap.E_MainIndex.LOCAL, 3, Dic.Hex2Int(16, CType(sender, TextBox).Text, 2))
+                                ' Text that is no hex number (Hex2Int gives -1) writes nothing, so the
+                                ' drive value stays unchanged and the next refresh shows it again.
+                                Dim iAddr As Integer = Dic.Hex2Int(16, CType(sender, TextBox).Text, 2)
+                                If iAddr <> -1 Then Map.setData(C_NBMap.E_MainIndex.LOCAL, 3, iAddr)
 
                             Case 2
                                 Map.setData(C_NBMap.E_MainIndex.LOCAL, 5, Dic.Hex2Int(16, CType(sender, TextBox).Text, 2))

@@ -15,34 +15,8 @@ Public Class DictionaryTests
 
     Private ReadOnly Mem As Byte() = Drive(Of Byte)("Mem")
 
-    ' One main timer tick for page p: update from the last complete exchange, then the next one.
-    Private Function Cycle(ByVal p As C_ParamPage) As Action
-        Return Sub()
-                   If Not Map.receive(MI.LOCAL) Then Exit Sub
-                   p.ParamUpdate()
-                   Map.send(MI.LOCAL, -1, -1)
-               End Sub
-    End Function
-
     Private Sub SetWord(ByVal Addr As Integer, ByVal Value As Integer)
         Mem(Addr) = CByte(Value >> 8) : Mem(Addr + 1) = CByte(Value And &HFF)
-    End Sub
-
-    Private Shared Sub PressEnter(ByVal c As Control)
-        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New KeyEventArgs(Keys.Enter)})
-    End Sub
-
-    ' Answers the modal register picker once it shows: runs Choose on it, then accepts.
-    Private Sub Pick(ByVal Choose As Action(Of DialogRegister), ByVal Open As Action)
-        Dim t As New Timer() With {.Interval = 50}
-        AddHandler t.Tick, Sub()
-                               If Not Dic.DiaReg.Visible Then Exit Sub
-                               t.Stop()
-                               Choose(Dic.DiaReg)
-                               Dic.DiaReg.BN_Accept.PerformClick()
-                           End Sub
-        t.Start()
-        Open()
     End Sub
 
     Private Shared Function Listed(ByVal d As DialogRegister) As List(Of String)
@@ -76,11 +50,8 @@ Public Class DictionaryTests
     <Fact>
     Public Sub MonitorShowsAndWritesThePickedRegister()
         SetWord(&HFE60, &HFFFE)
-        ' The slots the monitor leaves free keep what the page before it mapped.
-        Map.setMaxIndex(MI.LOCAL, 12)
-        For i As Integer = 1 To 12
-            Map.setObj(MI.LOCAL, i, &HFF05, C_NBMap.E_ObjSize.ND_BYTE)
-        Next
+        ' The first page opened: no slot chosen yet, and nothing mapped before it.
+        Registry.CurrentUser.DeleteSubKeyTree("Software\Evteza\ND30Cfg\ParamMonitor", False)
         Dim p As New ParamMonitor(Dic, Map, 1)
         Dim f As New Form()
         f.Controls.Add(p)

@@ -1,3 +1,4 @@
+Imports System.Linq
 Imports System.Net
 Imports System.Net.Sockets
 Imports System.Windows.Forms
@@ -56,6 +57,50 @@ Public MustInherit Class DriveTest
     Protected Sub Exchange(ByVal Table As C_NBMap.E_MainIndex)
         Map.send(Table)
         Until(Function() Map.isValid(Table))
+    End Sub
+
+    ' One main timer tick for page p: update from the last complete exchange, then the next one.
+    Protected Function Cycle(ByVal p As C_ParamPage) As Action
+        Return Sub()
+                   If Not Map.receive(C_NBMap.E_MainIndex.LOCAL) Then Exit Sub
+                   p.ParamUpdate()
+                   Map.send(C_NBMap.E_MainIndex.LOCAL, -1, -1)
+               End Sub
+    End Function
+
+    Protected Shared Sub PressEnter(ByVal c As Control)
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New KeyEventArgs(Keys.Enter)})
+    End Sub
+
+    ' Answers the next file dialog with OK, on the FileName the test has set or on FileName typed
+    ' in. Mono's dialog opens in the desktop folder and refuses any name while that is missing.
+    Protected Shared Sub AcceptDialog(Optional ByVal FileName As String = Nothing)
+        IO.Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.Desktop))
+        Dim t As New Timer() With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms
+                                   If f.GetType().DeclaringType Is GetType(CommonDialog) Then
+                                       t.Stop()
+                                       If FileName IsNot Nothing Then f.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = FileName
+                                       f.AcceptButton.PerformClick()
+                                       Exit For
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+    End Sub
+
+    ' Answers the modal register picker once it shows: runs Choose on it, then accepts or aborts.
+    Protected Sub Pick(ByVal Choose As Action(Of DialogRegister), ByVal Open As Action, Optional ByVal Accept As Boolean = True)
+        Dim t As New Timer() With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               If Not Dic.DiaReg.Visible Then Exit Sub
+                               t.Stop()
+                               Choose(Dic.DiaReg)
+                               If Accept Then Dic.DiaReg.BN_Accept.PerformClick() Else Dic.DiaReg.BN_Abort.PerformClick()
+                           End Sub
+        t.Start()
+        Open()
     End Sub
 
     ' Runs the message loop, and Tick, until Done, at most 20 s.

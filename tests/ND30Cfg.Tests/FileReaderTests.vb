@@ -72,20 +72,6 @@ Public Class FileReaderTests
         Run(Page, Function() Label.Text = "")
     End Sub
 
-    ' Answers the next file dialog with OK on the FileName the test has set.
-    Private Sub AcceptDialog()
-        Dim t As New Timer() With {.Interval = 50}
-        AddHandler t.Tick, Sub()
-                               For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                   If f.AcceptButton IsNot Nothing Then
-                                       t.Stop()
-                                       f.AcceptButton.PerformClick()
-                                   End If
-                               Next
-                           End Sub
-        t.Start()
-    End Sub
-
     Private Sub ClickCheckBox(ByVal c As CheckBox)
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
     End Sub
@@ -141,11 +127,16 @@ Public Class FileReaderTests
                                             Expect(p, p.LB_InstalMsg, Msg("ParamAblaufsteuerungMsg", "AblaufLD_Success"))
                                             Assert.Equal(Words, Sent())
                                         End Sub
+        ' The file is written once: moved away when the message shows, it is not written again.
         Dim Save As Action(Of String) = Sub(f)
                                             p.SaveFileDialog.FileName = Path.Combine(Dir, f)
                                             AcceptDialog()
                                             p.BN_Save.PerformClick()
-                                            Expect(p, p.LB_InstalMsg, Msg("ParamAblaufsteuerungMsg", "AblaufSv_Success"))
+                                            Run(p, Function() p.LB_InstalMsg.Text = Msg("ParamAblaufsteuerungMsg", "AblaufSv_Success"))
+                                            File.Move(Path.Combine(Dir, f), Path.Combine(Dir, f & ".1"))
+                                            Run(p, Function() p.LB_InstalMsg.Text = "")
+                                            Assert.False(File.Exists(Path.Combine(Dir, f)))
+                                            File.Move(Path.Combine(Dir, f & ".1"), Path.Combine(Dir, f))
                                         End Sub
         Load("A.SAT")
         Save("A.NA3")
@@ -170,6 +161,47 @@ Public Class FileReaderTests
         p.BN_Save.PerformClick()
         Expect(p, p.LB_InstalMsg, Msg("ParamReducedVoltageMsg", "SAV_Success"))
         Assert.Equal({File.ReadAllLines(Ext("LIMITSPD.HEX"))(0), ":08D0200012341234000000007C", ":00000001FF"}, File.ReadAllLines(Path.Combine(Dir, "SAVED.HEX")))
+    End Sub
+
+    <Fact>
+    Public Sub LimitSpeedSaveOfAnotherVersionWarnsOnceAndLeavesNoFile()
+        ' The drive holds the extension's ID words with version 2.0 (word 8202), LIMITSPD.HEX 1.0.
+        SetReg("ReducedVoltage", "Location", Ext("LIMITSPD.HEX"))
+        Array.Copy(New Integer() {&H4C49, &H4D49, &H5453, &H5044, &H200}, 0, Drive(Of Integer)("XRam"), 8198, 5)
+        Dim p As ParamSoftwareLimitSpeedGeneral = Open(New ParamSoftwareLimitSpeedGeneral(Dic, Map, Tick))
+        Run(p, Function() p.BN_Save.Enabled)
+        ' Every message box that shows is answered.
+        Dim Boxes As New HashSet(Of Form)
+        Dim t As New Timer() With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                   If f.GetType().Name = "MessageBoxForm" AndAlso Boxes.Add(f) Then f.Close()
+                               Next
+                           End Sub
+        t.Start()
+        p.SaveFileDialog.FileName = Path.Combine(Dir, "OTHER.HEX")
+        AcceptDialog()
+        p.BN_Save.PerformClick()
+        Expect(p, p.LB_InstalMsg, Msg("ParamReducedVoltageMsg", "SAV_Failed"))
+        t.Stop()
+        Assert.Equal(1, Boxes.Count)
+        Assert.False(File.Exists(Path.Combine(Dir, "OTHER.HEX")))
+    End Sub
+
+    <Fact>
+    Public Sub HexFilesWithoutIdWordsAreRefused()
+        ' A valid HEX file that holds neither the Limit speed nor the ENDAT ID words.
+        File.WriteAllLines(Path.Combine(Dir, "NOID.HEX"), {":02D002001234E6", ":00000001FF"})
+        SetReg("ReducedVoltage", "Location", Path.Combine(Dir, "NOID.HEX"))
+        Dim l As ParamSoftwareLimitSpeedGeneral = Open(New ParamSoftwareLimitSpeedGeneral(Dic, Map, Tick))
+        l.BN_Install.PerformClick()
+        Expect(l, l.LB_InstalMsg, Msg("ParamReducedVoltageMsg", "DataInValid"))
+        l.ParamDeactive()
+        Host.Controls.Remove(l)
+        Dim e As New ParamSoftwareEndatInstall(Dic, Map, Tick)
+        GetType(ParamSoftwareEndatInstall).GetField("m_sLoc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(e, Path.Combine(Dir, "NOID.HEX"))
+        Open(e).BN_Install.PerformClick()
+        Expect(e, e.LB_InstalMsg, Msg("ParamEndat21Msg", "DataInValid"))
     End Sub
 
     <Fact>

@@ -1,4 +1,5 @@
 Imports System.IO
+Imports System.Linq
 Imports System.Windows.Forms
 Imports MI = ND30Cfg.C_NBMap.E_MainIndex
 
@@ -22,29 +23,55 @@ Public Class ProgramTests
     End Sub
 
     <Fact>
-    Public Sub SavedDatAndHtmlCarryTheDrivesValues()
+    Public Sub ParameterFilesAreSavedWithTheDrivesValuesAndLoadedBack()
         Dim Mem As Byte() = Drive(Of Byte)("Mem")
-        Mem(&HC0EE) = &H2A   ' NodeID
-        Mem(&HFF2A) = &H5A   ' operating mode, as ParamMotorFeedback maps it
-        Mem(&HFF05) = &H3    ' feedback
+        ' NodeID, the first RAM parameter, and operating mode and feedback as ParamMotorFeedback
+        ' maps them.
+        Dim Values As New Dictionary(Of Integer, Byte) From {{&HC0EE, &H2A}, {&HFEA0, &HAB}, {&HFF2A, &H5A}, {&HFF05, &H3}}
+        For Each v As KeyValuePair(Of Integer, Byte) In Values
+            Mem(v.Key) = v.Value
+        Next
         Dim d As New DialogFileTransfer(Dic, Map, New Timer(), New C_ParamPage() {New ParamLogo(Dic, Map), New ParamMotorFeedback(Dic, Map)})
         Dim Dir As String = Path.GetTempPath()
-        GetType(DialogFileTransfer).GetField("sFPath", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(d, Dir)
-        d.SelectLoadSave(False)
-        d.Show()
-        For Each f As String In {"ND30TEST.dat", "nd30test.html"}
-            ' As FileSelect leaves it after the save dialog
+        Dim Msg As Func(Of String, String) = Function(Key) New Resources.ResourceManager("ND30Cfg.DialogFileTransferMsg", GetType(C_ParamPage).Assembly).GetString(Key)
+        ' Saves, or loads, the file chosen in the file dialog, as File / Save to file... and Load
+        ' from file... do; then closes the dialog and gives the message it showed.
+        Dim Transfer As Func(Of Boolean, String, String) = Function(Load, Name)
+                                                               Dim Message As String = Nothing
+                                                               Dim t As New Timer() With {.Interval = 50}
+                                                               AddHandler t.Tick, Sub()
+                                                                                      If Not d.Visible Then Exit Sub
+                                                                                      t.Stop()
+                                                                                      AcceptDialog(Dir & Name)
+                                                                                      d.FileSelect.PerformClick()
+                                                                                      If Load Then d.BLoad.PerformClick() Else d.BStore.PerformClick()
+                                                                                      Until(Function() Map.getMaxIndex(MI.PARAMETER) = -1)
+                                                                                      Message = d.L_MessageDisplay.Text
+                                                                                      d.BClose.PerformClick()
+                                                                                  End Sub
+                                                               t.Start()
+                                                               d.SelectLoadSave(Load)
+                                                               d.MyShowDialog()
+                                                               Return Message
+                                                           End Function
+        For Each f As String In {"new.ND3", "param.dat", "report.html"}
             File.Delete(Dir & f)
-            d.LPath.Text = f
-            d.BStore.Enabled = True
-            d.BStore.PerformClick()
-            Until(Function() File.Exists(Dir & f) And Map.getMaxIndex(MI.PARAMETER) = -1)
+            Assert.Equal(Msg("SaveSuccessMessage"), Transfer(False, f))
         Next
-        d.Dispose()
-        Assert.Contains("[4003] -C0EE..C0EE:  2A ; NodeID", File.ReadAllLines(Dir & "ND30TEST.dat"))
-        Dim Html As String = File.ReadAllText(Dir & "nd30test.html").Replace(vbCr, "")
+        Assert.Contains("[0001] -Dateiname:       new.ND3", File.ReadAllLines(Dir & "new.ND3"))
+        Assert.Contains("[4003] -C0EE..C0EE:  2A ; NodeID", File.ReadAllLines(Dir & "param.dat"))
+        Dim Html As String = File.ReadAllText(Dir & "report.html").Replace(vbCr, "")
         Assert.Contains("<td>0xFF2A" & vbLf & "<td>B'01011010", Html)
         Assert.Contains("<td>0xFF05" & vbLf & "<td>B'00000011", Html)
+
+        ' Both parameter files load back; one with a lower-case hex digit is refused.
+        File.WriteAllText(Dir & "bad.ND3", File.ReadAllText(Dir & "new.ND3").Replace(" AB ", " ab "))
+        For Each f As String In {"new.ND3", "param.dat", "bad.ND3"}
+            Mem(&HC0EE) = 0 : Mem(&HFEA0) = 0
+            Assert.Equal(Msg(If(f = "bad.ND3", "InvalidFileMessage", "LoadSuccessMessage")), Transfer(True, f))
+            Assert.Equal(If(f = "bad.ND3", {0, 0}, {&HAB, &H2A}), {CInt(Mem(&HFEA0)), CInt(Mem(&HC0EE))})
+        Next
+        d.Dispose()
     End Sub
 
     <Fact>
@@ -64,5 +91,40 @@ Public Class ProgramTests
         Finally
             RemoveHandler Application.ThreadException, OnError
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub InfoEndsItsDialogAndPasswordItemAsksForThePassword()
+        Dim w As MainWindow = Start(Of MainWindow)()
+        Dim Shown As New List(Of Type)
+        ' Closes each dialog that shows, with Dismiss, and lists its type.
+        Dim Watch As Func(Of Action(Of Form), Timer) = Function(Dismiss)
+                                                           Dim t As New Timer() With {.Interval = 50}
+                                                           AddHandler t.Tick, Sub()
+                                                                                  For Each f As Form In Application.OpenForms
+                                                                                      If f.Visible And (TypeOf f Is DialogInfo Or TypeOf f Is DialogPassword) Then
+                                                                                          Shown.Add(f.GetType())
+                                                                                          Dismiss(f)
+                                                                                          Exit For
+                                                                                      End If
+                                                                                  Next
+                                                                              End Sub
+                                                           t.Start()
+                                                           Return t
+                                                       End Function
+        ' ? / Info..., closed with its button, then with its close box: the window is usable again.
+        For Each Dismiss As Action(Of Form) In New Action(Of Form)() {Sub(f) CType(f, DialogInfo).Button1.PerformClick(), Sub(f) f.Close()}
+            Dim t As Timer = Watch(Dismiss)
+            w.MenuItem38.PerformClick()
+            t.Stop()
+            Assert.True(w.Enabled)
+        Next
+        ' Options / Password... opens the password dialog, Customer level none.
+        Dim Item As Func(Of String, MenuItem) = Function(Text) w.MenuItem23.MenuItems.Cast(Of MenuItem)().First(Function(m) m.Text = Text)
+        Dim tp As Timer = Watch(Sub(f) f.Close())
+        Item("Password...").PerformClick()
+        Item("Customer level").PerformClick()
+        tp.Stop()
+        Assert.Equal({GetType(DialogInfo), GetType(DialogInfo), GetType(DialogPassword)}, Shown)
     End Sub
 End Class

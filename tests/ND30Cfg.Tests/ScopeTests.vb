@@ -1,4 +1,5 @@
 Imports System.Drawing
+Imports System.Linq
 
 Public Class ScopeTests
     Inherits DriveTest
@@ -38,6 +39,40 @@ Public Class ScopeTests
         scp.GetPlottedData(c1, c2, c3, c4, f, t)
         Assert.InRange(f(192), 98.0, 102.0)
         Assert.InRange(f(384), 0.0, 1.0)
+    End Sub
+
+    <Fact>
+    Public Sub AbortInThePickerKeepsTheChannelAndOkSamplesThePickedSignal()
+        Dim Host As New Windows.Forms.Form()
+        Dim p As New ParamScopeSignal(Dic, Map, New WinScope(Map, Dic))
+        ' The user opens channel 2's list and chooses "...", which opens the register picker.
+        Dim ChooseOther As Action = Sub()
+                                        p.CB_Kanal2.GetType().GetMethod("OnDropDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
+                                            .Invoke(p.CB_Kanal2, {EventArgs.Empty})
+                                        p.CB_Kanal2.SelectedItem = "..."
+                                    End Sub
+        Try
+            Host.Controls.Add(p)
+            Host.Show()
+            p.ParamActive()
+            ' A 16-bit signal is sampled at its high byte when zoomed.
+            Dim Zoom As Integer = If(p.CB_Lupe2.Checked, 1, 0)
+            p.CB_Kanal2.SelectedItem = "nist"
+            Pick(Sub(d) d.TB_Auswahl.Text = "Sollwert", ChooseOther, False)
+            Assert.Equal("nist", p.CB_Kanal2.Text)
+            Assert.Contains("...", p.CB_Kanal2.Items.Cast(Of String)())
+            Assert.Equal(&HFE68 + Zoom, Map.getData(C_NBMap.E_MainIndex.SCOPE, 5))
+            Pick(Sub(d)
+                     d.RB_Variable.PerformClick()
+                     d.TB_Auswahl.Text = ""
+                     d.TB_Auswahl.Text = "Sollwert"
+                 End Sub, ChooseOther)
+            Assert.Equal("Sollwert", p.CB_Kanal2.Text)
+            Assert.Equal(&HFE60 + Zoom, Map.getData(C_NBMap.E_MainIndex.SCOPE, 5))
+        Finally
+            p.ParamDeactive()
+            Host.Dispose()
+        End Try
     End Sub
 
     <Fact>

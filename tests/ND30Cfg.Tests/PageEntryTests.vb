@@ -1,0 +1,90 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports Microsoft.Win32
+Imports MI = ND30Cfg.C_NBMap.E_MainIndex
+
+' Single pages against the NBServer stand-in: what the user types or picks reaches the drive, and
+' what the drive holds shows.
+Public Class PageEntryTests
+    Inherits DriveTest
+
+    Private ReadOnly Mem As Byte() = Drive(Of Byte)("Mem")
+
+    ' Text typed into Box and taken over with Enter, then one exchange of the page's objects.
+    Private Sub Type(ByVal Box As TextBox, ByVal Text As String)
+        Box.Text = Text
+        PressEnter(Box)
+        Exchange(MI.LOCAL)
+    End Sub
+
+    <Fact>
+    Public Sub MistypedHexEntriesLeaveTheDriveAlone()
+        ' Monitor / XRAM, slot 1 at word &H100: a bad address keeps the slot, a bad value writes nothing.
+        Dim x As New ParamMonitorXRam(Dic, Map)
+        x.ParamActive()
+        Type(x.TB_Addr1, "100")
+        Type(x.TB_Value1, "xyz")
+        Type(x.TB_Addr1, "xyz")
+        Assert.Equal(0, Drive(Of Integer)("XRam")(&H100))
+        Type(x.TB_Value1, "1234")
+        Assert.Equal(&H1234, Drive(Of Integer)("XRam")(&H100))
+
+        ' Monitor / RAM editor, 8 bit at &HFE60.
+        Registry.CurrentUser.DeleteSubKeyTree("Software\Evteza\ND30Cfg\AddressMonitor", False)
+        Dim r As New ParamMonitorRAMEditor(Dic, Map)
+        r.ParamActive()
+        Type(r.TB_Address, "FE60")
+        Type(r.TB_Value, "xyz")
+        Assert.Equal(0, Mem(&HFE60))
+        Type(r.TB_Value, "AB")
+        Assert.Equal(&HAB, Mem(&HFE60))
+
+        ' CAN bus / PDO, master ID: 325h puts ID bits 10..3 into cANMaster (&HFF39).
+        Dim c As New ParamCANBusPDO(Dic, Map)
+        c.ParamActive()
+        Type(c.TB_MasterID, "xyz")
+        Assert.Equal(0, Mem(&HFF39))
+        Type(c.TB_MasterID, "325")
+        Assert.Equal(&H64, Mem(&HFF39))
+    End Sub
+
+    <Fact>
+    Public Sub SlidersTakeDriveValuesAtTheirRangeEnds()
+        ' IO / Encoder output with 0 pulses (below its slider) shows "???"; IO / Analog input 2,
+        ' switched on (&H1EC in Frg512us), with factor byte 128 shows -127, the slider's end.
+        Mem(&HFF22) = 128
+        Mem(&HFEAE) = &H1 : Mem(&HFEAF) = &HEC
+        Dim e As New ParamIOEncoderOutput(Dic, Map)
+        e.ParamActive()
+        Exchange(MI.LOCAL)
+        e.ParamUpdate()
+        Assert.Equal("???", e.LB_Enc_Puls.Text)
+        Dim a As New ParamIOAnalogInput2(Dic, Map, New Timer())
+        a.ParamActive()
+        Exchange(MI.LOCAL)
+        a.ParamUpdate()
+        Assert.Equal(-127, a.TB_An2_Skalierung.Value)
+    End Sub
+
+    <Fact>
+    Public Sub TpdoByteMovesOnlyByTheUsersMsbLsbChoice()
+        ' One byte sent (&HFF11 = 6) from page FF (&HFF08 bit 0): FrgLageIst, 16 bit at &HFF28.
+        Mem(&HFF11) = 6 : Mem(&HFF08) = 1 : Mem(&HFF09) = &H28
+        Dim p As New ParamCANBusTPDO(Dic, Map)
+        p.ParamActive()
+        Until(Function() p.CB_HighLow0.Text = "MSB", Cycle(p))
+        ' The user opens the list and picks LSB: the byte moves to &HFF29.
+        GetType(ComboBox).GetMethod("OnDropDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(p.CB_HighLow0, {EventArgs.Empty})
+        p.CB_HighLow0.SelectedItem = "LSB"
+        Until(Function() Mem(&HFF09) = &H29, Cycle(p))
+        ' AnOut1 (&HFF24) dragged onto the byte: shown as MSB, and it stays there.
+        GetType(Control).GetMethod("OnDragDrop", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(p.LB_Byte0, _
+            {New DragEventArgs(New DataObject(DataFormats.Text, "65316"), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)})
+        Until(Function() p.CB_HighLow0.Text = "MSB", Cycle(p))
+        For i As Integer = 1 To 5
+            Exchange(MI.LOCAL)
+            p.ParamUpdate()
+        Next
+        Assert.Equal(&H24, Mem(&HFF09))
+    End Sub
+End Class
