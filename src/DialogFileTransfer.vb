@@ -1260,15 +1260,16 @@ LoadFehler:
     End Sub
 
 	''' <summary>
-	''' The form is never really closed. The first click cancels a running transfer, the second
-	''' hides the form, and the instance can be shown again by MyShowDialog.
+	''' The form is never disposed. A running transfer is cancelled first; then the modal dialog
+	''' closes, which ends ShowDialog and only hides it, so MyShowDialog can show the instance
+	''' again. Shown without ShowDialog, it is hidden instead of closed.
 	''' </summary>
 	Private Sub DialogFileTransfer_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
-		e.Cancel = True
 		If map.getMaxIndex(C_NBMap.E_MainIndex.PARAMETER) > 0 Then
 			BClose.PerformClick()
 		End If
-		BClose.PerformClick()
+		e.Cancel = Not Me.Modal
+		If e.Cancel Then Me.Hide()
 	End Sub
 
 	Private Sub FileSelect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FileSelect.Click
@@ -1353,7 +1354,7 @@ LoadFehler:
     Private Sub BClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BClose.Click
         AllInfoHide()
         ' A maximum index above 0 means a load or store is still running. Clicking then cancels it
-        ' instead of hiding the dialog.
+        ' instead of closing the dialog.
         If map.getMaxIndex(C_NBMap.E_MainIndex.PARAMETER) > 0 Then 'Cancel
             m_OwnTimer.Stop()
             map.setMaxIndex(C_NBMap.E_MainIndex.PARAMETER, -1)
@@ -1367,7 +1368,7 @@ LoadFehler:
             L_MessageDisplay.Text = ""
             BClose.Text = MyMessageResource.GetString("CloseText")
         Else
-            Me.Hide()
+            Me.Close()
         End If
     End Sub
 

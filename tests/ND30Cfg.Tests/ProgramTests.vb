@@ -31,27 +31,28 @@ Public Class ProgramTests
         For Each v As KeyValuePair(Of Integer, Byte) In Values
             Mem(v.Key) = v.Value
         Next
-        Dim d As New DialogFileTransfer(Dic, Map, New Timer(), New C_ParamPage() {New ParamLogo(Dic, Map), New ParamMotorFeedback(Dic, Map)})
+        Dim w As MainWindow = Start(Of MainWindow)()
         Dim Dir As String = Path.GetTempPath()
         Dim Msg As Func(Of String, String) = Function(Key) New Resources.ResourceManager("ND30Cfg.DialogFileTransferMsg", GetType(C_ParamPage).Assembly).GetString(Key)
-        ' Saves, or loads, the file chosen in the file dialog, as File / Save to file... and Load
-        ' from file... do; then closes the dialog and gives the message it showed.
+        ' Saves, or loads, the file chosen in the file dialog through File / Save to file... or
+        ' Load from file...; closes the dialog and gives the message it showed at the end.
         Dim Transfer As Func(Of Boolean, String, String) = Function(Load, Name)
                                                                Dim Message As String = Nothing
                                                                Dim t As New Timer() With {.Interval = 50}
                                                                AddHandler t.Tick, Sub()
-                                                                                      If Not d.Visible Then Exit Sub
+                                                                                      Dim d As DialogFileTransfer = Application.OpenForms.OfType(Of DialogFileTransfer)().FirstOrDefault(Function(f) f.Visible)
+                                                                                      If d Is Nothing Then Exit Sub
                                                                                       t.Stop()
                                                                                       AcceptDialog(Dir & Name)
                                                                                       d.FileSelect.PerformClick()
                                                                                       If Load Then d.BLoad.PerformClick() Else d.BStore.PerformClick()
-                                                                                      Until(Function() Map.getMaxIndex(MI.PARAMETER) = -1)
+                                                                                      Until(Function() d.L_MessageDisplay.Text <> Msg("WaitMessage"))
                                                                                       Message = d.L_MessageDisplay.Text
                                                                                       d.BClose.PerformClick()
                                                                                   End Sub
                                                                t.Start()
-                                                               d.SelectLoadSave(Load)
-                                                               d.MyShowDialog()
+                                                               If Load Then w.MenuItem4.PerformClick() Else w.MenuItem5.PerformClick()
+                                                               Assert.True(w.Enabled)
                                                                Return Message
                                                            End Function
         For Each f As String In {"new.ND3", "param.dat", "report.html"}
@@ -71,7 +72,6 @@ Public Class ProgramTests
             Assert.Equal(Msg(If(f = "bad.ND3", "InvalidFileMessage", "LoadSuccessMessage")), Transfer(True, f))
             Assert.Equal(If(f = "bad.ND3", {0, 0}, {&HAB, &H2A}), {CInt(Mem(&HFEA0)), CInt(Mem(&HC0EE))})
         Next
-        d.Dispose()
     End Sub
 
     <Fact>
