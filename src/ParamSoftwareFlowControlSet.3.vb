@@ -98,11 +98,9 @@ Partial Public Class ParamSoftwareFlowControlSet
 
 #Region "ParamActive / ParamUpdate"
     Public Overrides Sub ParamActive()
-        ' Index 1-16: Programmsatz NUD_Satznummer (wie NUD_Satznummer_ValueChanged), 17-27 wie ParamUpdate
+        ' Index 1-16: Programmsatz NUD_Satznummer (MapRecord), 17-27 wie ParamUpdate
         Map.setMaxIndex(C_NBMap.E_MainIndex.LOCAL, 27)
-        For i = 1 To 16
-            Map.setObj(C_NBMap.E_MainIndex.LOCAL, i, m_iAddrOffset + i - 1 + NUD_Satznummer.Value * 16, C_NBMap.E_ObjSize.ND_XWORD)
-        Next
+        MapRecord()
         Map.setObj(C_NBMap.E_MainIndex.LOCAL, 17, &HC04E, C_NBMap.E_ObjSize.ND_LONG)  ' Getriebefaktor 2^-16 Umdr./xxx
         Map.setObj(C_NBMap.E_MainIndex.LOCAL, 18, &HFF05, C_NBMap.E_ObjSize.ND_BYTE)  ' Feedback
         Map.setObj(C_NBMap.E_MainIndex.LOCAL, 19, &HFE8B, C_NBMap.E_ObjSize.ND_BYTE)  ' Geraetedaten, Bit7-4 HW-Version
@@ -126,9 +124,7 @@ Partial Public Class ParamSoftwareFlowControlSet
             Dim iBase As Integer = If(Dic.GetH8SwVersion((m_iH8Ver1 << 24) Or m_iH8Ver34) < 515, 14336, &H4000)
             If iBase <> m_iAddrOffset Then
                 m_iAddrOffset = iBase
-                For i = 1 To 16
-                    Map.setObj(C_NBMap.E_MainIndex.LOCAL, i, m_iAddrOffset + i - 1 + NUD_Satznummer.Value * 16, C_NBMap.E_ObjSize.ND_XWORD)
-                Next
+                MapRecord()
                 Return NeedNoReset
             End If
             For i = 1 To 16
@@ -801,15 +797,19 @@ Partial Public Class ParamSoftwareFlowControlSet
     Private Sub NUD_Satznummer_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NUD_Satznummer.ValueChanged
         If Not PageActiveFlag Then
         Else
-            For i = 1 To 16
-                ' Each record spans 16 consecutive words, and local objects 1 to 16 are pointed at
-                ' the chosen record. For record 2, object 1 maps to m_iAddrOffset + 32 and object
-                ' 16 maps to m_iAddrOffset + 47.
-                Map.setObj(C_NBMap.E_MainIndex.LOCAL, i, m_iAddrOffset + i - 1 + NUD_Satznummer.Value * 16, C_NBMap.E_ObjSize.ND_XWORD)
-            Next
+            MapRecord()
             WriteToRegistry()
             GB_Satz.Focus()
         End If
+    End Sub
+
+    Private Sub MapRecord()
+        For i = 1 To 16
+            ' Each record spans 16 consecutive words, and local objects 1 to 16 are pointed at
+            ' the chosen record. For record 2, object 1 maps to m_iAddrOffset + 32 and object
+            ' 16 maps to m_iAddrOffset + 47.
+            Map.setObj(C_NBMap.E_MainIndex.LOCAL, i, m_iAddrOffset + i - 1 + NUD_Satznummer.Value * 16, C_NBMap.E_ObjSize.ND_XWORD)
+        Next
     End Sub
 
 #Region "MyTBModifyAuswertung"

@@ -90,6 +90,22 @@ Public MustInherit Class DriveTest
         t.Start()
     End Sub
 
+    ' Until stopped, dismisses each form that shows and Fits, and lists it in Shown.
+    Protected Shared Function Dismissing(ByVal Fits As Func(Of Form, Boolean), ByVal Dismiss As Action(Of Form), ByVal Shown As List(Of Form)) As Timer
+        Dim t As New Timer() With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms
+                                   If f.Visible AndAlso Fits(f) Then
+                                       Shown.Add(f)
+                                       Dismiss(f)
+                                       Exit For
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+        Return t
+    End Function
+
     ' Answers the modal register picker once it shows: runs Choose on it, then accepts or aborts.
     Protected Sub Pick(ByVal Choose As Action(Of DialogRegister), ByVal Open As Action, Optional ByVal Accept As Boolean = True)
         Dim t As New Timer() With {.Interval = 50}

@@ -171,14 +171,8 @@ Public Class FileReaderTests
         Dim p As ParamSoftwareLimitSpeedGeneral = Open(New ParamSoftwareLimitSpeedGeneral(Dic, Map, Tick))
         Run(p, Function() p.BN_Save.Enabled)
         ' Every message box that shows is answered.
-        Dim Boxes As New HashSet(Of Form)
-        Dim t As New Timer() With {.Interval = 50}
-        AddHandler t.Tick, Sub()
-                               For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                   If f.GetType().Name = "MessageBoxForm" AndAlso Boxes.Add(f) Then f.Close()
-                               Next
-                           End Sub
-        t.Start()
+        Dim Boxes As New List(Of Form)
+        Dim t As Timer = Dismissing(Function(f) f.GetType().Name = "MessageBoxForm", Sub(f) f.Close(), Boxes)
         p.SaveFileDialog.FileName = Path.Combine(Dir, "OTHER.HEX")
         AcceptDialog()
         p.BN_Save.PerformClick()

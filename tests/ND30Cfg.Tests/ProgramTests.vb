@@ -96,35 +96,21 @@ Public Class ProgramTests
     <Fact>
     Public Sub InfoEndsItsDialogAndPasswordItemAsksForThePassword()
         Dim w As MainWindow = Start(Of MainWindow)()
-        Dim Shown As New List(Of Type)
-        ' Closes each dialog that shows, with Dismiss, and lists its type.
-        Dim Watch As Func(Of Action(Of Form), Timer) = Function(Dismiss)
-                                                           Dim t As New Timer() With {.Interval = 50}
-                                                           AddHandler t.Tick, Sub()
-                                                                                  For Each f As Form In Application.OpenForms
-                                                                                      If f.Visible And (TypeOf f Is DialogInfo Or TypeOf f Is DialogPassword) Then
-                                                                                          Shown.Add(f.GetType())
-                                                                                          Dismiss(f)
-                                                                                          Exit For
-                                                                                      End If
-                                                                                  Next
-                                                                              End Sub
-                                                           t.Start()
-                                                           Return t
-                                                       End Function
+        Dim Shown As New List(Of Form)
+        Dim Dialog As Func(Of Form, Boolean) = Function(f) TypeOf f Is DialogInfo Or TypeOf f Is DialogPassword
         ' ? / Info..., closed with its button, then with its close box: the window is usable again.
         For Each Dismiss As Action(Of Form) In New Action(Of Form)() {Sub(f) CType(f, DialogInfo).Button1.PerformClick(), Sub(f) f.Close()}
-            Dim t As Timer = Watch(Dismiss)
+            Dim t As Timer = Dismissing(Dialog, Dismiss, Shown)
             w.MenuItem38.PerformClick()
             t.Stop()
             Assert.True(w.Enabled)
         Next
         ' Options / Password... opens the password dialog, Customer level none.
         Dim Item As Func(Of String, MenuItem) = Function(Text) w.MenuItem23.MenuItems.Cast(Of MenuItem)().First(Function(m) m.Text = Text)
-        Dim tp As Timer = Watch(Sub(f) f.Close())
+        Dim tp As Timer = Dismissing(Dialog, Sub(f) f.Close(), Shown)
         Item("Password...").PerformClick()
         Item("Customer level").PerformClick()
         tp.Stop()
-        Assert.Equal({GetType(DialogInfo), GetType(DialogInfo), GetType(DialogPassword)}, Shown)
+        Assert.Equal({GetType(DialogInfo), GetType(DialogInfo), GetType(DialogPassword)}, Shown.Select(Function(f) f.GetType()))
     End Sub
 End Class
