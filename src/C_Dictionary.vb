@@ -1013,7 +1013,7 @@ End Structure
             Case 16
                 iReturn = lHexValue And &HFFFF
             Case 32
-                iReturn = lHexValue And &HFFFFFFFF&
+                iReturn = CInt(((lHexValue And &HFFFFFFFF&) Xor &H80000000&) - &H80000000&)
         End Select
         If Status = 1 Then Status = 0
         Return iReturn
