@@ -165,6 +165,9 @@ Partial Public Class C_ParamPage
 
                         Case C_Dictionary.E_DataType.UNSIGNED8, C_Dictionary.E_DataType.UNSIGNED16
                             sValue = value.ToString()
+
+                        Case Else
+                            sValue = ""
                     End Select
                     ' The raw value is written as uppercase hex without padding, for example 255
                     ' gives "0xFF", next to the type-formatted value.
