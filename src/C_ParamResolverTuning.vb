@@ -850,7 +850,7 @@ Public Class C_ParamResolverTuning
         ' Bin spacing for the harmonics is 192 at speed 6144, 96 at 3072, 48 at 1536, and 1 when
         ' no speed is selected. Example at 6144: FrequenzReport reads bins 0, 192, ..., 960, which
         ' must stay below 2049, the size of plotdata.
-        iFrequenzStepOfSpeed = 3072 \ 16
+        If iStepDisplay = 0 Then iFrequenzStepOfSpeed = 3072 \ 16
         Select Case iStepDisplay
             Case 0
                 If RB_SpeedSelection1.Checked Then
@@ -978,10 +978,10 @@ Public Class C_ParamResolverTuning
                 Dim dMaxValueT0 As Double
 
                 dMaxValueT0 = 100.0
-                ' Scans delays 4..19. The compare is strict, so the first of equal values wins.
+                ' Scans delays 4..20. The compare is strict, so the first of equal values wins.
                 ' Starting at 100.0 means that if every stored value is 100 or more, iRSTD keeps
                 ' its current value.
-                For inager = RxDT_MIN_VALUE To RxDT_MAX_VALUE - 1
+                For inager = RxDT_MIN_VALUE To RxDT_MAX_VALUE
                     If dMaxValueT0 > dRxDTValue(inager) Then
                         dMaxValueT0 = dRxDTValue(inager)
                         iRSTD = inager
@@ -989,9 +989,9 @@ Public Class C_ParamResolverTuning
                 Next
 
                 dMaxValueT0 = 100.0
-                ' Scans indices 12..27 (&H30..&H6C). The winner goes to iCOFF, which stays fixed
+                ' Scans indices 12..28 (&H30..&H70). The winner goes to iCOFF, which stays fixed
                 ' during the second sweep.
-                For inager = xOFF_MIN_VALUE \ xOFF_STEP To xOFF_MAX_VALUE \ xOFF_STEP - 1
+                For inager = xOFF_MIN_VALUE \ xOFF_STEP To xOFF_MAX_VALUE \ xOFF_STEP
                     If dMaxValueT0 > dxOFFValue(inager) Then
                         dMaxValueT0 = dxOFFValue(inager)
                         iCOFF = inager * xOFF_STEP
@@ -1060,7 +1060,7 @@ Public Class C_ParamResolverTuning
                 Dim dMaxValueT1 As Double
 
                 dMaxValueT1 = 100.0
-                For inager = RxDT_MIN_VALUE To RxDT_MAX_VALUE - 1
+                For inager = RxDT_MIN_VALUE To RxDT_MAX_VALUE
                     If dMaxValueT1 > dRxDTValue(inager) Then
                         dMaxValueT1 = dRxDTValue(inager)
                         iRCTD = inager
@@ -1068,7 +1068,7 @@ Public Class C_ParamResolverTuning
                 Next
 
                 dMaxValueT1 = 100.0
-                For inager = xOFF_MIN_VALUE \ xOFF_STEP To xOFF_MAX_VALUE \ xOFF_STEP - 1
+                For inager = xOFF_MIN_VALUE \ xOFF_STEP To xOFF_MAX_VALUE \ xOFF_STEP
                     If dMaxValueT1 > dxOFFValue(inager) Then
                         dMaxValueT1 = dxOFFValue(inager)
                         iSOFF = inager * xOFF_STEP
