@@ -103,6 +103,7 @@ Partial Public Class ParamSoftwareFlowControlInstallation
     Public Overrides Sub ParamDeactive()
 
         m_bWaiting = False
+        DwnLdState = E_DownLoadState.ReadPointer
         ' A max index of -1 empties LOCAL_DATA, and AblaufRead treats -1 as nothing to copy.
         Map.setMaxIndex(C_NBMap.E_MainIndex.LOCAL_DATA, -1)
 
@@ -1249,6 +1250,7 @@ Partial Public Class ParamSoftwareFlowControlInstallation
     Private Sub BN_Cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BN_Cancel.Click
 
         m_bWaiting = False
+        DwnLdState = E_DownLoadState.ReadPointer
         Map.setMaxIndex(C_NBMap.E_MainIndex.LOCAL_DATA, -1)
 
         TimeCounter = 0

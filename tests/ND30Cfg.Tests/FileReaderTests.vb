@@ -102,6 +102,13 @@ Public Class FileReaderTests
         p.BN_Install.PerformClick()
         Expect(p, p.LB_InstalMsg, Msg("ParamAblaufsteuerungMsg", "LD_Success"))
         Assert.Equal(New Integer() {&H5350, &H5350, &H4F53}, Drive(Of Integer)("XRam").Skip(4 * 2048).Take(3))
+        ' Cancel during the invalid-file message leaves the next Verify free to run.
+        Dim Loc As Reflection.FieldInfo = p.GetType().GetField("m_sLoc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Loc.SetValue(p, Path.Combine(Dir, "NONE.HEX"))
+        p.BN_Verify.PerformClick()
+        Run(p, Function() p.BN_Cancel.Enabled)
+        p.BN_Cancel.PerformClick()
+        Loc.SetValue(p, Ext("SPSPOS.HEX"))
         p.BN_Verify.PerformClick()
         Expect(p, p.LB_InstalMsg, Msg("ParamAblaufsteuerungMsg", "VER_Success"))
         ClickCheckBox(p.CB_Activate)
