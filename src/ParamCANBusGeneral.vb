@@ -166,6 +166,7 @@ Public Class ParamCANBusGeneral
             Else
                 Map.setData(C_NBMap.E_MainIndex.LOCAL, 3, m_iSwVersion And Not 4)
             End If
+            NeedNoReset = False
         End If
     End Sub
 
