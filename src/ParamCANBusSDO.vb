@@ -371,12 +371,10 @@ Public Class ParamCANBusSDO
         strLSB = Dic.Int2Bin(16, m_iCANIDLSB).Substring(11, 3)
         dummy = Dic.Bin2Int(12, strBinary & strLSB)
 
-        If m_bCmdIDModify = False Then
-            If m_iCANService = 0 Then
-                strNum = "-"
-            Else
-                strNum = Dic.Int2Hex(12, dummy) & "h"
-            End If
+        If m_iCANService = 0 Then
+            strNum = "-"
+        Else
+            strNum = Dic.Int2Hex(12, dummy) & "h"
         End If
         rFile.WriteLine("<p>" & L_CommandID.Text & " : " & strNum & " </p>")
 
