@@ -109,7 +109,7 @@ Inherits C_ParamPage
         Dim iTmp As Integer
         If PageActiveFlag Then
             iTmp = TB_LKd.Value
-            ' Keep the flag bit seen at the last ParamUpdate so moving the slider rewrites only
+            ' Keep the flag bit last read or set so moving the slider rewrites only
             ' the low 7 bits.
             If FirstBitLKd Then
                 iTmp = iTmp Or &H80
@@ -145,6 +145,7 @@ Inherits C_ParamPage
                 iVal = iVal And &H7F
             End If
             Map.setData(C_NBMap.E_MainIndex.LOCAL, 1, iVal)
+            FirstBitLKd = CB_LKddiff.Checked
         End If
     End Sub
 
@@ -158,6 +159,7 @@ Inherits C_ParamPage
                 iVal = iVal And &H7F
             End If
             Map.setData(C_NBMap.E_MainIndex.LOCAL, 2, iVal)
+            FirstBitLKp = CB_LKpvier.Checked
         End If
     End Sub
 
