@@ -144,6 +144,8 @@ Public Class ParamControlStructure
     ' Selection changes raised while the page is not active are not written to the device.
     If Not PageActiveFlag Then Exit Sub
     Dim cb As System.Windows.Forms.ComboBox = CType(sender, System.Windows.Forms.ComboBox)
+    ' An address that matches no item puts hex text in the combo and leaves no selection.
+    If cb.SelectedItem Is Nothing Then Exit Sub
 
     sTextName = cb.SelectedItem.ToString
     If (sTextName = "---") Then
@@ -241,7 +243,9 @@ Public Class ParamControlStructure
     sTextName = rDef.Name
     If (sTextName = "---") Then sTextName = Dic.Int2Hex(16, m_iFrgLageIst)
     ' This also puts the report's name into the combo on the page.
+    RemoveHandler CB_FrgLageIst.SelectedIndexChanged, AddressOf CB_All_SelectedIndexChanged
     CB_FrgLageIst.Text = sTextName
+    AddHandler CB_FrgLageIst.SelectedIndexChanged, AddressOf CB_All_SelectedIndexChanged
 
     rFile.WriteLine("<p>" & L_FrgLageIst.Text & " : " & sTextName & " </p>")
 
