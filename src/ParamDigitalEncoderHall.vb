@@ -162,7 +162,7 @@ Public Class ParamDigitalEncoderHall
             If (m_i_INP And 64) <> 0 Then LB_LampeA.ImageIndex = 1 Else LB_LampeA.ImageIndex = 0
             If (m_i_RODSR And 64) <> 0 Then L_SpikeA.Show() Else L_SpikeA.Hide()
             If (m_i_INP And 32) <> 0 Then LB_LampeB.ImageIndex = 1 Else LB_LampeB.ImageIndex = 0
-            If (m_i_RODSR And 64) <> 0 Then L_SpikeB.Show() Else L_SpikeB.Hide()
+            If (m_i_RODSR And 32) <> 0 Then L_SpikeB.Show() Else L_SpikeB.Hide()
             If (m_i_INP And 16) <> 0 Then LB_LampeN.ImageIndex = 1 Else LB_LampeN.ImageIndex = 0
             If (m_i_RODSR And 16) <> 0 Then L_SpikeN.Show() Else L_SpikeN.Hide()
             If (m_i_RODSR And 128) <> 0 Then L_SpikeAB.Show() Else L_SpikeAB.Hide()
@@ -353,9 +353,10 @@ Public Class ParamDigitalEncoderHall
                         End If
 
                         ' The divider is HighSpeed divided by the pulse count, rounded up. For
-                        ' example, 1024 pulses at HighSpeed 4194304 gives 4096. This result is not
-                        ' checked with bTestRODinM here.
+                        ' example, 1024 pulses at HighSpeed 4194304 gives 4096. This result is only
+                        ' limited to the word range here, not checked with bTestRODinM.
                         RODinM = (HighSpeed + Impulse - 1) \ Impulse
+                        If RODinM > 65535 Then RODinM = 65535
 
                         Map.setData(C_NBMap.E_MainIndex.LOCAL, 3, RODinM)
                         NeedNoReset = False
@@ -455,8 +456,8 @@ Public Class ParamDigitalEncoderHall
                 HighSpeed = 4194304
             End If
 
-            ' The division here truncates. For example, 4194304 \ 1000 gives 4194.
-            Impulse = HighSpeed \ Me.RODinM
+            ' The division here rounds up. For example, 4194304 with RODinM 1000 gives 4195.
+            Impulse = (HighSpeed + Me.RODinM - 1) \ Me.RODinM
 
             If (Me.InitIOM1 And 1) > 0 Then
                 If (Me.RODinM < 1024) Then
