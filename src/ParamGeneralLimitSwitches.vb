@@ -163,11 +163,11 @@ Public Class ParamGeneralLimitSwitches
         ENDSW = MemMap.getMapContent(&HFF04, C_NBMap.E_ObjSize.ND_BYTE)
         rFile.WriteLine("<h3>" & Me.getTitle() & "</h3>")
 
-        ' This overwrites the cached bytes that the click handlers write back, so a later click
-        ' sends the report's values with only the chosen bits changed.
-        SwVersion = Timer.iContent
-        NBInit = ENDSW.iContent
-        ENDNB = SwVersion And &H3
+        ' The report reads into its own local copies, so the cached bytes that the click handlers
+        ' write back keep the device's values.
+        Dim iSwVersion As Integer = Timer.iContent
+        Dim iNBInit As Integer = ENDSW.iContent
+        ENDNB = iSwVersion And &H3
         Select Case ENDNB
             ' For inactive, the method returns here without opening a table or writing the swap
             ' and level lines.
@@ -207,14 +207,13 @@ Public Class ParamGeneralLimitSwitches
                 rFile.WriteLine("<p>" & GB_Endschalter_1.Text & ":" & RB_Endschalter_sperrt.Text & " </p>")
         End Select
 
-        If ((NBInit And &H10) = 0) = ((NBInit And &H20) = 0) Then
+        If ((iNBInit And &H10) = 0) = ((iNBInit And &H20) = 0) Then
             rFile.WriteLine("<p>" & GB_Endschalter_Pos.Text & ":" & RB_End_normal.Text & " </p>")
         Else
             rFile.WriteLine("<p>" & GB_Endschalter_Pos.Text & ":" & RB_End_getauscht.Text & " </p>")
         End If
 
-        If ((NBInit And &H40) = 0) = ((NBInit And &H80) = 0) Then
-            RB_End_Lowaktiv.Checked = True
+        If ((iNBInit And &H40) = 0) = ((iNBInit And &H80) = 0) Then
             rFile.WriteLine("<p>" & GB_Endschalter_AkPegel.Text & ":" & RB_End_Lowaktiv.Text & " </p>")
         Else
             rFile.WriteLine("<p>" & GB_Endschalter_AkPegel.Text & ":" & RB_End_Highaktiv.Text & " </p>")

@@ -49,6 +49,27 @@ Public Class PageEntryTests
     End Sub
 
     <Fact>
+    Public Sub LimitSwitchReportOfASavedMapLeavesTheClicksOnTheDrivesByte()
+        ' General / Limit switches: a report of "locks" (&HFF3D = 3) made while the drive holds
+        ' &H41 ("brakes" and bit 6); a click on "brakes" then keeps the drive's bit 6.
+        Mem(&HFF3D) = 3
+        Map.setMaxIndex(MI.PARAMETER, 1)
+        Map.setObj(MI.PARAMETER, 1, &HFF3D, C_NBMap.E_ObjSize.ND_BYTE)
+        Exchange(MI.PARAMETER)
+        Dim MemMap As New C_ND30MemoryMap(Dic, Map)
+        MemMap.CopyNBMapParamToMemoryMap()
+        Mem(&HFF3D) = &H41
+        Dim l As New ParamGeneralLimitSwitches(Dic, Map)
+        l.ParamActive()
+        Exchange(MI.LOCAL)
+        l.ParamUpdate()
+        l.FormatHTML(New IO.StreamWriter(New IO.MemoryStream()), MemMap)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(l.RB_Endschalter_bremst, {EventArgs.Empty})
+        Exchange(MI.LOCAL)
+        Assert.Equal(&H41, Mem(&HFF3D))
+    End Sub
+
+    <Fact>
     Public Sub SlidersTakeDriveValuesAtTheirRangeEnds()
         ' IO / Encoder output with 0 pulses (below its slider) shows "???"; IO / Analog input 2,
         ' switched on (&H1EC in Frg512us), with factor byte 128 shows -127, the slider's end.
