@@ -172,6 +172,7 @@ Public Class ParamGeneralMainSettings
         Dim iBaudSelected As Integer
         Dim iFeedback As Integer
         Dim iNBInit As Integer
+        Dim iFreigabe As Integer
 
         ' The export reads the memory map, not the live page map, so it can differ from what the
         ' controls show.
@@ -199,10 +200,10 @@ Public Class ParamGeneralMainSettings
 
         ' *** Drehzahl ***
         rFile.WriteLine("<tr><td colspan=3>")
-        ' This overwrites the same fields the click handlers build on, so a later click starts
-        ' from the exported values.
-        Feedback = typFeedback.iContent
-        Select Case Feedback Or &H7F
+        ' This works on local copies, so the fields the click handlers build on keep the values
+        ' last read in ParamUpdate.
+        iFeedback = typFeedback.iContent
+        Select Case iFeedback Or &H7F
             Case &H7F
                 rFile.WriteLine("<p>" & Me.GB_Drehzahl.Text & ":" & Me.RB_6000.Text & "</p>")
             Case &HFF
@@ -210,14 +211,13 @@ Public Class ParamGeneralMainSettings
         End Select
 
         ' *** Baudrate ***
-        NBInit = typNBInit.iContent
-        iBaudSelected = (NBInit And &H1)
+        iNBInit = typNBInit.iContent
+        iBaudSelected = (iNBInit And &H1)
 
 
         Select Case iBaudSelected
             Case 0
                 rFile.WriteLine("<p>" & Me.GB_Novobus.Text & ":" & Me.CB_Baudrate.Items(0).ToString & "</p>")
-                BaudSelected = 0
             Case 1
                 rFile.WriteLine("<p>" & Me.GB_Novobus.Text & ":" & Me.CB_Baudrate.Items(1).ToString & "</p>")
             Case Else
@@ -225,14 +225,14 @@ Public Class ParamGeneralMainSettings
         End Select
 
         ' *** FREIGABE ***
-        Freigabe0 = typFreigabe.iContent
-        If ((Freigabe0 And 1) <> 0) Then
+        iFreigabe = typFreigabe.iContent
+        If ((iFreigabe And 1) <> 0) Then
             rFile.WriteLine("<p>" & Me.GB_Startzustand.Text & ":" & Me.CB_NBControl.Text & "</p>")
         End If
-        If ((Freigabe0 And 2) <> 0) Then
+        If ((iFreigabe And 2) <> 0) Then
             rFile.WriteLine("<p>" & Me.GB_Startzustand.Text & ":" & Me.CB_CANControl.Text & "</p>")
         End If
-        If ((Freigabe0 And 4) <> 0) Then
+        If ((iFreigabe And 4) <> 0) Then
             rFile.WriteLine("<p>" & Me.GB_Startzustand.Text & ":" & Me.CB_SPSControl.Text & "</p>")
         End If
         rFile.WriteLine("<p></p>")
