@@ -84,13 +84,13 @@ Public Class ParamIOAnalogOutput
             Dim iValue As Integer
 
             ' The scaling byte is signed. Raw values above 127 map to negative percent through
-            ' -255 + raw and \ 128, which truncates toward zero. For example, raw 200 gives 100 *
-            ' -55 \ 128 = -42.
+            ' -255 + raw and \ 127, which truncates toward zero. For example, raw 200 gives 100 *
+            ' -55 \ 127 = -43.
             If (m_iAnOutFakt > 127) Then
                 ' Yellow marks a negative scaling factor. ParamDeactive and the inactive branch
                 ' reset the colour.
                 TB_An1_Skalierung.BackColor = Color.Yellow
-                iValue = (100 * (-255 + m_iAnOutFakt)) \ 128
+                iValue = (100 * (-255 + m_iAnOutFakt)) \ 127
             Else
                 TB_An1_Skalierung.BackColor = Control.DefaultBackColor
                 iValue = (m_iAnOutFakt * 100) \ 127
@@ -98,7 +98,7 @@ Public Class ParamIOAnalogOutput
 
             TB_An1_Skalierung.Value = iValue
 
-            ' The value is an Integer, so "0.0" always shows ".0", as in "-42.0 %".
+            ' The value is an Integer, so "0.0" always shows ".0", as in "-43.0 %".
             LB_Skalierung.Text = iValue.ToString("0.0") + " %"
 
             ' Offset
@@ -264,7 +264,7 @@ Public Class ParamIOAnalogOutput
 
             ' This repeats the signed conversion from ParamUpdate. Keep both places in step.
             If (m_iAnOutFakt > 127) Then
-                measInt = (100 * (-255 + m_iAnOutFakt)) \ 128
+                measInt = (100 * (-255 + m_iAnOutFakt)) \ 127
             Else
                 measInt = (m_iAnOutFakt * 100) \ 127
             End If
