@@ -160,7 +160,7 @@ Public Class ParamIOFrequenzDirection
                 LB_LampeB.ImageIndex = 1
             End If
 
-            If (m_i_RODSR And 64) <> 0 Then
+            If (m_i_RODSR And &H20) <> 0 Then
                 L_SpikeB.Show()
             Else
                 L_SpikeB.Hide()
@@ -392,9 +392,10 @@ Public Class ParamIOFrequenzDirection
 
                         ' The typed number is a pulse count and is turned into a divider by
                         ' rounding up. Example: 1000 typed with base 4194304 gives 4195. The
-                        ' result is not checked here; the next update steps it to an accepted
-                        ' value if needed.
+                        ' result is only limited to the word range here; the next update steps it
+                        ' to an accepted value if needed.
                         RODinM = (TMaxTempMax + ImpTemp - 1) \ ImpTemp
+                        If RODinM > 65535 Then RODinM = 65535
                         Map.setData(C_NBMap.E_MainIndex.LOCAL, 3, RODinM)
                         NeedNoReset = False
                     Catch ExpVar As Exception
@@ -472,9 +473,8 @@ Public Class ParamIOFrequenzDirection
                     TMaxTempMax = 4194304
                 End If
 
-                ' This is division rounded down, so 1000 gives 4194 here, while ParamUpdate shows
-                ' 4195.
-                Ncount = TMaxTempMax \ RODinM
+                ' This is division rounded up, as in ParamUpdate, so 1000 gives 4195 here too.
+                Ncount = (TMaxTempMax + RODinM - 1) \ RODinM
 
                 If (InitIOM1 And 1) > 0 Then
                     If RODinM < 1024 Then
