@@ -313,10 +313,15 @@ Public Class ParamLimitationCurrent
         ' Bit 7 is masked off so the flag does not add 128 to the limit value.
         ITRti = tt.iContent         ' Lesen der I²*TrEff Zeitverhalten
         ITRti = ITRti And Not &H80
-        ' The report always multiplies by Effektivstromfaktor and labels the result Aeff, even
-        ' where the page shows percent for a factor of 1.
-        StromrichtergroesseWert = ITRti * Dic.Effektivstromfaktor(Stromwertfaktor)
-        rFile.WriteLine("<p>" & L_IQt.Text & "=" & StromrichtergroesseWert.ToString("0.0") & " Aeff" & "</p>")
+        ' As on the page, a factor of 1 gives percent of the 116-step scale, and any other
+        ' factor gives Aeff.
+        If (Dic.Effektivstromfaktor(Stromwertfaktor) = 1) Then
+            StromrichtergroesseWert = CType(ITRti * 200, Double) / 116
+            rFile.WriteLine("<p>" & L_IQt.Text & "=" & StromrichtergroesseWert.ToString("0.0") & " %" & "</p>")
+        Else
+            StromrichtergroesseWert = ITRti * Dic.Effektivstromfaktor(Stromwertfaktor)
+            rFile.WriteLine("<p>" & L_IQt.Text & "=" & StromrichtergroesseWert.ToString("0.0") & " Aeff" & "</p>")
+        End If
 
         ' die Zeitkonstante aktiv oder nicht
         If ((tt.iContent And &H80) = 0) Then
@@ -337,8 +342,13 @@ Public Class ParamLimitationCurrent
 
         ' aktueller Stromistwert 
         Wert = t2.iContent          ' Lesen der Stromgrenzwerte
-        TxtStromrichtergroesse = Wert * Dic.Effektivstromfaktor(Stromwertfaktor)
-        rFile.WriteLine("<p>" & L_iimax.Text & "=" & TxtStromrichtergroesse.ToString("0.0") & " Aeff</p>") ' Stromgrenzwerte Anzeige 
+        If (Dic.Effektivstromfaktor(Stromwertfaktor) = 1) Then
+            TxtStromrichtergroesse = CType(Wert * 200, Double) / 116
+            rFile.WriteLine("<p>" & L_iimax.Text & "=" & TxtStromrichtergroesse.ToString("0.0") & " %</p>")
+        Else
+            TxtStromrichtergroesse = Wert * Dic.Effektivstromfaktor(Stromwertfaktor)
+            rFile.WriteLine("<p>" & L_iimax.Text & "=" & TxtStromrichtergroesse.ToString("0.0") & " Aeff</p>") ' Stromgrenzwerte Anzeige 
+        End If
 
         ' Eine unbenutzte Zeile aus der Tabelle
         rFile.WriteLine("<p></p>")
