@@ -298,6 +298,7 @@ Public Class ParamLimitiationSpeed
                             End If
                         Else
                             LB_ErrorLimit.Text = (n * m_iSpeedFactor).ToString("0")
+                            rFile.WriteLine("<p>" & L_ErrorLimit.Text & ":" & Dic.SpeedDisplay(n, iDisplayFormat, 0, True).ToString("0") & " " & LB_Upm2.Text & " </p>")
                         End If
                     End If
                 Case Else
