@@ -285,7 +285,7 @@ Public Class ParamMonitor
                                 ValueTemp = Dic.Unsign2Sign(8, SlotValue).ToString
                             Case C_Dictionary.E_DataType.SIGNED16
                                 ValueTemp = Dic.Unsign2Sign(16, SlotValue).ToString
-                            Case C_Dictionary.E_DataType.UNSIGNED8, C_Dictionary.E_DataType.UNSIGNED16
+                            Case C_Dictionary.E_DataType.UNSIGNED8, C_Dictionary.E_DataType.UNSIGNED16, C_Dictionary.E_DataType.SIGNED32
                                 ValueTemp = SlotValue.ToString
                             Case Else
                                 ValueTemp = ""
@@ -457,7 +457,7 @@ Public Class ParamMonitor
                     Value = Dic.Sign2Unsign(8, CInt(sValue))
                 Case C_Dictionary.E_DataType.SIGNED16
                     Value = Dic.Sign2Unsign(16, CInt(sValue))
-                Case C_Dictionary.E_DataType.UNSIGNED8, C_Dictionary.E_DataType.UNSIGNED16
+                Case C_Dictionary.E_DataType.UNSIGNED8, C_Dictionary.E_DataType.UNSIGNED16, C_Dictionary.E_DataType.SIGNED32
                     Value = CInt(sValue)
                 Case Else
             End Select
