@@ -210,44 +210,54 @@ Public Class ParamMonitorErrorHistory
             Return False
         End Try
         'wenn kein Fehler beim öffnen des Textfile Datei HTML Formatieren"
-        ' HTML Header
-        print.WriteLine("<html>")
-        print.WriteLine("<head>")
-        print.WriteLine("<Title>")
-        print.WriteLine(getTitle())
-        print.WriteLine("</Title>")
-        print.WriteLine("</head>")
-        print.WriteLine("<body>")
-        print.WriteLine("<h1>" & getTitle() & "</h1>")
-        print.WriteLine("<p>Saved     : " & start_time.ToLongDateString & "</p>")
-        print.WriteLine("<p></p>")
-        ' Daten 
-        print.WriteLine("<table border=1 cellpadding=5>")
-        print.WriteLine("<tr>")
-        Dim hstr As String = String.Empty
-        For i As Integer = 0 To LV_History.Columns.Count - 1
-            hstr &= "<th>" & LV_History.Columns(i).Text
-        Next
-        print.WriteLine(hstr)
-        For i As Integer = 0 To LV_History.Items.Count - 1
+        Try
+            ' HTML Header
+            print.WriteLine("<html>")
+            print.WriteLine("<head>")
+            print.WriteLine("<Title>")
+            print.WriteLine(getTitle())
+            print.WriteLine("</Title>")
+            print.WriteLine("</head>")
+            print.WriteLine("<body>")
+            print.WriteLine("<h1>" & getTitle() & "</h1>")
+            print.WriteLine("<p>Saved     : " & start_time.ToLongDateString & "</p>")
+            print.WriteLine("<p></p>")
+            ' Daten 
+            print.WriteLine("<table border=1 cellpadding=5>")
             print.WriteLine("<tr>")
-            hstr = String.Empty
-            For j As Integer = 0 To LV_History.Items(i).SubItems.Count - 1
-                hstr &= "<td>" & LV_History.Items(i).SubItems(j).Text
+            Dim hstr As String = String.Empty
+            For i As Integer = 0 To LV_History.Columns.Count - 1
+                hstr &= "<th>" & LV_History.Columns(i).Text
             Next
             print.WriteLine(hstr)
-        Next
-        print.WriteLine("</table>")
-        print.WriteLine("<p></p>")
-        'Fehleranzahl gesamt
-        If L_Fehleranzahl.Enabled And LB_ErrorCnt.Enabled = True Then
-            print.WriteLine("<p>Total Error :    " & LB_ErrorCnt.Text & "</p>")
-        End If
-        ' Files abschließen
-        print.WriteLine("</body>")
-        print.WriteLine("</html>")
-        print.Flush()
-        print.Close()
+            For i As Integer = 0 To LV_History.Items.Count - 1
+                print.WriteLine("<tr>")
+                hstr = String.Empty
+                For j As Integer = 0 To LV_History.Items(i).SubItems.Count - 1
+                    hstr &= "<td>" & LV_History.Items(i).SubItems(j).Text
+                Next
+                print.WriteLine(hstr)
+            Next
+            print.WriteLine("</table>")
+            print.WriteLine("<p></p>")
+            'Fehleranzahl gesamt
+            If L_Fehleranzahl.Enabled And LB_ErrorCnt.Enabled = True Then
+                print.WriteLine("<p>Total Error :    " & LB_ErrorCnt.Text & "</p>")
+            End If
+            ' Files abschließen
+            print.WriteLine("</body>")
+            print.WriteLine("</html>")
+            print.Flush()
+            print.Close()
+        Catch ex As Exception
+            ' Fehler beim Schreiben. Datei schließen, Rückgabe False!
+            Map.logPrintf("ParamFehlerhistorie: Fehler beim Schreiben des HTML file!")
+            Try
+                print.Close()
+            Catch
+            End Try
+            Return False
+        End Try
         Return True
     End Function
 
