@@ -292,5 +292,7 @@ Partial Public Class ParamMonitorXRam
         ' Get registry Key
         Dim srk As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Evteza\ND30Cfg\XRamMonitor")
         srk.SetValue(index.ToString("0"), addr)
+        ' Close registry
+        srk.Close()
     End Sub
 End Class
