@@ -33,9 +33,9 @@ Public Class ParamMotorAutoComm
 
     Public Overrides Function ParamUpdate() As Boolean
         If (Map.isValid(C_NBMap.E_MainIndex.LOCAL)) Then
-            ' Keeping only the low seven bits holds the value inside the slider's 0 to 127 range,
+            ' Limiting the value to 127 holds it inside the slider's 0 to 127 range,
             ' since TrackBar.Value throws outside Minimum to Maximum.
-            m_iAk_Gain = (Map.getData(C_NBMap.E_MainIndex.LOCAL, 1) And &H7F)
+            m_iAk_Gain = Math.Min(Map.getData(C_NBMap.E_MainIndex.LOCAL, 1), 127)
             m_iFreigabe0 = Map.getData(C_NBMap.E_MainIndex.LOCAL, 2)
             TB_AK_Gain.Value = m_iAk_Gain
             ' A raw 64 shows as 6400 / 127 = 50.4%.
