@@ -363,9 +363,9 @@ Public Class ParamMotorSinusEncoder
                         dValue = CDbl(TB_Polabstand.Text)
                         ' The value is stored in hundredths, e.g. 30.5 mm becomes 3050.
                         iValue = CInt(100 * dValue)
-                        ' Zero and values above the 16-bit register range are not written. Range
-                        ' warnings come from ParamUpdate.
-                        If iValue <> 0 And iValue <= 65535 Then
+                        ' Zero, negative values and values above the 16-bit register range are not
+                        ' written. Range warnings come from ParamUpdate.
+                        If iValue > 0 And iValue <= 65535 Then
                             'value ok:
                             Map.setData(C_NBMap.E_MainIndex.LOCAL, 3, iValue)
                         Else
@@ -397,9 +397,9 @@ Public Class ParamMotorSinusEncoder
                         ' Same parsing and limits as the pole pitch box, in hundredths of µm.
                         dValue = CDbl(TB_Impulslänge.Text)
                         iValue = CInt(100 * dValue)
-                        ' Same limits as the pole pitch box: zero and values above 65535 are not
-                        ' written.
-                        If iValue <> 0 And iValue <= 65535 Then
+                        ' Same limits as the pole pitch box: zero, negative values and values above
+                        ' 65535 are not written.
+                        If iValue > 0 And iValue <= 65535 Then
                             'value ok:
                             Map.setData(C_NBMap.E_MainIndex.LOCAL, 4, iValue)
                         Else
