@@ -153,6 +153,7 @@ Partial Public Class ParamSoftwareCustomerProgram
     Public Overrides Sub ParamDeactive()
         ' Set Flag we are no more in the extra Programm page.
         m_bWaiting = False
+        DwnLdState = E_DownLoadState.ReadPointer
 
         ' Ruecksetzen der Events. 
         Map.setMaxIndex(C_NBMap.E_MainIndex.LOCAL_DATA, -1)
@@ -1095,6 +1096,7 @@ Partial Public Class ParamSoftwareCustomerProgram
     Private Sub BN_Cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BN_Cancel.Click
         ' Sort alle Button und ParamUpdate.
         m_bWaiting = False
+        DwnLdState = E_DownLoadState.ReadPointer
         Map.setMaxIndex(C_NBMap.E_MainIndex.LOCAL_DATA, -1)
         TimeCounter = 0
         TimeCounter2 = 0
