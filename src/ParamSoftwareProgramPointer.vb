@@ -153,6 +153,7 @@ Public Class ParamSoftwareProgramPointer
     ''' unchanged.
     ''' </summary>
     Private Function ComboBoxAction(ByRef cComboBox As ComboBox) As Integer
+        If cComboBox.SelectedItem Is Nothing Then Return -1
         Dim strSelectedItem As String = cComboBox.SelectedItem.ToString
         Dim rRegisterDef As C_Dictionary.RegisterDefinition
         rRegisterDef = Dic.RegisterByName(strSelectedItem, C_Dictionary.E_AccessLevel.PRIVATE_OBJECTS)
