@@ -38,7 +38,7 @@ Public Class ParamTestEndStufe
     ' ****************************************************************************
     Public Overrides Function ParamUpdate() As Boolean        ' update all parameters on screen
         ' update shall be done also if actual page is switched Off (from dictionary if received)
-        If Map.isValid(C_NBMap.E_MainIndex.LOCAL) Then
+        If Map.isValid(C_NBMap.E_MainIndex.LOCAL) AndAlso Not CB_StartStop.Checked Then
             ' If the map is not valid the previous value is kept; before the first valid read it
             ' is 0, so the cable monitor counts as inactive.
             m_iSwVersion = Map.getData(C_NBMap.E_MainIndex.LOCAL, 1)
