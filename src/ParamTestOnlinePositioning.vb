@@ -308,8 +308,7 @@ Public Class ParamTestOnlinePositioning
                     Try
                         If (iTbNr = 0) Then
                             '"Increment distance" - Textbox:
-                            m_sIncPos = CType(sender, TextBox).Text
-                            lPosition = Dic.PosDispl2Hex(m_sIncPos, m_lGearFact)
+                            lPosition = Dic.PosDispl2Hex(CType(sender, TextBox).Text, m_lGearFact)
                             m_sIncPos = Dic.PosDisplay(lPosition, m_lGearFact, False, False)
 
                         ElseIf (iTbNr = 1) Then
@@ -349,6 +348,7 @@ Public Class ParamTestOnlinePositioning
                             Map.setData(C_NBMap.E_MainIndex.LOCAL, 13, iSpeedHex)
                         End If
                     Catch ex As Exception
+                        Exit Sub
                     End Try
                 End If
                 m_bTbModify(iTbNr) = False
