@@ -79,6 +79,11 @@ Public Class ParamTestResolverJustage
     ''' first, or zeros are saved and later restored.
     ''' </summary>
     Private Sub StartResolverAdjustment()
+        If Not Map.isValid(C_NBMap.E_MainIndex.LOCAL) Then
+            CB_StartStop.Checked = False
+            Return
+        End If
+        ParamUpdate()
         m_iBackupPhiPO = m_iPhiPO
         m_iBackupnKp = m_nKp
         ' Bit 7 of index 11 is saved here so Stop can restore the reversal setting that this
