@@ -53,7 +53,7 @@ Partial Public Class ProgressBarVertical
     End Sub
 
     Private Sub Panel1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel1.Paint
-        Dim barBrush As New SolidBrush(System.Drawing.SystemColors.HotTrack)
+        Dim barBrush As Brush = System.Drawing.SystemBrushes.HotTrack
         Dim barWidth As Integer = Panel1.Width
         Dim barHeight As Integer = Panel1.Height
         Dim valeurTotal As Integer
