@@ -372,6 +372,8 @@ Public Class WinScope
     ' Resize of Form
     '###########################################################################################################
     Private Sub Oszilloskop_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Resize
+        ' A minimized form has no usable content area; the restore raises Resize again.
+        If WindowState = FormWindowState.Minimized Then Exit Sub
         ' The bitmap is kept 10 px narrower and 30 px shorter than the form. For a 400 px high
         ' form, content is 370 and LengthAxesY = 370 - 60 - 65 = 245.
         m_ContentWidth = Width - 10
