@@ -129,6 +129,7 @@ Public Class ParamSoftwareLimitSpeedGeneral
     ''' </summary>
     Public Overrides Sub ParamDeactive()
         m_bWaiting = False
+        DwnLdState = E_DownLoadState.ReadPointer
         Map.setMaxIndex(C_NBMap.E_MainIndex.LOCAL_DATA, -1)
         TimeCounter = 0
         TimeCounter2 = 0
@@ -902,6 +903,7 @@ Public Class ParamSoftwareLimitSpeedGeneral
     End Sub
     Private Sub BN_Cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BN_Cancel.Click
         m_bWaiting = False
+        DwnLdState = E_DownLoadState.ReadPointer
         Map.setMaxIndex(C_NBMap.E_MainIndex.LOCAL_DATA, -1)
         TimeCounter = 0
         TimeCounter2 = 0

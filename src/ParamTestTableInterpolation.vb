@@ -840,6 +840,7 @@ Public Class ParamTestTableInterpolation
         ' Cancel only stops waiting and resets the page. Sub-blocks already sent are not rolled
         ' back.
         m_bWaiting = False
+        DwnLdState = E_DownLoadState.ReadRAM
         Map.setMaxIndex(C_NBMap.E_MainIndex.LOCAL_DATA, -1)
         TimeCounter = 0
         TimeCounter2 = 0
