@@ -65,8 +65,7 @@ Public Class ParamTestEndatJustage
     'ParamUpdate
     '----------------------------------------------------------------------------------------------
     Public Overrides Function ParamUpdate() As Boolean
-        ' If the map is not valid, the m_ fields keep their last values, and Start would use
-        ' those.
+        ' If the map is not valid, the m_ fields keep their last values.
         If Map.isValid(C_NBMap.E_MainIndex.LOCAL) Then
             'Parameter übernehmen
             m_iI2T = Map.getData(C_NBMap.E_MainIndex.LOCAL, 1)
@@ -103,6 +102,11 @@ Public Class ParamTestEndatJustage
     'StartResolverAdjustment
     '----------------------------------------------------------------------------------------------
     Private Sub StartResolverAdjustment()
+        If Not Map.isValid(C_NBMap.E_MainIndex.LOCAL) Then
+            CB_StartStop.Checked = False
+            Return
+        End If
+        ParamUpdate()
         ' Backup
         m_iBackupPhiPO = m_iPhiPO
         m_iBackupnKp = m_nKp
