@@ -270,8 +270,6 @@ Public Class ParamLimitationCurrent
         Dim t2 As C_ND30MemoryMap.T_MemoryMap = MemMap.getMapContent(&HFF35, C_NBMap.E_ObjSize.ND_BYTE)
         Dim l2 As C_ND30MemoryMap.T_MemoryMap = MemMap.getMapContent(&HFF6E, C_NBMap.E_ObjSize.ND_WORD)
         Dim Stromwertfaktor As Integer
-        Dim TxtStromrichtergroesse As Double        ' Stromrichtergroesse
-        Dim StromrichtergroesseWert As Double       ' Stromrichtergroesse, HTML Konvertiert
         Dim TCi As Double                            ' Zeitkonstante
         Dim Tx1 As Double
         Dim ITRti As Integer
@@ -313,15 +311,7 @@ Public Class ParamLimitationCurrent
         ' Bit 7 is masked off so the flag does not add 128 to the limit value.
         ITRti = tt.iContent         ' Lesen der I²*TrEff Zeitverhalten
         ITRti = ITRti And Not &H80
-        ' As on the page, a factor of 1 gives percent of the 116-step scale, and any other
-        ' factor gives Aeff.
-        If (Dic.Effektivstromfaktor(Stromwertfaktor) = 1) Then
-            StromrichtergroesseWert = CType(ITRti * 200, Double) / 116
-            rFile.WriteLine("<p>" & L_IQt.Text & "=" & StromrichtergroesseWert.ToString("0.0") & " %" & "</p>")
-        Else
-            StromrichtergroesseWert = ITRti * Dic.Effektivstromfaktor(Stromwertfaktor)
-            rFile.WriteLine("<p>" & L_IQt.Text & "=" & StromrichtergroesseWert.ToString("0.0") & " Aeff" & "</p>")
-        End If
+        rFile.WriteLine("<p>" & L_IQt.Text & "=" & CurrentText(ITRti, Stromwertfaktor) & "</p>")
 
         ' die Zeitkonstante aktiv oder nicht
         If ((tt.iContent And &H80) = 0) Then
@@ -342,17 +332,22 @@ Public Class ParamLimitationCurrent
 
         ' aktueller Stromistwert 
         Wert = t2.iContent          ' Lesen der Stromgrenzwerte
-        If (Dic.Effektivstromfaktor(Stromwertfaktor) = 1) Then
-            TxtStromrichtergroesse = CType(Wert * 200, Double) / 116
-            rFile.WriteLine("<p>" & L_iimax.Text & "=" & TxtStromrichtergroesse.ToString("0.0") & " %</p>")
-        Else
-            TxtStromrichtergroesse = Wert * Dic.Effektivstromfaktor(Stromwertfaktor)
-            rFile.WriteLine("<p>" & L_iimax.Text & "=" & TxtStromrichtergroesse.ToString("0.0") & " Aeff</p>") ' Stromgrenzwerte Anzeige 
-        End If
+        rFile.WriteLine("<p>" & L_iimax.Text & "=" & CurrentText(Wert, Stromwertfaktor) & "</p>") ' Stromgrenzwerte Anzeige 
 
         ' Eine unbenutzte Zeile aus der Tabelle
         rFile.WriteLine("<p></p>")
         rFile.WriteLine("</table>")      ' Ende Tabelle
         Return True
+    End Function
+
+    ''' <summary>
+    ''' A current value in the report's units, as the page shows it: a factor of 1 gives percent
+    ''' of the 116-step scale, and any other factor gives Aeff.
+    ''' </summary>
+    Private Function CurrentText(ByVal iValue As Integer, ByVal Stromwertfaktor As Integer) As String
+        If (Dic.Effektivstromfaktor(Stromwertfaktor) = 1) Then
+            Return (CType(iValue * 200, Double) / 116).ToString("0.0") & " %"
+        End If
+        Return (iValue * Dic.Effektivstromfaktor(Stromwertfaktor)).ToString("0.0") & " Aeff"
     End Function
 End Class
