@@ -90,6 +90,11 @@ Public MustInherit Class DriveTest
         t.Start()
     End Sub
 
+    ' A user's click on a CheckBox or RadioButton: it toggles, then raises Click.
+    Protected Shared Sub Click(ByVal c As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    End Sub
+
     ' Until stopped, dismisses each form that shows and Fits, and lists it in Shown.
     Protected Shared Function Dismissing(ByVal Fits As Func(Of Form, Boolean), ByVal Dismiss As Action(Of Form), ByVal Shown As List(Of Form)) As Timer
         Dim t As New Timer() With {.Interval = 50}

@@ -72,10 +72,6 @@ Public Class FileReaderTests
         Run(Page, Function() Label.Text = "")
     End Sub
 
-    Private Sub ClickCheckBox(ByVal c As CheckBox)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
-    End Sub
-
     <Fact>
     Public Sub CustomerProgramIsDownloadedVerifiedAndDeleted()
         SetReg("ExtraProgramm", "Location", Ext("SPSPOS.HEX"))
@@ -111,10 +107,10 @@ Public Class FileReaderTests
         Loc.SetValue(p, Ext("SPSPOS.HEX"))
         p.BN_Verify.PerformClick()
         Expect(p, p.LB_InstalMsg, Msg("ParamAblaufsteuerungMsg", "VER_Success"))
-        ClickCheckBox(p.CB_Activate)
+        Click(p.CB_Activate)
         Run(p, Function() p.CB_Activate.CheckState = CheckState.Checked)
         ' Switched off, the read pointer (&HFEA2) goes back to the no-operation routine 490.
-        ClickCheckBox(p.CB_Activate)
+        Click(p.CB_Activate)
         Run(p, Function() Drive(Of Byte)("Mem")(&HFEA2) * 256 + Drive(Of Byte)("Mem")(&HFEA3) = 490)
     End Sub
 
@@ -212,7 +208,7 @@ Public Class FileReaderTests
         Expect(p, p.LB_InstalMsg, Msg("ParamEndat21Msg", "LD_Success"))
         ' The ID words are in RAM: the version word &H0101 shows, and the extension can be activated.
         Run(p, Function() p.LB_EndatSwVersion.Text = "1.1")
-        ClickCheckBox(p.CB_Activate)
+        Click(p.CB_Activate)
         Run(p, Function() p.CB_Activate.CheckState = CheckState.Checked)
     End Sub
 

@@ -64,7 +64,7 @@ Public Class PageEntryTests
         Exchange(MI.LOCAL)
         l.ParamUpdate()
         l.FormatHTML(New IO.StreamWriter(New IO.MemoryStream()), MemMap)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(l.RB_Endschalter_bremst, {EventArgs.Empty})
+        Click(l.RB_Endschalter_bremst)
         Exchange(MI.LOCAL)
         Assert.Equal(&H41, Mem(&HFF3D))
     End Sub

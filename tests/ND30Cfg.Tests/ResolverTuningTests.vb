@@ -29,11 +29,6 @@ Public Class ResolverTuningTests
         Return w.Page
     End Function
 
-    ' A user's click on a CheckBox: it toggles, then raises Click.
-    Private Shared Sub Click(ByVal cb As CheckBox)
-        GetType(CheckBox).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(cb, {EventArgs.Empty})
-    End Sub
-
     Private Function Channel1(ByVal p As C_ParamResolverTuning) As Integer
         Dim c1(127), c2(127), c3(127), c4(127) As Integer
         Dim f(2048) As Double
