@@ -244,6 +244,8 @@ Public Class C_NBMap
                     Try
                         ClientSocket.Connect(ePoint)
                     Catch
+                        ' Give the server time to start listening
+                        Threading.Thread.Sleep(500)
                     End Try
                     If ClientSocket.Connected Then
                         Exit For
@@ -419,8 +421,7 @@ Public Class C_NBMap
                         table(mi).slot(si).writeData = Not table(mi).slot(si).ClrBitData
                         ' Clear the required mask
                         table(mi).slot(si).ClrBitData = 0
-                    End If
-                    If table(mi).slot(si).SetBitData <> 0 Then
+                    ElseIf table(mi).slot(si).SetBitData <> 0 Then
                         cmd = 11
                         table(mi).slot(si).writeData = table(mi).slot(si).SetBitData
                         ' Clear the required mask
@@ -499,6 +500,8 @@ Public Class C_NBMap
             If table(mi).slot(i).newWriteData Then
                 If checkValidAddr(table(mi).slot(i).ObjAddr, table(mi).slot(i).ObjSize, True) Then
                     sendSlot(mi, i, True)
+                    ' A flag slot with bits to clear and to set sends the clear first, then the set
+                    If table(mi).slot(i).SetBitData <> 0 Then sendSlot(mi, i, True)
                     table(mi).slot(i).newWriteData = False
                 Else
                     ' Do not write data to invalid addresses that are not readable
@@ -556,13 +559,20 @@ Public Class C_NBMap
         Static BytesReceived As Int32 = 0
         Dim objsize As Int32
         Dim TailSize As Int32
+        Dim Count As Int32
 
 
         Try
-            BytesReceived += ClientSocket.EndReceive(ar)
+            Count = ClientSocket.EndReceive(ar)
         Catch ex As Exception
             Exit Sub
         End Try
+        ' Zero bytes: the server has closed the connection
+        If Count = 0 Then
+            close()
+            Exit Sub
+        End If
+        BytesReceived += Count
 
         If BytesReceived <> 25 Then
             Try
@@ -610,13 +620,20 @@ Public Class C_NBMap
         ' Must be declared as Static, otherwise not persistent
         ' between callbacks and process will stuck
         Static BytesReceived As Int32 = 0
+        Dim Count As Int32
 
 
         Try
-            BytesReceived += ClientSocket.EndReceive(ar)
+            Count = ClientSocket.EndReceive(ar)
         Catch ex As Exception
             Exit Sub
         End Try
+        ' Zero bytes: the server has closed the connection
+        If Count = 0 Then
+            close()
+            Exit Sub
+        End If
+        BytesReceived += Count
 
         If BytesReceived <> TailData.Length Then
             Try
@@ -652,7 +669,12 @@ Public Class C_NBMap
         ' Plausibility check of mi: mi >= 0 and mi < E_MainIndex.MAX
         If mi < 0 Or mi >= E_MainIndex.MAX Then
             logPrintf("C_NBMap: Error Code: receive telegram for invalid main index " & mi)
-            ErrCount(mi) += 1
+            ' No table to count it in: wait for the next telegram
+            Try
+                ClientSocket.BeginReceive(HeadInBuffer, 0, 25, System.Net.Sockets.SocketFlags.None, AddressOf OnReceiveHead, 0)
+            Catch
+            End Try
+            Exit Sub
 
             ' Plausibility check of si: si >=0 and si <= maxSubIndex
         ElseIf si < 0 Or si > table(mi).maxSubIndex Then

@@ -1,3 +1,6 @@
+Imports System.Linq
+Imports System.Net
+Imports System.Net.Sockets
 Imports MI = ND30Cfg.C_NBMap.E_MainIndex
 Imports SZ = ND30Cfg.C_NBMap.E_ObjSize
 
@@ -46,6 +49,12 @@ Public Class NBServerTests
         Exchange(MI.GLOBAL)
         Exchange(MI.GLOBAL)
         Assert.Equal(&HC3, Map.getData(MI.GLOBAL, 1))
+        ' Bits to clear and to set, sent in one exchange.
+        Map.ClrBitData(MI.GLOBAL, 1, &H40)
+        Map.SetBitData(MI.GLOBAL, 1, &H4)
+        Exchange(MI.GLOBAL)
+        Exchange(MI.GLOBAL)
+        Assert.Equal(&H87, Map.getData(MI.GLOBAL, 1))
     End Sub
 
     <Fact>
@@ -69,5 +78,74 @@ Public Class NBServerTests
         Exchange(MI.LOCAL)
         Assert.Equal(0, Map.getData(MI.LOCAL, 1))
         Assert.Equal(-1, Map.getData(MI.LOCAL, 2))
+    End Sub
+
+    <Fact>
+    Public Sub ReceivingSkipsAReplyForNoTableAndEndsWhenTheServerCloses()
+        ' A server that answers the one telegram twice, first for main index 8, and closes when told.
+        Dim l As New TcpListener(IPAddress.Loopback, 0)
+        Dim Quit As New Threading.ManualResetEvent(False)
+        l.Start()
+        Dim t As New Threading.Thread(Sub()
+                                          Dim s As Socket = l.AcceptSocket()
+                                          Dim b(24) As Byte
+                                          s.Send(New Byte(3) {})
+                                          s.Receive(b, 4, SocketFlags.None)
+                                          s.Send(New Byte(7) {})
+                                          Dim n As Integer = 0
+                                          Do While n < 25
+                                              n += s.Receive(b, n, 25 - n, SocketFlags.None)
+                                          Loop
+                                          Dim Other As Byte() = CType(b.Clone(), Byte())
+                                          Other(6) = 8
+                                          BitConverter.GetBytes(Other.Take(21).Sum(Function(x) CInt(x))).CopyTo(Other, 21)
+                                          s.Send(Other)
+                                          s.Send(b)
+                                          Quit.WaitOne()
+                                          s.Close()
+                                      End Sub)
+        t.Start()
+        Dim m As New C_NBMap(CType(l.LocalEndpoint, IPEndPoint).Port)
+        m.setMaxIndex(MI.LOCAL, 1)
+        m.setObj(MI.LOCAL, 1, &HC100, SZ.ND_BYTE)
+        m.send(MI.LOCAL)
+        Until(Function() m.isValid(MI.LOCAL))
+        Quit.Set()
+        Dim Client As Reflection.FieldInfo = GetType(C_NBMap).GetField("ClientSocket", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Until(Function() Not CType(Client.GetValue(m), Socket).Connected)
+        l.Stop()
+    End Sub
+
+    <Fact>
+    Public Sub OpenStartsTheInstalledServerWhenNoneListens()
+        ' Nothing listens on the port that the installation names: open starts the server from
+        ' ServerLocation and connects to it once it listens.
+        Dim l As New TcpListener(IPAddress.Loopback, 0)
+        l.Start()
+        Dim Free As Integer = CType(l.LocalEndpoint, IPEndPoint).Port
+        l.Stop()
+        Dim Reg As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Evteza\NBServer")
+        Dim Old() As Object = {Reg.GetValue("TCPPort"), Reg.GetValue("ServerLocation")}
+        Reg.SetValue("TCPPort", Free)
+        Reg.SetValue("ServerLocation", """" & GetType(NBServer.C_NBServer).Assembly.Location & """")
+        Reg.Flush()
+        Try
+            Dim m As New C_NBMap(0)
+            m.setMaxIndex(MI.LOCAL, 1)
+            m.setObj(MI.LOCAL, 1, &HC100, SZ.ND_BYTE)
+            m.send(MI.LOCAL)
+            Until(Function() m.isValid(MI.LOCAL))
+            m.close()
+        Finally
+            For Each p As Diagnostics.Process In Diagnostics.Process.GetProcesses()
+                Try
+                    If IO.File.ReadAllText("/proc/" & p.Id & "/cmdline").Contains("-STARTSERVER") Then p.Kill()
+                Catch
+                End Try
+            Next
+            If Old(0) Is Nothing Then Reg.DeleteValue("TCPPort", False) Else Reg.SetValue("TCPPort", Old(0))
+            If Old(1) Is Nothing Then Reg.DeleteValue("ServerLocation", False) Else Reg.SetValue("ServerLocation", Old(1))
+            Reg.Close()
+        End Try
     End Sub
 End Class
