@@ -34,6 +34,10 @@ Partial Public Class ParamCANBusTPDO
         Dim index, value, len As Integer
         Dim nbackup As Boolean
 
+        ' A list that is closed again holds no pending user choice, so the texts set below do not write.
+        For index = 0 To 7
+            If Not CB_HighLowAll(index).DroppedDown Then m_bBeforeDropDown(index) = False
+        Next
         If Map.isValid(C_NBMap.E_MainIndex.LOCAL) Then
             m_iCANCfg = Map.getData(C_NBMap.E_MainIndex.LOCAL, 9)
             m_iCANSlaveBit8 = Map.getData(C_NBMap.E_MainIndex.LOCAL, 10)

@@ -418,7 +418,7 @@ OffsetBalance:
                 m_iFrg512us = &H1EA
                 ' now must check frg102us
                 If m_iFrg102us = &H1EC Then
-                    m_iFrg512us = &H1EA
+                    m_iFrg102us = &H1EA
                     ' index9
                     Map.setData(C_NBMap.E_MainIndex.LOCAL, 9, m_iFrg102us)
                 End If

@@ -237,8 +237,8 @@ Partial Public Class ParamMotorFeedback
                 InitIOM1 = (InitIOM1 And &HFA) Or &H4
             Case "RB_SinusEncoder_1"
                 byteContent = &H7
-                ' Sets the low three bits to 111. Example: &H40 becomes &H47.
-                InitIOM1 = (InitIOM1 And &HF8) Or &H7
+                ' Sets the low three bits to 100. Example: &H47 becomes &H44.
+                InitIOM1 = (InitIOM1 And &HF8) Or &H4
             Case "RB_Sinusencoder_2"
                 byteContent = &H4
             Case "RB_Sinusencoder_3"
@@ -362,11 +362,12 @@ Partial Public Class ParamMotorFeedback
         If PageActiveFlag Then
             NeedNoReset = False
             ' Bit 6 is flipped only when it is set, so this button always leaves it clear;
-            ' otherwise the value is written back unchanged. Only the map is written, and the
-            ' Feedback field keeps the value read earlier.
+            ' otherwise the value is written back unchanged. The Feedback field keeps the
+            ' written value, so a further click before the next update builds on it.
             Select Case Feedback Or 191
                 Case 255
-                    Map.setData(C_NBMap.E_MainIndex.LOCAL, 2, Feedback Xor &H40)
+                    Feedback = Feedback Xor &H40
+                    Map.setData(C_NBMap.E_MainIndex.LOCAL, 2, Feedback)
                 Case Else
                     Map.setData(C_NBMap.E_MainIndex.LOCAL, 2, Feedback)
             End Select
@@ -381,7 +382,8 @@ Partial Public Class ParamMotorFeedback
             ' Flips bit 6 only when it is clear, so this button always leaves it set.
             Select Case Feedback Or 191
                 Case 191
-                    Map.setData(C_NBMap.E_MainIndex.LOCAL, 2, Feedback Xor &H40)
+                    Feedback = Feedback Xor &H40
+                    Map.setData(C_NBMap.E_MainIndex.LOCAL, 2, Feedback)
                 Case Else
                     Map.setData(C_NBMap.E_MainIndex.LOCAL, 2, Feedback)
             End Select
@@ -395,7 +397,8 @@ Partial Public Class ParamMotorFeedback
             ' Same pattern for bit 5: it is flipped only when set, so the result has bit 5 clear.
             Select Case Feedback Or 223
                 Case 255
-                    Map.setData(C_NBMap.E_MainIndex.LOCAL, 2, Feedback Xor &H20)
+                    Feedback = Feedback Xor &H20
+                    Map.setData(C_NBMap.E_MainIndex.LOCAL, 2, Feedback)
                 Case Else
                     Map.setData(C_NBMap.E_MainIndex.LOCAL, 2, Feedback)
             End Select
@@ -409,7 +412,8 @@ Partial Public Class ParamMotorFeedback
             ' Flips bit 5 only when it is clear, so the result has bit 5 set.
             Select Case Feedback Or 223
                 Case 223
-                    Map.setData(C_NBMap.E_MainIndex.LOCAL, 2, Feedback Xor &H20)
+                    Feedback = Feedback Xor &H20
+                    Map.setData(C_NBMap.E_MainIndex.LOCAL, 2, Feedback)
                 Case Else
                     Map.setData(C_NBMap.E_MainIndex.LOCAL, 2, Feedback)
             End Select

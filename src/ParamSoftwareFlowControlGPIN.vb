@@ -157,6 +157,10 @@ Public Class ParamSoftwareFlowControlGPIN
             Exit Sub
         End If
 
+        ' A cancelled edit (Nothing) or text that is no number leaves the slot unchanged.
+        If e.Label Is Nothing OrElse Not IsNumeric(e.Label) Then
+            Exit Sub
+        End If
         a = CInt(e.Label)
         ' Values above 255 are dropped and the slot stays unchanged.
         If a > 255 Then

@@ -261,11 +261,11 @@ Partial Public Class ParamSoftwareFlowControlSet
                 Map.setData(C_NBMap.E_MainIndex.LOCAL, 6, iLowerWord And &HFFFF)
             Case "TB_Speed"
                 If m_Sentence.Funktion = 7 Then 'Geschwindigkeitsteller
-                    iLowerWord = CType(TB_Speed.Text, Integer)
-                    If iLowerWord > 100 Or iLowerWord < 0 Then
-                        Exit Sub
-                    End If
                     Try
+                        iLowerWord = CType(TB_Speed.Text, Integer)
+                        If iLowerWord > 100 Or iLowerWord < 0 Then
+                            Exit Sub
+                        End If
                         ' In function 7 a percentage from 0 to 100 maps to 0 to 128 in the high
                         ' byte of word 4, and the low byte is kept. For example, 75 gives 96,
                         ' which is &H6000.

@@ -729,8 +729,8 @@ Public Class ParamSoftwareLimitSpeedGeneral
                 Next iBCount
                 ' Two's complement checksum over every byte of the record. Example: count 02,
                 ' address D00C, type 00 and data 1234 sum to 292. 292 And 255 = 36, so the
-                ' checksum is 256 - 36 = 220 (DC).
-                iData = Me.MAX_VALUE_DOWN_LD - (iByteCount And 255)
+                ' checksum is 256 - 36 = 220 (DC); a sum of 256 gives 0 (00).
+                iData = (Me.MAX_VALUE_DOWN_LD - (iByteCount And 255)) And 255
                 sStr += C_ParamPage.Dic.Int2Hex(8, iData)
             Case 1 ' ":00000001FF"
                 ' An end record is accepted only with FF in the checksum field and is written back

@@ -164,6 +164,14 @@ Public Class FileReaderTests
         p.BN_Save.PerformClick()
         Expect(p, p.LB_InstalMsg, Msg("ParamReducedVoltageMsg", "SAV_Success"))
         Assert.Equal({File.ReadAllLines(Ext("LIMITSPD.HEX"))(0), ":08D0200012341234000000007C", ":00000001FF"}, File.ReadAllLines(Path.Combine(Dir, "SAVED.HEX")))
+        ' Words whose record bytes sum to 256: checksum 00.
+        Drive(Of Integer)("XRam")(8208) = &H202
+        Drive(Of Integer)("XRam")(8209) = &H202
+        p.SaveFileDialog.FileName = Path.Combine(Dir, "SAVED2.HEX")
+        AcceptDialog()
+        p.BN_Save.PerformClick()
+        Expect(p, p.LB_InstalMsg, Msg("ParamReducedVoltageMsg", "SAV_Success"))
+        Assert.Equal(":08D02000020202020000000000", File.ReadAllLines(Path.Combine(Dir, "SAVED2.HEX"))(1))
     End Sub
 
     <Fact>

@@ -107,5 +107,60 @@ Public Class PageEntryTests
             p.ParamUpdate()
         Next
         Assert.Equal(&H24, Mem(&HFF09))
+        ' The user opens the list and closes it without a pick; FrgLageIst's low byte (&HFF29),
+        ' dragged onto the byte, shows as LSB and stays there.
+        GetType(ComboBox).GetMethod("OnDropDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(p.CB_HighLow0, {EventArgs.Empty})
+        GetType(Control).GetMethod("OnDragDrop", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(p.LB_Byte0, _
+            {New DragEventArgs(New DataObject(DataFormats.Text, "65321"), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)})
+        For i As Integer = 1 To 5
+            Exchange(MI.LOCAL)
+            p.ParamUpdate()
+        Next
+        Assert.Equal("LSB", p.CB_HighLow0.Text)
+        Assert.Equal(&H29, Mem(&HFF09))
+    End Sub
+
+    <Fact>
+    Public Sub ClicksWriteTheChosenBitsOnly()
+        ' IO / Analog input 2, on in Frg512us and Frg102us (&H1EC): unchecked, both become &H1EA.
+        Mem(&HFEAE) = &H1 : Mem(&HFEAF) = &HEC : Mem(&HFECE) = &H1 : Mem(&HFECF) = &HEC
+        Dim a As New ParamIOAnalogInput2(Dic, Map, New Timer())
+        a.ParamActive()
+        Exchange(MI.LOCAL)
+        a.ParamUpdate()
+        Click(a.CB_AnEingangAktiv)
+        Exchange(MI.LOCAL)
+        Assert.Equal({&HEA, &HEA}, {Mem(&HFEAF), Mem(&HFECF)})
+
+        ' Motor / Feedback (&HFF05 = 0, Init IO &HFF00 = &H40): both directions negative, then the
+        ' first sine encoder, clicked before the next update: &H67, and Init IO bits 100.
+        Mem(&HFF00) = &H40
+        Dim f As New ParamMotorFeedback(Dic, Map)
+        f.ParamActive()
+        Exchange(MI.LOCAL)
+        f.ParamUpdate()
+        Click(f.RB_DEM_N)
+        Click(f.RB_DZM_N)
+        Click(f.RB_SinusEncoder_1)
+        Exchange(MI.LOCAL)
+        Assert.Equal({&H67, &H44}, {Mem(&HFF05), Mem(&HFF00)})
+    End Sub
+
+    <Fact>
+    Public Sub GpinLabelEditTakesNumbersOnly()
+        ' Software / Flow control GPIN, group 0: row 0 is the high byte of word 8248. A cancelled
+        ' edit and "abc" leave it, 7 replaces it.
+        Dim XRam As Integer() = Drive(Of Integer)("XRam")
+        XRam(8248) = &H1234
+        Dim g As New ParamSoftwareFlowControlGPIN(Dic, Map)
+        g.NUD_Group.Value = 0
+        g.ParamActive()
+        Exchange(MI.LOCAL)
+        For Each Label As String In {Nothing, "abc", "7"}
+            Assert.Equal(&H1234, XRam(8248))
+            GetType(ListView).GetMethod("OnAfterLabelEdit", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g.LV_GPIN, {New LabelEditEventArgs(0, Label)})
+            Exchange(MI.LOCAL)
+        Next
+        Assert.Equal(&H734, XRam(8248))
     End Sub
 End Class
