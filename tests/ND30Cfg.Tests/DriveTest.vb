@@ -17,13 +17,18 @@ Public MustInherit Class DriveTest
     Private OldPort As Object
 
     Protected Sub New()
-        Dim l As New TcpListener(IPAddress.Loopback, 0)
-        l.Start()
-        Port = CType(l.LocalEndpoint, IPEndPoint).Port
-        l.Stop()
+        Port = FreePort()
         Server.Start(Port)
         Map = New C_NBMap(Port)
     End Sub
+
+    ' A port of 127.0.0.1 that nothing listens on.
+    Protected Shared Function FreePort() As Integer
+        Dim l As New TcpListener(IPAddress.Loopback, 0)
+        l.Start()
+        FreePort = CType(l.LocalEndpoint, IPEndPoint).Port
+        l.Stop()
+    End Function
 
     Public Overridable Sub Dispose() Implements IDisposable.Dispose
         If Window IsNot Nothing Then

@@ -120,10 +120,7 @@ Public Class NBServerTests
     Public Sub OpenStartsTheInstalledServerWhenNoneListens()
         ' Nothing listens on the port that the installation names: open starts the server from
         ' ServerLocation and connects to it once it listens.
-        Dim l As New TcpListener(IPAddress.Loopback, 0)
-        l.Start()
-        Dim Free As Integer = CType(l.LocalEndpoint, IPEndPoint).Port
-        l.Stop()
+        Dim Free As Integer = FreePort()
         Dim Reg As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Evteza\NBServer")
         Dim Old() As Object = {Reg.GetValue("TCPPort"), Reg.GetValue("ServerLocation")}
         Reg.SetValue("TCPPort", Free)

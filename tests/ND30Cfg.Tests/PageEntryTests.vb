@@ -87,6 +87,25 @@ Public Class PageEntryTests
         Assert.Equal(-127, a.TB_An2_Skalierung.Value)
     End Sub
 
+    ' The user opens the list of a TPDO byte.
+    Private Shared Sub OpenList(ByVal c As ComboBox)
+        GetType(ComboBox).GetMethod("OnDropDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    ' The register at Address dragged from the list onto a TPDO byte.
+    Private Shared Sub DropRegister(ByVal l As Label, ByVal Address As Integer)
+        GetType(Control).GetMethod("OnDragDrop", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(l, _
+            {New DragEventArgs(New DataObject(DataFormats.Text, Address.ToString()), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)})
+    End Sub
+
+    ' Five exchanges, each followed by an update of the page.
+    Private Sub Settle(ByVal p As C_ParamPage)
+        For i As Integer = 1 To 5
+            Exchange(MI.LOCAL)
+            p.ParamUpdate()
+        Next
+    End Sub
+
     <Fact>
     Public Sub TpdoByteMovesOnlyByTheUsersMsbLsbChoice()
         ' One byte sent (&HFF11 = 6) from page FF (&HFF08 bit 0): FrgLageIst, 16 bit at &HFF28.
@@ -95,27 +114,19 @@ Public Class PageEntryTests
         p.ParamActive()
         Until(Function() p.CB_HighLow0.Text = "MSB", Cycle(p))
         ' The user opens the list and picks LSB: the byte moves to &HFF29.
-        GetType(ComboBox).GetMethod("OnDropDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(p.CB_HighLow0, {EventArgs.Empty})
+        OpenList(p.CB_HighLow0)
         p.CB_HighLow0.SelectedItem = "LSB"
         Until(Function() Mem(&HFF09) = &H29, Cycle(p))
         ' AnOut1 (&HFF24) dragged onto the byte: shown as MSB, and it stays there.
-        GetType(Control).GetMethod("OnDragDrop", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(p.LB_Byte0, _
-            {New DragEventArgs(New DataObject(DataFormats.Text, "65316"), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)})
+        DropRegister(p.LB_Byte0, &HFF24)
         Until(Function() p.CB_HighLow0.Text = "MSB", Cycle(p))
-        For i As Integer = 1 To 5
-            Exchange(MI.LOCAL)
-            p.ParamUpdate()
-        Next
+        Settle(p)
         Assert.Equal(&H24, Mem(&HFF09))
         ' The user opens the list and closes it without a pick; FrgLageIst's low byte (&HFF29),
         ' dragged onto the byte, shows as LSB and stays there.
-        GetType(ComboBox).GetMethod("OnDropDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(p.CB_HighLow0, {EventArgs.Empty})
-        GetType(Control).GetMethod("OnDragDrop", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(p.LB_Byte0, _
-            {New DragEventArgs(New DataObject(DataFormats.Text, "65321"), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)})
-        For i As Integer = 1 To 5
-            Exchange(MI.LOCAL)
-            p.ParamUpdate()
-        Next
+        OpenList(p.CB_HighLow0)
+        DropRegister(p.LB_Byte0, &HFF29)
+        Settle(p)
         Assert.Equal("LSB", p.CB_HighLow0.Text)
         Assert.Equal(&H29, Mem(&HFF09))
     End Sub
